@@ -1,0 +1,152 @@
+Imports MySql.Data.MySqlClient
+
+Public Class frm_pausar_adicionais
+
+    Private Sub bt_finalizar_Click(sender As Object, e As EventArgs) Handles bt_finalizar.Click
+        Me.Close()
+    End Sub
+
+    Private Sub bt_aceitar_Click(sender As Object, e As EventArgs) Handles bt_aceitar.Click
+        Pesquisar_adicional()
+    End Sub
+
+    Private Sub Pesquisar_adicional()
+
+        ' Rows.Add appends, so the grid is emptied first.
+        dbg_pesquisa.Rows.Clear()
+
+        WConexao.Open()
+        ' The search is a lower bound, not a contains match: it returns descriptions that sort at
+        ' or after the typed text. Sorting by venda_pausada lists "N" rows before "S" rows.
+        sql = "Select id_adicional, descricao_adicional, valor_adicional, venda_pausada from produto_adicional where descricao_adicional >= @pesquisa and id_restaurante = @id_restaurante order by venda_pausada,descricao_adicional"
+        Dim reader As MySqlCommand = New MySqlCommand(sql, WConexao)
+        reader.Parameters.AddWithValue("@pesquisa", txt_pesquisa.Text)
+        reader.Parameters.AddWithValue("@id_restaurante", frm_abertura.lbl_cod_empresa.Text)
+        Dim DR As MySqlDataReader = reader.ExecuteReader
+        Dim codigo, descricao As String
+        Dim valor As Decimal
+        Dim Status As String
+        While DR.Read
+            codigo = DR.GetString(0)
+            descricao = DR.GetString(1)
+            valor = DR.GetString(2)
+            Status = DR.GetString(3)
+            Dim row As String() = New String() {codigo, descricao, valor, Status}
+            dbg_pesquisa.Rows.Add(row)
+        End While
+        DR.Close()
+        WConexao.Close()
+
+        For row As Integer = 0 To dbg_pesquisa.RowCount - 1
+            On Error Resume Next
+            ' Column 3 holds venda_pausada; "N" means on sale and shows green, any other value
+            ' shows red.
+            If dbg_pesquisa.Rows(row).Cells(3).Value = "N" Then
+                dbg_pesquisa.Rows(row).DefaultCellStyle.ForeColor = Color.Green
+            Else
+                dbg_pesquisa.Rows(row).DefaultCellStyle.ForeColor = Color.Red
+            End If
+        Next
+
+    End Sub
+
+    Private Sub bt_acao_Click(sender As Object, e As EventArgs) Handles bt_acao.Click
+        Dim vPausar As String
+        ' The caption set on cell click decides the new state: "Liberar" writes "N", anything else
+        ' writes "S".
+        If bt_acao.Text = "Liberar" Then
+            vPausar = "N"
+        Else
+            vPausar = "S"
+        End If
+
+        sql = "update produto_adicional set venda_pausada = @venda_pausada where id_adicional = @id_adicional and id_restaurante = @id_restaurante"
+        WConexao.Open()
+        WComando = New MySqlCommand(sql, WConexao)
+        WComando.Parameters.AddWithValue("@venda_pausada", vPausar)
+        WComando.Parameters.AddWithValue("@id_adicional", lbl_id_produto.Text)
+        ' This filter reads this form's lbl_cod_empresa, while the search reads frm_abertura's, so
+        ' both must hold the same code for the row to be updated.
+        WComando.Parameters.AddWithValue("@id_restaurante", lbl_cod_empresa.Text)
+        WComando.ExecuteNonQuery()
+        ' The shared connection must be closed here because Pesquisar_adicional opens it again.
+        WConexao.Close()
+
+        'Aqui Limpa o nome e o ID do produto
+        lbl_id_produto.Text = ""
+        lbl_descricao_produto.Text = ""
+
+        'Atualza o grid
+        Pesquisar_adicional()
+
+    End Sub
+
+    Private Sub dbg_pesquisa_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles dbg_pesquisa.CellContentClick
+        ' Indexes 0, 1 and 3 follow the designer column order codigo, descricao, valor, Status.
+        lbl_id_produto.Text = dbg_pesquisa.Item(0, dbg_pesquisa.CurrentRow.Index).Value
+        lbl_descricao_produto.Text = dbg_pesquisa.Item(1, dbg_pesquisa.CurrentRow.Index).Value
+        If dbg_pesquisa.Item(3, dbg_pesquisa.CurrentRow.Index).Value = "S" Then
+            bt_acao.Text = "Liberar"
+        Else
+            bt_acao.Text = "Bloquear"
+        End If
+
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        vPesquisa = MsgBox("Deseja realmente liberar todos os adicionais para venda?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Liberação.")
+        If vPesquisa = vbYes Then
+
+            'Agora o "Venda_pausada" = N
+            sql = "update produto_adicional set venda_pausada = 'N' where id_restaurante = @id_restaurante"
+            WConexao.Open()
+            WComando = New MySqlCommand(sql, WConexao)
+            WComando.Parameters.AddWithValue("@id_restaurante", lbl_cod_empresa.Text)
+            WComando.ExecuteNonQuery()
+            WConexao.Close()
+
+            'Atualza o grid
+            Pesquisar_adicional()
+        End If
+
+    End Sub
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        vPesquisa = MsgBox("Deseja realmente bloquear todos os adicionais para venda?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Liberação.")
+        If vPesquisa = vbYes Then
+
+            ' Pauses every add-on of the restaurant, not only the rows listed in the grid.
+            sql = "update produto_adicional set venda_pausada = 'S' where id_restaurante = @id_restaurante"
+            WConexao.Open()
+            WComando = New MySqlCommand(sql, WConexao)
+            WComando.Parameters.AddWithValue("@id_restaurante", lbl_cod_empresa.Text)
+            WComando.ExecuteNonQuery()
+            WConexao.Close()
+
+            'Atualza o grid
+            Pesquisar_adicional()
+        End If
+
+    End Sub
+
+    Private Sub frm_pausar_adicionais_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        DefinirCantosArredondadosEmTodosOsPanels()
+    End Sub
+
+    Private Sub DefinirCantosArredondadosEmTodosOsPanels()
+        Dim raioBorda As Integer = 15
+
+        ' Only panels placed directly on the form get rounded corners.
+        For Each control As Control In Me.Controls
+            If TypeOf control Is Panel Then
+                DefinirCantosArredondados(CType(control, Panel), raioBorda)
+            End If
+        Next
+    End Sub
+
+    Private Sub frm_pausar_adicionais_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        'Define o tamanho da tela igual "normal"
+        Me.WindowState = FormWindowState.Normal
+
+    End Sub
+End Class

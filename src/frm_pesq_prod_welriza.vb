@@ -1,0 +1,138 @@
+Imports MySql.Data.MySqlClient
+
+Public Class frm_pesq_prod_welriza
+
+    Private Sub bt_pesquisar_familia_Click(sender As Object, e As EventArgs) Handles bt_pesquisar_familia.Click
+
+        ' Cleared first so a new search does not append to the previous results.
+        dbg_pesq_produto.Rows.Clear()
+
+        ' The shared connection is opened here and closed at the end of the search, so it must be
+        ' closed whenever this runs.
+        WConexao.Open()
+
+        ' Matches every name that sorts at or after the typed text, not only names starting with
+        ' it; an empty box lists all products of the current restaurant.
+        sql = ("Select id_produto,nome_produto,valor_produto,valor_produto_link,venda_pausada_produto from produto where nome_produto >= @nome_produto and id_restaurante = @id_restaurante order by nome_produto")
+        Dim oCmd As New MySqlCommand(sql, WConexao)
+        oCmd.Parameters.AddWithValue("@nome_produto", txt_pesquisa_produto.Text)
+        oCmd.Parameters.AddWithValue("@id_restaurante", frm_abertura.lbl_cod_empresa.Text)
+        Dim oReader As MySqlDataReader = oCmd.ExecuteReader()
+
+        ' Variáveis que receberão os valores
+
+        Dim vPrdProduto As String
+
+        While oReader.Read()
+
+            ' Variáveis que receberão os valores
+            vPrdProduto = oReader.GetString(0)
+            Dim vPrdIndicador = oReader.GetString(1)
+
+            Dim vValor_produto As Decimal = oReader.GetString(2)
+            Dim vValor_link As Decimal = oReader.GetString(3)
+
+            Dim vVenda_Pausada = oReader.GetString(4)
+
+            ' The array order must follow the grid columns; the column named NCM holds the paused
+            ' flag.
+            Dim row As String() = New String() {vPrdProduto, vPrdIndicador, vValor_produto.ToString("c"), vValor_link.ToString("c"), vVenda_Pausada}
+            dbg_pesq_produto.Rows.Add(row)
+        End While
+
+        oReader.Close()
+
+
+        WConexao.Close()
+    End Sub
+
+    Private Sub bt_sair_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub frm_pesq_prod_welriza_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+
+        dbg_pesq_produto.EnableHeadersVisualStyles = False
+        dbg_pesq_produto.Columns(0).HeaderCell.Style.BackColor = Color.SteelBlue
+        dbg_pesq_produto.Columns(0).HeaderCell.Style.ForeColor = Color.White
+        dbg_pesq_produto.Columns(1).HeaderCell.Style.BackColor = Color.SteelBlue
+        dbg_pesq_produto.Columns(1).HeaderCell.Style.ForeColor = Color.White
+
+        dbg_pesq_produto.Columns(2).HeaderCell.Style.BackColor = Color.SteelBlue
+        dbg_pesq_produto.Columns(2).HeaderCell.Style.ForeColor = Color.White
+        dbg_pesq_produto.Columns(3).HeaderCell.Style.BackColor = Color.SteelBlue
+        dbg_pesq_produto.Columns(3).HeaderCell.Style.ForeColor = Color.White
+
+        dbg_pesq_produto.AlternatingRowsDefaultCellStyle.BackColor = Color.LightGray
+        DefinirCantosArredondadosEmTodosOsPanels()
+
+    End Sub
+    Private Sub DefinirCantosArredondadosEmTodosOsPanels()
+        Dim raio As Integer = 15 ' Defina o raio desejado aqui.
+
+        ' Obtenha todos os Panels no seu formulário.
+        For Each ctrl As Control In Controls
+            If TypeOf ctrl Is Panel Then
+                ' Converta o controle para um Panel.
+                Dim panel As Panel = CType(ctrl, Panel)
+
+                ' Defina o raio de cantos arredondados para este Panel.
+                DefinirCantosArredondados(panel, raio)
+            End If
+        Next
+    End Sub
+
+    Private Sub dbg_pesq_produto_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles dbg_pesq_produto.CellContentDoubleClick
+        ' Column 0 holds id_produto; the product screen loads that record from this value before
+        ' this form closes.
+        vPesquisa = dbg_pesq_produto.Item(0, dbg_pesq_produto.CurrentRow.Index).Value
+        frm_cad_produto.txt_id_codigo.Text = vPesquisa
+        frm_cad_produto.Pesquisar_Produto()
+        Me.Close()
+    End Sub
+
+    Private Sub bt_salvar_Click(sender As Object, e As EventArgs) Handles bt_salvar.Click
+        Rotina_Salvar()
+    End Sub
+
+    Private Sub Rotina_Salvar()
+
+        On Error Resume Next
+
+        WConexao.Open()
+        For i As Integer = 0 To dbg_pesq_produto.RowCount - 1 Step +1
+            ' Every grid row is written back, edited or not, and the restaurant filter keeps the
+            ' update to products of the logged-in restaurant.
+            sql = "update produto set " & "valor_produto = @valor_produto, " & "valor_produto_link = @valor_produto_link where id_produto = @id_produto and id_restaurante = @id_restaurante"
+            WComando = New MySqlCommand(sql, WConexao)
+            ' Decimal commas become dots before the value goes to the query, so "12,50" is sent as
+            ' "12.50".
+            WComando.Parameters.AddWithValue("@valor_produto", Replace(dbg_pesq_produto.Rows(i).Cells(2).Value, ",", "."))
+            WComando.Parameters.AddWithValue("@valor_produto_link", Replace(dbg_pesq_produto.Rows(i).Cells(3).Value, ",", "."))
+            WComando.Parameters.AddWithValue("@id_produto", CStr(dbg_pesq_produto.Rows(i).Cells(0).Value))
+            WComando.Parameters.AddWithValue("@id_restaurante", frm_abertura.lbl_cod_empresa.Text)
+            WComando.ExecuteNonQuery()
+        Next
+        WConexao.Close()
+        MsgBox("Gravação efetuada com sucesso.", vbInformation, "Informação.")
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Me.Close()
+        ' Still runs after Close, since Close does not leave the method.
+        vProdAdicional = ""
+    End Sub
+
+    Private Sub frm_pesq_prod_welriza_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+        ' KeyPreview lets F2 and Esc work even while the grid has focus.
+        If e.KeyCode = Keys.F2 Then
+            Rotina_Salvar()
+
+        ElseIf e.KeyCode = Keys.Escape Then
+            Me.Close()
+        End If
+    End Sub
+
+    Private Sub frm_pesq_prod_welriza_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
+        Me.WindowState = FormWindowState.Normal
+    End Sub
+End Class
