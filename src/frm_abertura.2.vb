@@ -149,7 +149,7 @@ Partial Public Class frm_abertura
             vVALOR_MENSAGEM = Dt1.Rows(0).Item("valor_mensagem").ToString
             ' If versao_gestor differs from vVersao_Gestor, the updater is started and this
             ' process ends before any restaurant data is loaded.
-            If Dt1.Rows(0).Item("versao_gestor").value <> vVersao_Gestor Then
+            If Dt1.Rows(0).Item("versao_gestor") <> vVersao_Gestor Then
                 Process.Start("c:\somer\atualiza.exe")
                 End
             End If

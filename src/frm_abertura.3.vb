@@ -105,14 +105,10 @@ Partial Public Class frm_abertura
         comando1.SelectCommand.Parameters.AddWithValue("@telefone_cliente", lbl_telefone.Text)
         Dim dt2 As New DataTable
         comando1.Fill(dt2)
-        ' aviso is only ever switched on here. With no obs_cliente row it keeps its previous
-        ' visibility, because the inner Else cannot be reached.
         If dt2.Rows.Count > 0 Then
-            If dt2.Rows.Count > 0 Then
-                aviso.Visible = True
-            Else
-                aviso.Visible = False
-            End If
+            aviso.Visible = True
+        Else
+            aviso.Visible = False
         End If
 
         Dim comando2 As New MySql.Data.MySqlClient.MySqlDataAdapter("Select * from favorito where id_cliente = @id_cliente and id_restaurante = @id_restaurante", WConexao)
@@ -120,14 +116,10 @@ Partial Public Class frm_abertura
         comando2.SelectCommand.Parameters.AddWithValue("@id_restaurante", lbl_cod_empresa.Text)
         Dim dt3 As New DataTable
         comando2.Fill(dt3)
-        ' Like aviso, pct_coracao is only switched on here and keeps its previous state when there
-        ' is no favorito row.
         If dt3.Rows.Count > 0 Then
-            If dt3.Rows.Count > 0 Then
-                pct_coracao.Visible = True
-            Else
-                pct_coracao.Visible = False
-            End If
+            pct_coracao.Visible = True
+        Else
+            pct_coracao.Visible = False
         End If
 
         ' The count covers every delivery_a row for this phone and restaurant, including the order
@@ -142,6 +134,7 @@ Partial Public Class frm_abertura
         Else
             lbl_pedidos_deste_cliente.Text = "0"
         End If
+        Verificar_Status_Pedido()
         Timer1.Enabled = True
     End Sub
 

@@ -113,8 +113,8 @@ Public Class frm_cad_divulgacao
     End Sub
 
     Private Sub bt_excluir_Click(sender As Object, e As EventArgs) Handles bt_excluir.Click
-        frm_mensagem_1.MdiParent = frm_menu
-        frm_mensagem_1.Show()
+        frm_mensagem.MdiParent = frm_menu
+        frm_mensagem.Show()
     End Sub
 
     Private Sub bt_pesquisar_Click(sender As Object, e As EventArgs) Handles bt_pesquisar.Click
@@ -126,8 +126,8 @@ Public Class frm_cad_divulgacao
         If e.KeyCode = Keys.F2 Then
             Call Rotina_Salvar()
         ElseIf e.KeyCode = Keys.F7 Then
-            frm_mensagem_1.MdiParent = frm_menu
-            frm_mensagem_1.Show()
+            frm_mensagem.MdiParent = frm_menu
+            frm_mensagem.Show()
         ElseIf e.KeyCode = Keys.F4 Then
             frm_pesq_divulgacao.MdiParent = frm_menu
             frm_pesq_divulgacao.Show()

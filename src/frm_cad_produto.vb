@@ -673,9 +673,9 @@ Public Class frm_cad_produto
                     cmdPromocao.Parameters.Append(cmdPromocao.CreateParameter("", ADODB.DataTypeEnum.adVarChar, ADODB.ParameterDirectionEnum.adParamInput, Math.Max(1, Len(valor)), valor))
                 Next
                 cmdPromocao.Execute()
-                frm_mensagem_1.MdiParent = frm_menu
-                frm_mensagem_1.Show()
-                frm_mensagem_1.lbl_mensagem.Text = "Obrigado por gerar uma promoção. Ela esta sendo enviada para análise. Estando tudo certo, será divulgada. Não nos responsabilizados por valor informado incorretamente."
+                frm_mensagem.MdiParent = frm_menu
+                frm_mensagem.Show()
+                frm_mensagem.lbl_mensagem.Text = "Obrigado por gerar uma promoção. Ela esta sendo enviada para análise. Estando tudo certo, será divulgada. Não nos responsabilizados por valor informado incorretamente."
 
             End If
 

@@ -1,0 +1,11 @@
+#!/usr/bin/env bash
+# Builds the program and its tests, starts the stand-ins and runs the tests: bash test.sh [name]
+set -e
+repo=$(cd "$(dirname "$0")" && pwd)
+home=${EVREVO_TEST_HOME:-/tmp/evrevo-test}
+dotnet build "$repo/tests/Evrevo.Tests/Evrevo.Tests.vbproj" -nologo -v q
+bash "$repo/stubs/services.sh"
+bash "$repo/stubs/layout.sh" "$home"
+cd "$home"
+export LANG=pt_BR.UTF-8 EVREVO_REPO=$repo
+xvfb-run -a -s "-screen 0 1366x768x24" mono "$repo/tests/Evrevo.Tests/bin/Debug/net48/Evrevo.Tests.exe" "$@"
