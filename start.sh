@@ -9,4 +9,4 @@ bash "$repo/stubs/layout.sh" "$home" "${1:-000001}"
 cd "$home"
 export LANG=pt_BR.UTF-8
 if [ -n "$DISPLAY" ]; then exec mono "$repo/src/bin/Debug/net48/Evrevo.exe"; fi
-exec xvfb-run -a -s "-screen 0 1366x768x24" mono "$repo/src/bin/Debug/net48/Evrevo.exe"
+exec xvfb-run -a -s "-screen 0 1920x1080x24" mono "$repo/src/bin/Debug/net48/Evrevo.exe"

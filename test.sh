@@ -8,4 +8,4 @@ bash "$repo/stubs/services.sh"
 bash "$repo/stubs/layout.sh" "$home"
 cd "$home"
 export LANG=pt_BR.UTF-8 EVREVO_REPO=$repo
-xvfb-run -a -s "-screen 0 1366x768x24" mono "$repo/tests/Evrevo.Tests/bin/Debug/net48/Evrevo.Tests.exe" "$@"
+xvfb-run -a -s "-screen 0 1920x1080x24" mono "$repo/tests/Evrevo.Tests/bin/Debug/net48/Evrevo.Tests.exe" "$@"

@@ -11,3 +11,6 @@ cp "$src/som.wav" "$dir/c:\\evrevo\\som.wav"
 for f in img_espera img_recusado img_preparo img_Transporte img_Finalizado; do
   cp "$src/$f.jpg" "$dir/c:\\Evrevo\\$f.jpg"
 done
+mkdir -p /somer
+cp "$(dirname "$0")/atualiza.sh" /somer/atualiza.exe
+chmod +x /somer/atualiza.exe

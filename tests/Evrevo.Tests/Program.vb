@@ -37,7 +37,7 @@ Module Program
                 Query(connection, "delete from `" & row(0) & "`", {})
             Next
         Next
-        Query(mod_nova_conexao.caminho & ";database=", File.ReadAllText(Path.Combine(Repo, "stubs", "db", "seed.sql")), {})
+        Query(mod_nova_conexao.wCaminhoLocal, File.ReadAllText(Path.Combine(Repo, "stubs", "db", "seed.sql")), {})
     End Sub
 
     ''' <summary>Shows a new main window, as the program starts, and lets it settle.</summary>
