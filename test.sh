@@ -1,6 +1,7 @@
 #!/usr/bin/env bash
 # Builds the program and its tests, starts the stand-ins and runs the tests: bash test.sh [name]
 set -e
+exec 9>/tmp/evrevo-test.lock; flock 9  # one run at a time: the runs share the databases
 repo=$(cd "$(dirname "$0")" && pwd)
 home=${EVREVO_TEST_HOME:-/tmp/evrevo-test}
 dotnet build "$repo/tests/Evrevo.Tests/Evrevo.Tests.vbproj" -nologo -v q

@@ -67,14 +67,11 @@ Module Program
         Dim text As String = Nothing
         Dim timer As New Timer With {.Interval = 100}
         AddHandler timer.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms
-                                       If f.GetType().Name = "MessageBoxForm" Then
-                                           timer.Stop()
-                                           text = String.Join(" ", f.Controls.Cast(Of Control).Select(Function(c) c.Text)) & " " & f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(f)
-                                           f.DialogResult = result
-                                           Return
-                                       End If
-                                   Next
+                                   Dim box = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.GetType().Name = "MessageBoxForm")
+                                   If box Is Nothing Then Return
+                                   timer.Stop()
+                                   text = box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)
+                                   box.DialogResult = result
                                End Sub
         timer.Start()
         Return Function() text
