@@ -5,7 +5,7 @@ exec 9>/tmp/evrevo-test.lock; flock 9  # one run at a time: the runs share the d
 repo=$(cd "$(dirname "$0")" && pwd)
 home=${EVREVO_TEST_HOME:-/tmp/evrevo-test}
 dotnet build "$repo/tests/Evrevo.Tests/Evrevo.Tests.vbproj" -nologo -v q
-bash "$repo/stubs/services.sh"
+bash "$repo/stubs/services.sh" 9>&-  # servers started there must not keep the lock
 bash "$repo/stubs/layout.sh" "$home"
 cd "$home"
 export LANG=pt_BR.UTF-8 EVREVO_REPO=$repo

@@ -2,10 +2,6 @@ Imports MySql.Data.MySqlClient
 
 Public Class cad_observacao_clientes
 
-    ' Phone whose note is in the box. frm_abertura reuses the default instance, setting the phone
-    ' label before Show, so the note is read again only when the label holds another phone.
-    Private vTelefoneCarregado As String
-
     Private Sub cad_observacao_clientes_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         DefinirCantosArredondadosEmTodosOsPanels()
     End Sub
@@ -30,7 +26,6 @@ Public Class cad_observacao_clientes
         If dt.Rows.Count > 0 Then
             txt_observacao.Text = dt.Rows(0)("observacao").ToString
         End If
-        vTelefoneCarregado = lbl_telefone_cliente.Text
     End Sub
 
     Private Sub Rotina_Salvar_Observacao()
@@ -96,8 +91,14 @@ Public Class cad_observacao_clientes
 
     Private Sub cad_observacao_clientes_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
         Me.WindowState = FormWindowState.Normal
-        If lbl_telefone_cliente.Text <> vTelefoneCarregado Then
-            Call Carregar_Observacao()
-        End If
+    End Sub
+
+    ''' <summary>
+    ''' frm_abertura reuses the default instance, setting the phone label before Show, so the note
+    ''' is read again only when the label gets another phone (not on Activated, which is not raised
+    ''' where no window manager activates the window).
+    ''' </summary>
+    Private Sub lbl_telefone_cliente_TextChanged(sender As Object, e As EventArgs) Handles lbl_telefone_cliente.TextChanged
+        Call Carregar_Observacao()
     End Sub
 End Class

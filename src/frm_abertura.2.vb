@@ -476,8 +476,8 @@ Partial Public Class frm_abertura
                                 If Status_Pedido = 0 Then 'ABERTO
                                     myImage = Image.FromFile("c:\Evrevo\img_espera.jpg")
                                     .Image = myImage
-                                    ' lbl_quantidade_pedidos is only incremented here and never
-                                    ' reset to the database count, so it grows with each call.
+                                    ' Counts the waiting tiles shown; CmbFiltrar_LostFocus
+                                    ' sets the label to 0 first.
                                     lbl_quantidade_pedidos.Text += 1
 
                                 ElseIf Status_Pedido = 1 Then 'RECUSADO
@@ -563,8 +563,8 @@ Partial Public Class frm_abertura
                                 If Status_Pedido = 0 Then 'ABERTO
                                     myImage = Image.FromFile("c:\Evrevo\img_espera.jpg")
                                     .Image = myImage
-                                    ' This increment adds to whatever count the label already
-                                    ' holds.
+                                    ' Counts the waiting tiles shown; CmbFiltrar_LostFocus
+                                    ' sets the label to 0 first.
                                     lbl_quantidade_pedidos.Text += 1
 
                                 ElseIf Status_Pedido = 1 Then 'RECUSADO

@@ -268,14 +268,14 @@ Partial Public Class frm_abertura
         Dim dt12 As New DataTable
         vCarrAgen.Fill(dt12)
         ' proxima_comanda is padded to nine digits, so "57" becomes "000000057". The update below
-        ' writes CInt of that text, which is 57. With no empresa row the text stays empty and CInt
-        ' throws.
+        ' writes the next number, CInt of that text plus 1, which is 58. With no empresa row the
+        ' text stays empty and CInt throws.
         If dt12.Rows.Count > 0 Then
             txt_id_ncomanda.Text = dt12.Rows(0)("proxima_comanda").ToString
             txt_id_ncomanda.Text = txt_id_ncomanda.Text.PadLeft(9, "0")
         End If
         wConexaoLocal.Close()
-        wInstSql = "update empresa set proxima_comanda = '" & CInt(txt_id_ncomanda.Text) & "'"
+        wInstSql = "update empresa set proxima_comanda = '" & CInt(txt_id_ncomanda.Text) + 1 & "'"
 
         Rotina_IAE_Local()
 

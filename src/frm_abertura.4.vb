@@ -107,9 +107,8 @@ Partial Public Class frm_abertura
             wInstSql = "update delivery_a set status_pedido = '5', pedido_baixado = 'Sim' where chave_unica = '" & MySqlHelper.EscapeString(lbl_pedido.Text) & "'"
             Rotina_IAE_Evrevo()
 
-            ' Only "welriza" orders take this branch, which gets a push but no e-mail, screen
-            ' clearing or list reload. Those steps run only in the Else branch, for every other
-            ' origin.
+            ' "welriza" orders get cashback credits and a push, "link" orders a history row; every
+            ' origin then gets the e-mail, screen clearing and list reload.
             If lbl_origem_pedido.Text = "welriza" Then
                 ' The phone number goes in as a parameter, so it needs no escaping here.
                 wInstSql = "Select * from cliente where telefone_cliente = @telefone_cliente"
@@ -123,6 +122,7 @@ Partial Public Class frm_abertura
                 Dim vCreditos_Acumulado As Double
                 If dt.Rows.Count > 0 Then
                     vCreditos = dt.Rows(0).Item("meus_creditos").ToString()
+                    vCreditos_Acumulado = dt.Rows(0).Item("credito_acumulado").ToString()
                     ' A customer with accumulated credit above zero earns 1%. One with zero earns
                     ' 6% and is marked primeiro_pedido = 'Nao', so the 6% rate is given once.
                     If dt.Rows(0).Item("credito_acumulado").ToString() > 0 Then
@@ -143,7 +143,6 @@ Partial Public Class frm_abertura
                     vCreditos = vCreditos + vNovoCred
                     vCreditos_Acumulado = vCreditos_Acumulado + vNovoCred_Acumulado
 
-                Else
                     ' Replace swaps the decimal comma for a dot because a Double turned into text
                     ' follows the current culture, while MySQL needs a dot: 3,5 is written as
                     ' '3.5'. The same applies to every Replace on amounts below.
@@ -185,7 +184,7 @@ Partial Public Class frm_abertura
                     End If
 
                 End If
-
+            End If
 
                 wStatusPedCliente = "Finalizado"
                 Enviar_Email()
@@ -197,8 +196,6 @@ Partial Public Class frm_abertura
                 bt_aceitar.Enabled = True
                 lbl_quantidade_pedidos.Text = "-1"
                 Carregar_Pedidos_Novos()
-
-            End If
 
         End If
 

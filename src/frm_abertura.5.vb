@@ -291,6 +291,8 @@ Partial Public Class frm_abertura
         ' The panel is emptied before reloading, so the two filters never add to each other's
         ' cards.
         flow_pedidos.Controls.Clear()
+        ' The filters count the waiting tiles they show, so Timer1 rebuilds when a new order comes.
+        lbl_quantidade_pedidos.Text = "0"
         If CmbFiltrar.Text = "Todos" Then
 
             Call FiltraTodosOsPedidos()

@@ -64,8 +64,13 @@ Public Class frm_cad_chamar_motoboy
 
     Private Sub frm_cad_chamar_motoboy_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
         Me.WindowState = FormWindowState.Normal
+    End Sub
+
+    Private Sub frm_cad_chamar_motoboy_VisibleChanged(sender As Object, e As EventArgs) Handles MyBase.VisibleChanged
         ' ShowDialog reuses the default instance, so the order and address are read on every
-        ' showing; Chamar_Motoboy fills the fee label itself.
+        ' showing (not on Activated, which is not raised where no window manager activates the
+        ' window); Chamar_Motoboy fills the fee label itself.
+        If Not Visible Then Exit Sub
         lbl_pedido.Text = frm_abertura.lbl_pedido.Text
         lbl_endereco.Text = vEnderecoLog
     End Sub

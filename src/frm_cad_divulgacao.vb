@@ -1,6 +1,7 @@
 Imports ADODB
 
 Public Class frm_cad_divulgacao
+    Private Const vINFO_DIVULGACAO As String = "Escolha quem recebe (Push, Meus Clientes ou Geral), escreva a mensagem e a data agendada. O valor é o número de pessoas vezes o valor por mensagem. A divulgação é enviada depois de aprovada."
     Private Sub bt_limpar_Click(sender As Object, e As EventArgs) Handles bt_limpar.Click
         Rotina_Limpar_Form()
     End Sub
@@ -115,6 +116,7 @@ Public Class frm_cad_divulgacao
     Private Sub bt_excluir_Click(sender As Object, e As EventArgs) Handles bt_excluir.Click
         frm_mensagem.MdiParent = frm_menu
         frm_mensagem.Show()
+        frm_mensagem.lbl_mensagem.Text = vINFO_DIVULGACAO
     End Sub
 
     Private Sub bt_pesquisar_Click(sender As Object, e As EventArgs) Handles bt_pesquisar.Click
@@ -128,6 +130,7 @@ Public Class frm_cad_divulgacao
         ElseIf e.KeyCode = Keys.F7 Then
             frm_mensagem.MdiParent = frm_menu
             frm_mensagem.Show()
+            frm_mensagem.lbl_mensagem.Text = vINFO_DIVULGACAO
         ElseIf e.KeyCode = Keys.F4 Then
             frm_pesq_divulgacao.MdiParent = frm_menu
             frm_pesq_divulgacao.Show()

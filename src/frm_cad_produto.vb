@@ -44,10 +44,21 @@ Public Class frm_cad_produto
             Desc_categoria = reader.GetString(1)
 
             Dim Row As String() = New String() {Categoria, Desc_categoria}
-            ' Only code and description are filled. The third column, the quantity, is left blank
-            ' for the user.
+            ' Code and description here; the third column, the quantity, is the product's link below.
             dbg_categorias.Rows.Add(Row)
         End While
+        reader.Close()
+
+        ' A category linked to the product (categoria_opcao_produto) shows its quantity; blank means not linked.
+        For Each linha As DataGridViewRow In dbg_categorias.Rows
+            If Not linha.IsNewRow Then
+                cmd = New MySqlCommand("select gratuitos from categoria_opcao_produto where id_restaurante = @id_restaurante and id_produto = @id_produto and id_categoria = @id_categoria", WConexao)
+                cmd.Parameters.AddWithValue("@id_restaurante", VCod_Empresa)
+                cmd.Parameters.AddWithValue("@id_produto", txt_id_codigo.Text)
+                cmd.Parameters.AddWithValue("@id_categoria", linha.Cells(0).Value)
+                linha.Cells(2).Value = CStr(cmd.ExecuteScalar())
+            End If
+        Next
 
         WConexao.Close()
     End Sub
@@ -374,7 +385,7 @@ Public Class frm_cad_produto
         End If
 
         Dim Pasta As String
-        Pasta = Mid(txt_caminho_imagem.Text, 1, 21)
+        Pasta = Mid(txt_caminho_imagem.Text, 1, 23)
         If Not (Pasta = "c:\Evrevo\fotos_evrevo\" Or Pasta = "C:\Evrevo\fotos_evrevo\") Then
 
             MsgBox("Arquivo da foto não se encontra na pasta correta.", vbCritical, "Erro")
@@ -436,7 +447,7 @@ Public Class frm_cad_produto
         End If
 
 
-        Nome_Arquivo = Mid(txt_caminho_imagem.Text, 22, 100)
+        Nome_Arquivo = Mid(txt_caminho_imagem.Text, 24, 100)
 
 
         If txt_id_codigo.Text = "" Then
@@ -452,7 +463,7 @@ Public Class frm_cad_produto
             Dim Contador = WComando.ExecuteScalar()
             txt_id_codigo.Text = Contador
             If txt_id_codigo.Text = "" Then
-                txt_id_codigo.Text = "0000001"
+                txt_id_codigo.Text = "000001"
             Else
 
                 ' The next code is the highest plus one, padded: "000041" becomes 42 and then
@@ -577,7 +588,7 @@ Public Class frm_cad_produto
 
             ' The photo is uploaded only after the product row and its category links are written.
             My.Computer.Network.UploadFile(txt_caminho_imagem.Text,
-                                       "ftp://ftp.evrevo.example/produtos/" & VCod_Empresa & "/" & Mid(txt_caminho_imagem.Text, 22, 100), "FTP_USUARIO", "FTP_SENHA", True, 500)
+                                       "ftp://ftp.evrevo.example/produtos/" & VCod_Empresa & "/" & Mid(txt_caminho_imagem.Text, 24, 100), "FTP_USUARIO", "FTP_SENHA", True, 500)
         End If
 
 

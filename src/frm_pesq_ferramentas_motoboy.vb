@@ -59,7 +59,12 @@ Public Class frm_pesq_ferramentas_motoboy
 
     Private Sub frm_pesq_ferramentas_motoboy_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
         Me.WindowState = FormWindowState.Normal
-        ' ShowDialog reuses the default instance, so the list is read again on every showing.
+    End Sub
+
+    Private Sub frm_pesq_ferramentas_motoboy_VisibleChanged(sender As Object, e As EventArgs) Handles MyBase.VisibleChanged
+        ' ShowDialog reuses the default instance, so the list is read again on every showing (not
+        ' on Activated, which is not raised where no window manager activates the window).
+        If Not Visible Then Exit Sub
         Carregar_Grid_Pesquisa()
     End Sub
 

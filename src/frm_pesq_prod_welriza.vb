@@ -104,10 +104,9 @@ Public Class frm_pesq_prod_welriza
             ' update to products of the logged-in restaurant.
             sql = "update produto set " & "valor_produto = @valor_produto, " & "valor_produto_link = @valor_produto_link where id_produto = @id_produto and id_restaurante = @id_restaurante"
             WComando = New MySqlCommand(sql, WConexao)
-            ' Decimal commas become dots before the value goes to the query, so "12,50" is sent as
-            ' "12.50".
-            WComando.Parameters.AddWithValue("@valor_produto", Replace(dbg_pesq_produto.Rows(i).Cells(2).Value, ",", "."))
-            WComando.Parameters.AddWithValue("@valor_produto_link", Replace(dbg_pesq_produto.Rows(i).Cells(3).Value, ",", "."))
+            ' The price cells hold currency text ("R$ 12,50"), read back as a number in the current culture.
+            WComando.Parameters.AddWithValue("@valor_produto", Decimal.Parse(dbg_pesq_produto.Rows(i).Cells(2).Value, Globalization.NumberStyles.Currency))
+            WComando.Parameters.AddWithValue("@valor_produto_link", Decimal.Parse(dbg_pesq_produto.Rows(i).Cells(3).Value, Globalization.NumberStyles.Currency))
             WComando.Parameters.AddWithValue("@id_produto", CStr(dbg_pesq_produto.Rows(i).Cells(0).Value))
             WComando.Parameters.AddWithValue("@id_restaurante", frm_abertura.lbl_cod_empresa.Text)
             WComando.ExecuteNonQuery()

@@ -83,4 +83,36 @@ Module Program
         Next
         Pump(50)
     End Sub
+
+    ''' <summary>Opens the manager as a user does: GESTOR on a fresh main window, the default password, OK.</summary>
+    Public Function OpenManager() As frm_menu
+        Dim main = StartMain()
+        If Online("select 1 from tp_cartao").Rows.Count = 0 Then Answer(DialogResult.OK)
+        Click(main.bt_gerenciador)
+        Evrevo.My.MyProject.Forms.frm_senha.txt_senha.Text = "welriza"
+        Answer(DialogResult.OK)
+        Click(Evrevo.My.MyProject.Forms.frm_senha.bt_ok)
+        Return Evrevo.My.MyProject.Forms.frm_menu
+    End Function
+
+    ''' <summary>Acts on the next shown form of type T (a modal dialog) once it is open; call it BEFORE the click that opens it.</summary>
+    Public Sub WhenShown(Of T As Form)(act As Action(Of T))
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   Dim f = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(x) x.Visible)
+                                   If f Is Nothing Then Return
+                                   timer.Stop()
+                                   act(f)
+                               End Sub
+        timer.Start()
+    End Sub
+
+    ''' <summary>A click (twice: a double-click) on the text of a grid cell, as a user gives it.</summary>
+    Public Sub ClickCell(grid As DataGridView, row As Integer, column As Integer, Optional twice As Boolean = False)
+        grid.CurrentCell = grid.Rows(row).Cells(column)
+        Dim args As New DataGridViewCellEventArgs(column, row)
+        GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {args})
+        If twice Then GetType(DataGridView).GetMethod("OnCellContentDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {args})
+        Pump()
+    End Sub
 End Module
