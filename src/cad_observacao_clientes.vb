@@ -1,5 +1,3 @@
-Imports MySql.Data.MySqlClient
-
 Public Class cad_observacao_clientes
 
     Private Sub cad_observacao_clientes_Load(sender As Object, e As EventArgs) Handles MyBase.Load

@@ -1,5 +1,3 @@
-Imports MySql.Data.MySqlClient
-
 Public Class frm_cad_chamar_motoboy
 
     Private Sub frm_cad_chamar_motoboy_Load(sender As Object, e As EventArgs) Handles MyBase.Load

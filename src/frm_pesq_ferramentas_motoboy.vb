@@ -1,5 +1,3 @@
-Imports MySql.Data.MySqlClient
-
 Public Class frm_pesq_ferramentas_motoboy
 
     Private Sub frm_pesq_ferramentas_motoboy_Load(sender As Object, e As EventArgs) Handles MyBase.Load

@@ -1,5 +1,3 @@
-Imports MySql.Data.MySqlClient
-
 Public Class pausar_produto
 
     Private Sub bt_finalizar_Click(sender As Object, e As EventArgs) Handles bt_finalizar.Click
