@@ -4,10 +4,10 @@ Public Class J02_PollingTests
         Online("update restaurante set status_restaurante = '1'")
         NewOrder("K1")
         Dim main = StartMain()
-        Tick(main)
+        Tick(main.Timer1)
         NewOrder("K2")
         main.lbl_hora.Text = ""
-        Tick(main)
+        Tick(main.Timer1)
         Assert.Matches("^\d\d:\d\d:\d\d$", main.lbl_hora.Text)
         Assert.Equal({"K1", "K2"}, main.flow_pedidos.Controls.Cast(Of Control).Select(Function(c) c.Name))
         ' The sound plays while orders wait: a missing or unreadable som.wav would end this process.
@@ -19,8 +19,4 @@ Public Class J02_PollingTests
         Online("insert into delivery_a (chave_unica, id_restaurante, nome_cliente, telefone_cliente, status_pedido, data_emissao) values (@p0, '000001', 'Ana', '(11) 1111-1111', '0', curdate())", key)
     End Sub
 
-    Private Sub Tick(main As frm_abertura)
-        GetType(Timer).GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(main.Timer1, {EventArgs.Empty})
-        Pump()
-    End Sub
 End Class

@@ -16,11 +16,11 @@ Public Class J11_FilterTests
         Online("update restaurante set status_restaurante = '1'")
         Online("insert into delivery_a (chave_unica, id_restaurante, status_pedido, data_emissao) values ('K1', '000001', '0', curdate())")
         Dim main = StartMain()
-        Tick(main)
+        Tick(main.Timer1)
         Filter(main, "Todos")
         Filter(main, "Em aberto")
         Online("insert into delivery_a (chave_unica, id_restaurante, status_pedido, data_emissao) values ('K2', '000001', '0', curdate())")
-        Tick(main)
+        Tick(main.Timer1)
         Assert.Equal({"K1", "K2"}, Tiles(main))
     End Sub
 
@@ -31,10 +31,6 @@ Public Class J11_FilterTests
         Pump()
     End Sub
 
-    Private Sub Tick(main As frm_abertura)
-        GetType(Timer).GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(main.Timer1, {EventArgs.Empty})
-        Pump()
-    End Sub
 
     Private Function Tiles(main As frm_abertura) As IEnumerable(Of String)
         Return main.flow_pedidos.Controls.Cast(Of Control).Select(Function(c) c.Name)

@@ -65,15 +65,11 @@ Module Program
     ''' <summary>Answers the next message box that opens with the given button, and keeps its text.</summary>
     Public Function Answer(result As DialogResult) As Func(Of String)
         Dim text As String = Nothing
-        Dim timer As New Timer With {.Interval = 100}
-        AddHandler timer.Tick, Sub()
-                                   Dim box = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.GetType().Name = "MessageBoxForm")
-                                   If box Is Nothing Then Return
-                                   timer.Stop()
-                                   text = box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)
-                                   box.DialogResult = result
-                               End Sub
-        timer.Start()
+        WhenOpen(Function(f) f.GetType().Name = "MessageBoxForm",
+                 Sub(box)
+                     text = box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)
+                     box.DialogResult = result
+                 End Sub)
         Return Function() text
     End Function
 
@@ -97,14 +93,25 @@ Module Program
 
     ''' <summary>Acts on the next shown form of type T (a modal dialog) once it is open; call it BEFORE the click that opens it.</summary>
     Public Sub WhenShown(Of T As Form)(act As Action(Of T))
+        WhenOpen(Function(f) TypeOf f Is T AndAlso f.Visible, Sub(f) act(DirectCast(f, T)))
+    End Sub
+
+    ''' <summary>Acts once on the first open form that matches, as soon as the message loop finds it.</summary>
+    Private Sub WhenOpen(match As Func(Of Form, Boolean), act As Action(Of Form))
         Dim timer As New Timer With {.Interval = 100}
         AddHandler timer.Tick, Sub()
-                                   Dim f = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(x) x.Visible)
+                                   Dim f = Application.OpenForms.Cast(Of Form).FirstOrDefault(match)
                                    If f Is Nothing Then Return
                                    timer.Stop()
                                    act(f)
                                End Sub
         timer.Start()
+    End Sub
+
+    ''' <summary>A tick of a form's timer, without waiting for its interval.</summary>
+    Public Sub Tick(timer As Timer)
+        GetType(Timer).GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(timer, {EventArgs.Empty})
+        Pump()
     End Sub
 
     ''' <summary>A click (twice: a double-click) on the text of a grid cell, as a user gives it.</summary>
