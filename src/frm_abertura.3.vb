@@ -62,6 +62,7 @@ Partial Public Class frm_abertura
                     lbl_cliente_retira.Text = "Nao"
                     lbl_as.Visible = False
                     lbl_horario_retira.Visible = False
+                    lbl_horario_retira.Text = ""
                 End If
                 lbl_telefone.Text = dt.Rows(0)("telefone_cliente").ToString
                 ' Amounts use "#0.00", which has two decimals and no thousands separator. The

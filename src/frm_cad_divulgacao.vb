@@ -6,19 +6,12 @@ Public Class frm_cad_divulgacao
         Rotina_Limpar_Form()
     End Sub
     ''' <summary>
-    ''' Counts and costs are filled only in Load, so after this they stay at zero while the form is
-    ''' open.
+    ''' Counts and costs are filled in Load and stay as they are, so the next request is priced too.
     ''' </summary>
     Private Sub Rotina_Limpar_Form()
         dt_data_emissao.Value = Now
         txt_mensagem.Text = ""
         opt_push.Checked = True
-        lbl_n_push.Text = "0"
-        lbl_n_meus_clientes.Text = "0"
-        lbl_n_geral.Text = "0"
-        lbl_valor_push.Text = "0,00"
-        lbl_valor_meus_clientes.Text = "0,00"
-        lbl_valor_geral.Text = "0,00"
         dt_data_emissao.Value = Now
     End Sub
 

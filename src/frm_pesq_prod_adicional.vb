@@ -53,7 +53,7 @@ Public Class frm_pesq_prod_adicional
         End If
     End Sub
 
-    Private Sub dbg_pesquisa_adicional_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles dbg_pesquisa_adicional.CellContentDoubleClick
+    Private Sub dbg_pesquisa_adicional_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles dbg_pesquisa_adicional.CellContentClick
         ' Pesquisar_Adicional reads the code to load from vPesquisa.
         vPesquisa = CStr(dbg_pesquisa_adicional.Item(0, dbg_pesquisa_adicional.CurrentRow.Index).Value)
         frm_cad_adicional.Pesquisar_Adicional()

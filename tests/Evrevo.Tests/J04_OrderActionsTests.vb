@@ -3,12 +3,12 @@
 ''' from the stand-ins (push.log, the Maildir, the PDF folder).
 ''' </summary>
 Public Class J04_OrderActionsTests
-    Private ReadOnly Run As String = If(Environment.GetEnvironmentVariable("EVREVO_RUN"), "/tmp/evrevo-run")
     Private Const Phone = "(11) 98765-4321"
 
     Public Sub J04_Accept_sets_status_2_writes_the_next_ticket_with_its_items_pushes_prints_and_mails()
         Prepare(Order("K1", "welriza"), Order("K2", "link"))
         Local("insert into produto (id_produto, um, porta_saida, id_familia) values ('0000001', 'UN', '1', '000001')")
+        Online("update delivery_a set horario_retira = '19:45' where chave_unica = 'K1'")
         Dim main = StartMain()
 
         Click(Tile(main, "K1"))
@@ -17,7 +17,7 @@ Public Class J04_OrderActionsTests
         Click(main.bt_aceitar)
 
         Assert.Equal("2", Online("select status_pedido from delivery_a where chave_unica = 'K1'").Rows(0)(0))
-        Assert.Equal({"K1 000000001", "K2 000000002"}, Local("select concat(chave_unica, ' ', id_comanda) from delivery order by id_comanda").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
+        Assert.Equal({"K1 000000001 19:45", "K2 000000002 "}, Local("select concat(chave_unica, ' ', id_comanda, ' ', horario_entrega) from delivery order by id_comanda").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
         Assert.Equal(3, Local("select proxima_comanda from empresa").Rows(0)(0))
         Assert.Equal({"000000001 0000001 Pizza 2.00 25.00", "000000002 0000001 Pizza 2.00 25.00"}, Local("select concat_ws(' ', id_comanda, id_produto, descricao_produto, quantidade, valor_unitario) from comanda_b_temp order by id_comanda").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
         Assert.Equal({"TOKEN-ANA" & vbTab & "Obrigado. Seu pedido acabou de ser ACEITO por Restaurante Exemplo. Logo, logo você estará recebendo."}, Pushes())
@@ -154,7 +154,7 @@ Public Class J04_OrderActionsTests
     End Function
 
     Private Function PdfText(pdf As String) As String
-        Dim p = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True, .StandardOutputEncoding = System.Text.Encoding.UTF8})
+        Dim p = Diagnostics.Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True, .StandardOutputEncoding = System.Text.Encoding.UTF8})
         Dim text = p.StandardOutput.ReadToEnd()
         p.WaitForExit()
         Return text

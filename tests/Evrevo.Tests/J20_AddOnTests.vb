@@ -17,7 +17,7 @@ Public Class J20_AddOnTests
         Assert.Same(menu, pesquisa.MdiParent)
         Dim row = pesquisa.dbg_pesquisa_adicional.Rows.Cast(Of DataGridViewRow).Single(Function(r) r.Cells(1).Value = "BACON")
         Assert.Equal("000002", row.Cells(0).Value)
-        ClickCell(pesquisa.dbg_pesquisa_adicional, row.Index, 1, twice:=True)
+        ClickCell(pesquisa.dbg_pesquisa_adicional, row.Index, 1)
         Assert.Equal("000002", cadastro.txt_id_codigo.Text)
         Assert.Equal("BACON", cadastro.txt_descricao.Text)
         Assert.Equal({"000001|2,50", "000002|4,00"}, cadastro.dbg_categorias.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells(0).Value & "|" & r.Cells(2).Value))

@@ -30,5 +30,10 @@ Public Class J24_AdvertisingTests
         Dim info = Evrevo.My.MyProject.Forms.frm_mensagem
         Assert.True(info.Visible)
         Assert.StartsWith("Escolha quem recebe", info.lbl_mensagem.Text)
+
+        ad.txt_mensagem.Text = "Pizza em dobro"
+        Answer(DialogResult.OK)
+        Click(ad.bt_salvar)
+        Assert.Equal("0.50", Online("select cast(valor as char) from divulgacao where mensagem = 'Pizza em dobro' and tipo = '0'").Rows(0)(0))
     End Sub
 End Class
