@@ -8,5 +8,5 @@ dotnet build "$repo/tests/Evrevo.Tests/Evrevo.Tests.vbproj" -nologo -v q
 bash "$repo/stubs/services.sh" 9>&-  # servers started there must not keep the lock
 bash "$repo/stubs/layout.sh" "$home"
 cd "$home"
-export LANG=pt_BR.UTF-8 EVREVO_REPO=$repo
+export LANG=pt_BR.UTF-8 EVREVO_REPO=$repo BROWSER=${BROWSER:-$repo/stubs/browser.sh}
 xvfb-run -a -s "-screen 0 1920x1080x24" mono "$repo/tests/Evrevo.Tests/bin/Debug/net48/Evrevo.Tests.exe" "$@"

@@ -37,11 +37,21 @@ if ! alive "$run/mail.pid"; then
   echo $! > "$run/mail.pid"
 fi
 
+# FTP server (port 21) for the product photos: Debian's pyftpdlib, one folder a restaurant.
+for id in $(mariadb --no-defaults -uroot --socket="$run/mysql/3306/mysqld.sock" -N -e 'select id_restaurante from app_db.restaurante'); do
+  mkdir -p "$run/ftp/produtos/$id"
+done
+if ! alive "$run/ftp.pid"; then
+  setsid /usr/bin/python3 -m pyftpdlib -i 127.0.0.1 -p 21 -w -d "$run/ftp" -u FTP_USUARIO -P FTP_SENHA \
+    </dev/null >>"$run/ftp.out" 2>&1 9>&- &
+  echo $! > "$run/ftp.pid"
+fi
+
 # Printer: CUPS with a PDF printer as the default.
 bash "$here/printer.sh"
 
 # Wait until the servers answer.
-for port in 80 587; do
+for port in 80 587 21; do
   for i in $(seq 1 80); do
     (exec 3<>/dev/tcp/127.0.0.1/$port) 2>/dev/null && break
     sleep 0.25

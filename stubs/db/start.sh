@@ -22,7 +22,7 @@ APP_PW='<password>'
 DB_USER_PW='YOUR_DB_PASSWORD'
 ROOT_PW_3306='<password>'
 ROOT_PW_40005='YOUR_LOCAL_DB_PASSWORD'
-HOST_NAMES="db.example www.pedidos-online.example pedidos-online.example push.example mail.delivery-mail.example"
+HOST_NAMES="db.example www.pedidos-online.example pedidos-online.example push.example mail.delivery-mail.example ftp.evrevo.example"
 
 export PATH="$PATH:/usr/sbin:/sbin"
 

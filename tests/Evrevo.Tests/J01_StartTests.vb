@@ -36,12 +36,12 @@ Public Class J01_StartTests
     End Sub
 
     ''' <summary>The program as the README starts it, in its own process, in this install folder.</summary>
-    Private Function StartProcess() As Process
-        Return Process.Start(New ProcessStartInfo("mono", """" & GetType(frm_abertura).Assembly.Location & """") With {.UseShellExecute = False})
+    Private Function StartProcess() As Diagnostics.Process
+        Return Diagnostics.Process.Start(New ProcessStartInfo("mono", """" & GetType(frm_abertura).Assembly.Location & """") With {.UseShellExecute = False})
     End Function
 
     Private Function Xdotool(arguments As String) As String
-        Dim p = Process.Start(New ProcessStartInfo("xdotool", arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim p = Diagnostics.Process.Start(New ProcessStartInfo("xdotool", arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True})
         Dim output = p.StandardOutput.ReadToEnd().Trim()
         p.WaitForExit()
         Return output

@@ -6,6 +6,8 @@ Public Class J19_ProductTests
         Online("insert into familia (id_restaurante, id_familia, descricao_familia) values ('000001', '000001', 'LANCHES'), ('000001', '000002', 'PIZZAS')")
         Online("insert into categoria_opcao (id_restaurante, id_categoria, descricao_categoria) values ('000001', '000001', 'MOLHOS'), ('000001', '000002', 'BORDAS')")
         File.Copy("c:\evrevo\logo.jpg", Foto, True)
+        Dim uploaded = Path.Combine(Run, "ftp", "produtos", "000001", "pizza.jpg")
+        File.Delete(uploaded)
 
         Dim menu = OpenManager()
         menu.mnu_produtos.PerformClick()
@@ -23,6 +25,7 @@ Public Class J19_ProductTests
         Click(cadastro.bt_salvar)
         Assert.Equal({"000001|PIZZA|30.00|32.50|pizza.jpg|000002"}, Products())
         Assert.Equal({"000002|2"}, Links())
+        Assert.Equal(File.ReadAllBytes(Foto), File.ReadAllBytes(uploaded))
 
         Click(cadastro.bt_pesquisar)
         Dim pesquisa = Evrevo.My.MyProject.Forms.frm_pesq_prod_welriza

@@ -4,6 +4,8 @@
 ''' </summary>
 Module Program
     Public ReadOnly Repo As String = Environment.GetEnvironmentVariable("EVREVO_REPO")
+    ''' <summary>Where the stand-ins keep what they were given (push.log, browser.log, the Maildir, the FTP root...).</summary>
+    Public ReadOnly Run As String = If(Environment.GetEnvironmentVariable("EVREVO_RUN"), "/tmp/evrevo-run")
 
     Public Function Online(sql As String, ParamArray values() As Object) As DataTable
         Return Query(mod_nova_conexao.caminho, sql, values)
