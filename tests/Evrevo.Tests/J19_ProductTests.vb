@@ -32,6 +32,7 @@ Public Class J19_ProductTests
         Click(pesquisa.bt_pesquisar_familia)
         Assert.Equal("PIZZA", pesquisa.dbg_pesq_produto.Rows(0).Cells(1).Value)
         ClickCell(pesquisa.dbg_pesq_produto, 0, 1, twice:=True)
+        Assert.False(pesquisa.Visible)
         Assert.Equal("000001", cadastro.txt_id_codigo.Text)
         Assert.Equal("PIZZAS", cadastro.cmb_familia.Text)
         Assert.Equal("30,00", cadastro.txt_valor_produto_welriza.Text)

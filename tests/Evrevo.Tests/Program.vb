@@ -116,12 +116,12 @@ Module Program
         Pump()
     End Sub
 
-    ''' <summary>A click (twice: a double-click) on the text of a grid cell, as a user gives it.</summary>
+    ''' <summary>A click (twice: a double-click, which raises CellDoubleClick as Mono does) on the text of a grid cell, as a user gives it.</summary>
     Public Sub ClickCell(grid As DataGridView, row As Integer, column As Integer, Optional twice As Boolean = False)
         grid.CurrentCell = grid.Rows(row).Cells(column)
         Dim args As New DataGridViewCellEventArgs(column, row)
         GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {args})
-        If twice Then GetType(DataGridView).GetMethod("OnCellContentDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {args})
+        If twice Then GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {args})
         Pump()
     End Sub
 End Module
