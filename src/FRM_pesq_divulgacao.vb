@@ -62,34 +62,37 @@ Public Class frm_pesq_divulgacao
         ' WConexao must be closed on entry, since opening an already open connection throws.
         WConexao.Open()
 
-        sql = "Select data_solicitacao,mensagem,tipo,valor,aprovado,data_agendada,status from divulgacao where id_restaurante = @id_restaurante"
+        Try
+            sql = "Select data_solicitacao,mensagem,tipo,valor,aprovado,data_agendada,status from divulgacao where id_restaurante = @id_restaurante"
 
-        Dim cmd As New MySqlCommand(sql, WConexao)
-        cmd.Parameters.AddWithValue("@id_restaurante", vCod_Empresa)
+            Dim cmd As New MySqlCommand(sql, WConexao)
+            cmd.Parameters.AddWithValue("@id_restaurante", vCod_Empresa)
 
-        Dim dados As MySqlDataReader = cmd.ExecuteReader
+            Dim dados As MySqlDataReader = cmd.ExecuteReader
 
-        While dados.Read
-            ' GetString throws on a NULL column, so every selected column must be filled for the
-            ' row to load.
-            Solicitado = dados.GetString(0)
-            Mensagem = dados.GetString(1)
-            Tipo = dados.GetString(2)
-            ' Relies on implicit String-to-Decimal conversion; a non-numeric value throws, and the
-            ' value is turned back into text in the row below.
-            valor = dados.GetString(3)
-            Aprovado = dados.GetString(4)
-            Data_Agendada = dados.GetString(5)
-            Status = dados.GetString(6)
+            While dados.Read
+                ' GetString throws on a NULL column, so every selected column must be filled for the
+                ' row to load.
+                Solicitado = dados.GetString(0)
+                Mensagem = dados.GetString(1)
+                Tipo = dados.GetString(2)
+                ' Relies on implicit String-to-Decimal conversion; a non-numeric value throws, and the
+                ' value is turned back into text in the row below.
+                valor = dados.GetString(3)
+                Aprovado = dados.GetString(4)
+                Data_Agendada = dados.GetString(5)
+                Status = dados.GetString(6)
 
-            ' The order here must match the grid's column order set in the designer.
-            Dim linha() As String = {Solicitado, Mensagem, Tipo, valor, Aprovado, Data_Agendada, Status}
-            dbg_pesquisa.Rows.Add(linha)
+                ' The order here must match the grid's column order set in the designer.
+                Dim linha() As String = {Solicitado, Mensagem, Tipo, valor, Aprovado, Data_Agendada, Status}
+                dbg_pesquisa.Rows.Add(linha)
 
-        End While
+            End While
 
-        dados.Close()
-        WConexao.Close()
+            dados.Close()
+        Finally
+            WConexao.Close()
+        End Try
 
     End Sub
 

@@ -39,12 +39,15 @@ Public Class cad_observacao_clientes
                 sql = "insert into obs_cliente (telefone_cliente,nome_cliente,observacao) values (@telefone_cliente,@nome_cliente,@observacao)"
             End If
             WConexao.Open()
-            WComando = New MySqlCommand(sql, WConexao)
-            WComando.Parameters.AddWithValue("@telefone_cliente", lbl_telefone_cliente.Text)
-            WComando.Parameters.AddWithValue("@nome_cliente", lbl_nome_cliente.Text)
-            WComando.Parameters.AddWithValue("@observacao", txt_observacao.Text)
-            WComando.ExecuteNonQuery()
-            WConexao.Close()
+            Try
+                WComando = New MySqlCommand(sql, WConexao)
+                WComando.Parameters.AddWithValue("@telefone_cliente", lbl_telefone_cliente.Text)
+                WComando.Parameters.AddWithValue("@nome_cliente", lbl_nome_cliente.Text)
+                WComando.Parameters.AddWithValue("@observacao", txt_observacao.Text)
+                WComando.ExecuteNonQuery()
+            Finally
+                WConexao.Close()
+            End Try
         Else
             ' 16 shows the critical icon.
             MsgBox("Informe a observação do cliente.", 16, "Erro.")
@@ -58,10 +61,13 @@ Public Class cad_observacao_clientes
         If vPergunta = vbYes Then
             sql = "delete from obs_cliente where telefone_cliente = @telefone_cliente"
             WConexao.Open()
-            WComando = New MySqlCommand(sql, WConexao)
-            WComando.Parameters.AddWithValue("@telefone_cliente", lbl_telefone_cliente.Text)
-            WComando.ExecuteNonQuery()
-            WConexao.Close()
+            Try
+                WComando = New MySqlCommand(sql, WConexao)
+                WComando.Parameters.AddWithValue("@telefone_cliente", lbl_telefone_cliente.Text)
+                WComando.ExecuteNonQuery()
+            Finally
+                WConexao.Close()
+            End Try
             txt_observacao.Text = ""
         End If
     End Sub

@@ -367,7 +367,7 @@ Partial Public Class frm_abertura
                                     .BackColor = Color.White
                                     .TextAlign = ContentAlignment.MiddleLeft
                                     .Font = New Font(newlabel.Font, FontStyle.Bold)
-                                    .Font = New Font(CType(newlabel.Font.Size, String), 10)
+                                    .Font = New Font(newlabel.Font.FontFamily, 10, newlabel.Font.Style)
                                     .BorderStyle = BorderStyle.Fixed3D
                                     .FlatStyle = FlatStyle.Flat
                                     .Text = Chave_Unica & vbCr & Nome_Cliente & vbCr & Telefone
@@ -425,6 +425,11 @@ Partial Public Class frm_abertura
             End If
 
         Catch ex As Exception
+            ' A failed load is shown, and the tiles already on screen stay until the next one.
+            lbl_mensagem.Visible = True
+            lbl_mensagem.Text = "Falha na conexão com o servidor. Verifique sua conexão com a internet." & Chr(13) & "E tente novamente em alguns instantes."
+        Finally
+            WConexao.Close()
         End Try
 
     End Sub
@@ -462,7 +467,7 @@ Partial Public Class frm_abertura
                                 .BackColor = Color.White
                                 .TextAlign = ContentAlignment.MiddleLeft
                                 .Font = New Font(newlabel.Font, FontStyle.Bold)
-                                .Font = New Font(CType(newlabel.Font.Size, String), 10)
+                                .Font = New Font(newlabel.Font.FontFamily, 10, newlabel.Font.Style)
                                 .BorderStyle = BorderStyle.Fixed3D
                                 .FlatStyle = FlatStyle.Flat
                                 .Text = Chave_Unica & vbCr & Nome_Cliente & vbCr & Telefone
@@ -514,6 +519,8 @@ Partial Public Class frm_abertura
             End If
 
         Catch ex As Exception
+        Finally
+            WConexao.Close()
         End Try
 
     End Sub
@@ -549,7 +556,7 @@ Partial Public Class frm_abertura
                                 .BackColor = Color.White
                                 .TextAlign = ContentAlignment.MiddleLeft
                                 .Font = New Font(newlabel.Font, FontStyle.Bold)
-                                .Font = New Font(CType(newlabel.Font.Size, String), 10)
+                                .Font = New Font(newlabel.Font.FontFamily, 10, newlabel.Font.Style)
                                 .BorderStyle = BorderStyle.Fixed3D
                                 .FlatStyle = FlatStyle.Flat
                                 .Text = Chave_Unica & vbCr & Nome_Cliente & vbCr & Telefone
@@ -601,6 +608,8 @@ Partial Public Class frm_abertura
             End If
 
         Catch ex As Exception
+        Finally
+            WConexao.Close()
         End Try
 
     End Sub

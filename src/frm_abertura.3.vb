@@ -8,8 +8,8 @@ Partial Public Class frm_abertura
         ' of this method.
         Timer1.Enabled = False
         WConexao.Open()
-        ' A failure while reading the order or its items is ignored. The labels then keep their
-        ' earlier values, and the grid keeps any rows added before the failure.
+        ' A failure while reading the order or its items empties the panel and says so, so no
+        ' earlier order's data is left for the later queries and accept.
         Try
             Dim comando As New MySql.Data.MySqlClient.MySqlDataAdapter("Select * From delivery_a where chave_unica = @chave_unica", WConexao)
             comando.SelectCommand.Parameters.AddWithValue("@chave_unica", vChaveUnica)
@@ -97,7 +97,9 @@ Partial Public Class frm_abertura
                 dbg_produto.Rows.Add(wArray)
             End While
         Catch ex As Exception
-
+            WConexao.Close()
+            Limpar_Dados_Pedido()
+            MsgBox("Sem conexão com base de dados. Tente novamente.", MsgBoxStyle.Information + vbOKOnly, "Conexão falha.")
         End Try
         WConexao.Close()
 
@@ -171,7 +173,7 @@ Partial Public Class frm_abertura
         Call Conexao_MysqlK()
 
         ' From here on, errors are skipped. vStatusRede becomes "ok" only when the restaurant row
-        ' is found, and without it Timer1 never polls for new orders.
+        ' is found, and without it Timer1 never polls for new orders; a failed query says so.
         On Error Resume Next
         wInstSql = "Select * from restaurante where id_restaurante = @id_restaurante"
         Dim vCarregaCboProd As New MySql.Data.MySqlClient.MySqlDataAdapter(wInstSql, WConexao)
@@ -189,6 +191,10 @@ Partial Public Class frm_abertura
             vCidade = dt1.Rows(0)("cidade_restaurante").ToString
             vTelefone = dt1.Rows(0)("telefone_restaurante").ToString
             vStatusRede = "ok"
+        End If
+        If Err.Number <> 0 Then
+            lbl_mensagem.Visible = True
+            lbl_mensagem.Text = "Falha na conexão com o servidor. Verifique sua conexão com a internet." & Chr(13) & "E tente novamente em alguns instantes."
         End If
     End Sub
 
@@ -259,7 +265,7 @@ Partial Public Class frm_abertura
         ' enables it again.
         bt_aceitar.Enabled = False
         txt_id_ncomanda.Text = ""
-        wInstSql = "update delivery_a set horario_aceite_recusa = '" & Format(Now, "yyyy/MM/dd") & "', status_pedido = '2' where chave_unica = '" & MySqlHelper.EscapeString(lbl_pedido.Text) & "'"
+        wInstSql = "update delivery_a set horario_aceite_recusa = '" & Format(Now, "yyyy/MM/dd HH:mm:ss") & "', status_pedido = '2' where chave_unica = '" & MySqlHelper.EscapeString(lbl_pedido.Text) & "'"
         Rotina_IAE_Evrevo()
         'Descobrindo o proximo numero de comanda
         lbl_quantidade_pedidos.Text = "0"

@@ -26,7 +26,7 @@ Partial Public Class frm_abertura
                         ' Each statement is placed in wInstSql immediately before its own
                         ' Rotina_IAE_Evrevo call, so the assignment and the call must stay
                         ' together as a pair.
-                        wInstSql = "update delivery_a set horario_aceite_recusa = '" & Format(Now, "yyyy/MM/dd") & "', status_pedido = '1' where chave_unica = '" & MySqlHelper.EscapeString(lbl_pedido.Text) & "'"
+                        wInstSql = "update delivery_a set horario_aceite_recusa = '" & Format(Now, "yyyy/MM/dd HH:mm:ss") & "', status_pedido = '1' where chave_unica = '" & MySqlHelper.EscapeString(lbl_pedido.Text) & "'"
                         Rotina_IAE_Evrevo()
 
                         ' The log takes a day-first date and a separate HH:mm time, unlike the
@@ -73,7 +73,7 @@ Partial Public Class frm_abertura
             Try
 
                 ' Dispatch sets status 4 without checking the current status.
-                wInstSql = "update delivery_a set horario_despacho = '" & Format(Now, "yyyy/MM/dd") & "', status_pedido = '4' where chave_unica = '" & MySqlHelper.EscapeString(lbl_pedido.Text) & "'"
+                wInstSql = "update delivery_a set horario_despacho = '" & Format(Now, "yyyy/MM/dd HH:mm:ss") & "', status_pedido = '4' where chave_unica = '" & MySqlHelper.EscapeString(lbl_pedido.Text) & "'"
                 Rotina_IAE_Evrevo()
 
                 If lbl_origem_pedido.Text = "welriza" Then
@@ -332,12 +332,12 @@ Partial Public Class frm_abertura
             If Len(vProduto) <= 19 Then
                 e.Graphics.DrawString(Mid(vProduto, 1, 19).PadRight(19, CChar(" ")), Fonte2, Brushes.Black, vPosicaoCmpnt, vcontador_linha, New StringFormat())
 
-            ElseIf Len(vProduto) >= 20 And Len(vProduto) <= 39 Then
+            ElseIf Len(vProduto) >= 20 And Len(vProduto) <= 38 Then
                 e.Graphics.DrawString(Mid(vProduto, 1, 19).PadRight(19, CChar(" ")), Fonte2, Brushes.Black, vPosicaoCmpnt, vcontador_linha, New StringFormat())
                 vcontador_linha = vcontador_linha + 15
                 e.Graphics.DrawString(Mid(vProduto, 20, 19).PadRight(19, CChar(" ")), Fonte2, Brushes.Black, vPosicaoCmpnt, vcontador_linha, New StringFormat())
 
-            ElseIf Len(vProduto) >= 40 And Len(vProduto) <= 50 Then
+            ElseIf Len(vProduto) >= 39 And Len(vProduto) <= 50 Then
                 e.Graphics.DrawString(Mid(vProduto, 1, 19).PadRight(19, CChar(" ")), Fonte2, Brushes.Black, vPosicaoCmpnt, vcontador_linha, New StringFormat())
                 vcontador_linha = vcontador_linha + 15
                 e.Graphics.DrawString(Mid(vProduto, 20, 19).PadRight(19, CChar(" ")), Fonte2, Brushes.Black, vPosicaoCmpnt, vcontador_linha, New StringFormat())

@@ -139,7 +139,7 @@ Partial Public Class frm_abertura
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
         ' The fee label is converted to a number implicitly. Only an order with a positive
         ' delivery fee calls a courier directly; otherwise the courier search form opens.
-        If lbl_pedido.Text <> "" And lbl_taxa_entrega.Text > 0 Then
+        If lbl_pedido.Text <> "" AndAlso lbl_taxa_entrega.Text > 0 Then
             Call Chamar_Motoboy()
         Else
             My.Forms.frm_pesq_ferramentas_motoboy.ShowDialog()
@@ -252,6 +252,8 @@ Partial Public Class frm_abertura
 
                 End If
             Next
+            ' Only the product rows are skipped on error; from here a failure goes to the caller.
+            On Error GoTo 0
             ' wLista starts as Nothing, and concatenating it gives "", so an order with no product
             ' rows adds no text.
             wMsgTexto = wMsgTexto & wLista
@@ -268,6 +270,8 @@ Partial Public Class frm_abertura
             _smtpemail.Port = 587
             _smtpemail.Timeout = 30000
             _smtpemail.Send(email)
+            _smtpemail.Dispose()
+            email.Dispose()
 
         End If
     End Sub

@@ -170,15 +170,16 @@ Public Class frm_cad_adicional
             If vPergunta = vbYes Then
 
                 Call WConexao.Open()
-
-                ' This removes every category row of the code for the company held in
-                ' vCodigoEmpresa.
-                WComando = New MySqlCommand("delete from produto_adicional where id_adicional = @id_adicional and id_restaurante = @id_restaurante", WConexao)
-                WComando.Parameters.AddWithValue("@id_adicional", txt_id_codigo.Text)
-                WComando.Parameters.AddWithValue("@id_restaurante", vCodigoEmpresa)
-                Call WComando.ExecuteNonQuery()
-
-                Call WConexao.Close()
+                Try
+                    ' This removes every category row of the code for the company held in
+                    ' vCodigoEmpresa.
+                    WComando = New MySqlCommand("delete from produto_adicional where id_adicional = @id_adicional and id_restaurante = @id_restaurante", WConexao)
+                    WComando.Parameters.AddWithValue("@id_adicional", txt_id_codigo.Text)
+                    WComando.Parameters.AddWithValue("@id_restaurante", vCodigoEmpresa)
+                    Call WComando.ExecuteNonQuery()
+                Finally
+                    Call WConexao.Close()
+                End Try
                 Call Limpar_Formulario_Produto()
 
             End If
@@ -206,153 +207,154 @@ Public Class frm_cad_adicional
                 ' MySqlCommand.ExecuteNonQuery needs an open connection. The Recordset queries run
                 ' on ConexaoK, not on this one.
                 Call WConexao.Open()
+                Try
+                    'Endereço da imagem
+                    Dim vCaminho_Imagem As String = Mid(txt_caminho_imagem.Text, 24, 100)
 
-                'Endereço da imagem
-                Dim vCaminho_Imagem As String = Mid(txt_caminho_imagem.Text, 24, 100)
+                    TB = New Recordset
 
-                TB = New Recordset
+                    ' A client-side cursor is needed for RecordCount to give the real row count; a
+                    ' server-side ADO cursor can report -1, which would never match 0 and would skip
+                    ' the new-record branch.
+                    TB.CursorLocation = CursorLocationEnum.adUseClient
 
-                ' A client-side cursor is needed for RecordCount to give the real row count; a
-                ' server-side ADO cursor can report -1, which would never match 0 and would skip
-                ' the new-record branch.
-                TB.CursorLocation = CursorLocationEnum.adUseClient
+                    Call TB.Open("Select * from produto_adicional where id_restaurante = " & "'" & vCod_Empresa & "'" & " and id_adicional = " & "'" & MySqlHelper.EscapeString(txt_id_codigo.Text) & "'", ConexaoK, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
 
-                Call TB.Open("Select * from produto_adicional where id_restaurante = " & "'" & vCod_Empresa & "'" & " and id_adicional = " & "'" & MySqlHelper.EscapeString(txt_id_codigo.Text) & "'", ConexaoK, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
+                    ' No row for this company and code, including an empty code box, means a new
+                    ' add-on, so a fresh code is generated before the category rows are written.
+                    If TB.RecordCount = 0 Then
+                        '###############################################################################################3
+                        'é um novo registro
 
-                ' No row for this company and code, including an empty code box, means a new
-                ' add-on, so a fresh code is generated before the category rows are written.
-                If TB.RecordCount = 0 Then
-                    '###############################################################################################3
-                    'é um novo registro
+                        TBPesq = New Recordset
 
-                    TBPesq = New Recordset
+                        TBPesq.CursorLocation = CursorLocationEnum.adUseClient
 
-                    TBPesq.CursorLocation = CursorLocationEnum.adUseClient
+                        ' Rows sort by code as text, so the order is numeric only because every code
+                        ' is zero-padded to 6 characters. Each category has its own row, so the last
+                        ' row still carries the highest code.
+                        Call TBPesq.Open("Select * from produto_adicional where id_restaurante = " & "'" & vCod_Empresa & "'" & " order by id_adicional", ConexaoK, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
 
-                    ' Rows sort by code as text, so the order is numeric only because every code
-                    ' is zero-padded to 6 characters. Each category has its own row, so the last
-                    ' row still carries the highest code.
-                    Call TBPesq.Open("Select * from produto_adicional where id_restaurante = " & "'" & vCod_Empresa & "'" & " order by id_adicional", ConexaoK, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
+                        If TBPesq.RecordCount > 0 Then
+                            Call TBPesq.MoveLast()
+                            ' The code is incremented and padded to six digits, e.g. last code
+                            ' "000041" gives 41 + 1 = 42, then "000042". An empty table gives
+                            ' "000001".
+                            txt_id_codigo.Text = TBPesq.Fields("id_adicional").Value + 1
+                            txt_id_codigo.Text = txt_id_codigo.Text.PadLeft(6, "0")
+                        Else
+                            txt_id_codigo.Text = "000001"
+                        End If
 
-                    If TBPesq.RecordCount > 0 Then
-                        Call TBPesq.MoveLast()
-                        ' The code is incremented and padded to six digits, e.g. last code
-                        ' "000041" gives 41 + 1 = 42, then "000042". An empty table gives
-                        ' "000001".
-                        txt_id_codigo.Text = TBPesq.Fields("id_adicional").Value + 1
-                        txt_id_codigo.Text = txt_id_codigo.Text.PadLeft(6, "0")
+                        ' Only categories with a price in the Valor column are written. Blank or unset
+                        ' cells are skipped, and clearing a price leaves any stored row untouched.
+                        For i = 0 To dbg_categorias.RowCount - 1
+
+                            If dbg_categorias.Rows.Item(i).Cells(2).Value <> "" Then
+
+                                sql = "Select * from produto_adicional where id_restaurante = @id_restaurante and id_adicional = @id_adicional and id_categoria = @id_categoria"
+
+                                Dim da As New MySqlDataAdapter(sql, WConexao)
+                                da.SelectCommand.Parameters.AddWithValue("@id_restaurante", vCod_Empresa)
+                                da.SelectCommand.Parameters.AddWithValue("@id_adicional", txt_id_codigo.Text)
+                                da.SelectCommand.Parameters.AddWithValue("@id_categoria", dbg_categorias.Rows.Item(i).Cells(0).Value)
+                                Dim dt1 As New DataTable
+                                da.Fill(dt1)
+
+                                ' There is one row per company, add-on code and category. A missing
+                                ' row is inserted; an existing one only gets a new description and
+                                ' price.
+                                If dt1.Rows.Count = 0 Then
+
+                                    sql = "insert into produto_adicional(id_restaurante, id_categoria,id_produto,id_adicional,descricao_adicional,valor_adicional,venda_pausada,adicional_habilitado) values (@id_restaurante, @id_categoria, @id_produto, @id_adicional, @descricao_adicional, @valor_adicional, @venda_pausada, @adicional_habilitado)"
+
+                                    WComando = New MySqlCommand(sql, WConexao)
+                                    WComando.Parameters.AddWithValue("@id_restaurante", vCod_Empresa)
+                                    WComando.Parameters.AddWithValue("@id_categoria", dbg_categorias.Rows.Item(i).Cells(0).Value)
+                                    ' Add-ons saved here are not tied to a product, so id_produto is
+                                    ' empty and the add-on starts enabled.
+                                    WComando.Parameters.AddWithValue("@id_produto", "")
+                                    WComando.Parameters.AddWithValue("@id_adicional", txt_id_codigo.Text)
+                                    WComando.Parameters.AddWithValue("@descricao_adicional", txt_descricao.Text)
+                                    ' A price typed with a decimal comma is sent with a dot, e.g.
+                                    ' "2,50" becomes "2.50".
+                                    WComando.Parameters.AddWithValue("@valor_adicional", Replace(dbg_categorias.Rows.Item(i).Cells(2).Value, ",", "."))
+                                    WComando.Parameters.AddWithValue("@venda_pausada", cmb_venda_pausada_welriza.Text)
+                                    WComando.Parameters.AddWithValue("@adicional_habilitado", "1")
+                                    Call WComando.ExecuteNonQuery()
+
+                                Else
+
+                                    ' The paused flag is written only on insert; this update leaves
+                                    ' venda_pausada as stored.
+                                    sql = "update produto_adicional set descricao_adicional = @descricao_adicional, valor_adicional = @valor_adicional where  id_restaurante = @id_restaurante and id_adicional = @id_adicional and id_categoria = @id_categoria"
+
+                                    WComando = New MySqlCommand(sql, WConexao)
+                                    WComando.Parameters.AddWithValue("@descricao_adicional", txt_descricao.Text)
+                                    WComando.Parameters.AddWithValue("@valor_adicional", Replace(dbg_categorias.Rows.Item(i).Cells(2).Value, ",", "."))
+                                    WComando.Parameters.AddWithValue("@id_restaurante", vCod_Empresa)
+                                    WComando.Parameters.AddWithValue("@id_adicional", txt_id_codigo.Text)
+                                    WComando.Parameters.AddWithValue("@id_categoria", dbg_categorias.Rows.Item(i).Cells(0).Value)
+                                    Call WComando.ExecuteNonQuery()
+
+                                End If
+
+                            End If
+
+                        Next
+                        '###################################################################################################################################################################
+
                     Else
-                        txt_id_codigo.Text = "000001"
+                        '###################################################################################################################################################################
+
+                        For i = 0 To dbg_categorias.RowCount - 1
+
+                            If dbg_categorias.Rows.Item(i).Cells(2).Value <> "" Then
+
+                                Dim da As New MySqlDataAdapter("Select * from produto_adicional where id_restaurante = @id_restaurante and id_adicional = @id_adicional and id_categoria = @id_categoria", WConexao)
+                                da.SelectCommand.Parameters.AddWithValue("@id_restaurante", vCod_Empresa)
+                                da.SelectCommand.Parameters.AddWithValue("@id_adicional", txt_id_codigo.Text)
+                                da.SelectCommand.Parameters.AddWithValue("@id_categoria", dbg_categorias.Rows.Item(i).Cells(0).Value)
+                                Dim dt1 As New DataTable
+                                da.Fill(dt1)
+
+                                If dt1.Rows.Count = 0 Then
+
+                                    sql = "insert into produto_adicional(id_restaurante, id_categoria,id_produto,id_adicional,descricao_adicional,valor_adicional,venda_pausada,adicional_habilitado) values (@id_restaurante, @id_categoria, @id_produto, @id_adicional, @descricao_adicional, @valor_adicional, @venda_pausada, @adicional_habilitado)"
+
+                                    WComando = New MySqlCommand(sql, WConexao)
+                                    WComando.Parameters.AddWithValue("@id_restaurante", vCod_Empresa)
+                                    WComando.Parameters.AddWithValue("@id_categoria", dbg_categorias.Rows.Item(i).Cells(0).Value)
+                                    WComando.Parameters.AddWithValue("@id_produto", "")
+                                    WComando.Parameters.AddWithValue("@id_adicional", txt_id_codigo.Text)
+                                    WComando.Parameters.AddWithValue("@descricao_adicional", txt_descricao.Text)
+                                    WComando.Parameters.AddWithValue("@valor_adicional", Replace(dbg_categorias.Rows.Item(i).Cells(2).Value, ",", "."))
+                                    WComando.Parameters.AddWithValue("@venda_pausada", cmb_venda_pausada_welriza.Text)
+                                    WComando.Parameters.AddWithValue("@adicional_habilitado", "1")
+                                    Call WComando.ExecuteNonQuery()
+
+                                Else
+
+                                    sql = "update produto_adicional set descricao_adicional = @descricao_adicional, valor_adicional = @valor_adicional where  id_restaurante = @id_restaurante and id_adicional = @id_adicional and id_categoria = @id_categoria"
+
+                                    WComando = New MySqlCommand(sql, WConexao)
+                                    WComando.Parameters.AddWithValue("@descricao_adicional", txt_descricao.Text)
+                                    WComando.Parameters.AddWithValue("@valor_adicional", Replace(dbg_categorias.Rows.Item(i).Cells(2).Value, ",", "."))
+                                    WComando.Parameters.AddWithValue("@id_restaurante", vCod_Empresa)
+                                    WComando.Parameters.AddWithValue("@id_adicional", txt_id_codigo.Text)
+                                    WComando.Parameters.AddWithValue("@id_categoria", dbg_categorias.Rows.Item(i).Cells(0).Value)
+                                    Call WComando.ExecuteNonQuery()
+
+                                End If
+
+                            End If
+                        Next
+
                     End If
-
-                    ' Only categories with a price in the Valor column are written. Blank or unset
-                    ' cells are skipped, and clearing a price leaves any stored row untouched.
-                    For i = 0 To dbg_categorias.RowCount - 1
-
-                        If dbg_categorias.Rows.Item(i).Cells(2).Value <> "" Then
-
-                            sql = "Select * from produto_adicional where id_restaurante = @id_restaurante and id_adicional = @id_adicional and id_categoria = @id_categoria"
-
-                            Dim da As New MySqlDataAdapter(sql, WConexao)
-                            da.SelectCommand.Parameters.AddWithValue("@id_restaurante", vCod_Empresa)
-                            da.SelectCommand.Parameters.AddWithValue("@id_adicional", txt_id_codigo.Text)
-                            da.SelectCommand.Parameters.AddWithValue("@id_categoria", dbg_categorias.Rows.Item(i).Cells(0).Value)
-                            Dim dt1 As New DataTable
-                            da.Fill(dt1)
-
-                            ' There is one row per company, add-on code and category. A missing
-                            ' row is inserted; an existing one only gets a new description and
-                            ' price.
-                            If dt1.Rows.Count = 0 Then
-
-                                sql = "insert into produto_adicional(id_restaurante, id_categoria,id_produto,id_adicional,descricao_adicional,valor_adicional,venda_pausada,adicional_habilitado) values (@id_restaurante, @id_categoria, @id_produto, @id_adicional, @descricao_adicional, @valor_adicional, @venda_pausada, @adicional_habilitado)"
-
-                                WComando = New MySqlCommand(sql, WConexao)
-                                WComando.Parameters.AddWithValue("@id_restaurante", vCod_Empresa)
-                                WComando.Parameters.AddWithValue("@id_categoria", dbg_categorias.Rows.Item(i).Cells(0).Value)
-                                ' Add-ons saved here are not tied to a product, so id_produto is
-                                ' empty and the add-on starts enabled.
-                                WComando.Parameters.AddWithValue("@id_produto", "")
-                                WComando.Parameters.AddWithValue("@id_adicional", txt_id_codigo.Text)
-                                WComando.Parameters.AddWithValue("@descricao_adicional", txt_descricao.Text)
-                                ' A price typed with a decimal comma is sent with a dot, e.g.
-                                ' "2,50" becomes "2.50".
-                                WComando.Parameters.AddWithValue("@valor_adicional", Replace(dbg_categorias.Rows.Item(i).Cells(2).Value, ",", "."))
-                                WComando.Parameters.AddWithValue("@venda_pausada", cmb_venda_pausada_welriza.Text)
-                                WComando.Parameters.AddWithValue("@adicional_habilitado", "1")
-                                Call WComando.ExecuteNonQuery()
-
-                            Else
-
-                                ' The paused flag is written only on insert; this update leaves
-                                ' venda_pausada as stored.
-                                sql = "update produto_adicional set descricao_adicional = @descricao_adicional, valor_adicional = @valor_adicional where  id_restaurante = @id_restaurante and id_adicional = @id_adicional and id_categoria = @id_categoria"
-
-                                WComando = New MySqlCommand(sql, WConexao)
-                                WComando.Parameters.AddWithValue("@descricao_adicional", txt_descricao.Text)
-                                WComando.Parameters.AddWithValue("@valor_adicional", Replace(dbg_categorias.Rows.Item(i).Cells(2).Value, ",", "."))
-                                WComando.Parameters.AddWithValue("@id_restaurante", vCod_Empresa)
-                                WComando.Parameters.AddWithValue("@id_adicional", txt_id_codigo.Text)
-                                WComando.Parameters.AddWithValue("@id_categoria", dbg_categorias.Rows.Item(i).Cells(0).Value)
-                                Call WComando.ExecuteNonQuery()
-
-                            End If
-
-                        End If
-
-                    Next
-                    '###################################################################################################################################################################
-
-                Else
-                    '###################################################################################################################################################################
-
-                    For i = 0 To dbg_categorias.RowCount - 1
-
-                        If dbg_categorias.Rows.Item(i).Cells(2).Value <> "" Then
-
-                            Dim da As New MySqlDataAdapter("Select * from produto_adicional where id_restaurante = @id_restaurante and id_adicional = @id_adicional and id_categoria = @id_categoria", WConexao)
-                            da.SelectCommand.Parameters.AddWithValue("@id_restaurante", vCod_Empresa)
-                            da.SelectCommand.Parameters.AddWithValue("@id_adicional", txt_id_codigo.Text)
-                            da.SelectCommand.Parameters.AddWithValue("@id_categoria", dbg_categorias.Rows.Item(i).Cells(0).Value)
-                            Dim dt1 As New DataTable
-                            da.Fill(dt1)
-
-                            If dt1.Rows.Count = 0 Then
-
-                                sql = "insert into produto_adicional(id_restaurante, id_categoria,id_produto,id_adicional,descricao_adicional,valor_adicional,venda_pausada,adicional_habilitado) values (@id_restaurante, @id_categoria, @id_produto, @id_adicional, @descricao_adicional, @valor_adicional, @venda_pausada, @adicional_habilitado)"
-
-                                WComando = New MySqlCommand(sql, WConexao)
-                                WComando.Parameters.AddWithValue("@id_restaurante", vCod_Empresa)
-                                WComando.Parameters.AddWithValue("@id_categoria", dbg_categorias.Rows.Item(i).Cells(0).Value)
-                                WComando.Parameters.AddWithValue("@id_produto", "")
-                                WComando.Parameters.AddWithValue("@id_adicional", txt_id_codigo.Text)
-                                WComando.Parameters.AddWithValue("@descricao_adicional", txt_descricao.Text)
-                                WComando.Parameters.AddWithValue("@valor_adicional", Replace(dbg_categorias.Rows.Item(i).Cells(2).Value, ",", "."))
-                                WComando.Parameters.AddWithValue("@venda_pausada", cmb_venda_pausada_welriza.Text)
-                                WComando.Parameters.AddWithValue("@adicional_habilitado", "1")
-                                Call WComando.ExecuteNonQuery()
-
-                            Else
-
-                                sql = "update produto_adicional set descricao_adicional = @descricao_adicional, valor_adicional = @valor_adicional where  id_restaurante = @id_restaurante and id_adicional = @id_adicional and id_categoria = @id_categoria"
-
-                                WComando = New MySqlCommand(sql, WConexao)
-                                WComando.Parameters.AddWithValue("@descricao_adicional", txt_descricao.Text)
-                                WComando.Parameters.AddWithValue("@valor_adicional", Replace(dbg_categorias.Rows.Item(i).Cells(2).Value, ",", "."))
-                                WComando.Parameters.AddWithValue("@id_restaurante", vCod_Empresa)
-                                WComando.Parameters.AddWithValue("@id_adicional", txt_id_codigo.Text)
-                                WComando.Parameters.AddWithValue("@id_categoria", dbg_categorias.Rows.Item(i).Cells(0).Value)
-                                Call WComando.ExecuteNonQuery()
-
-                            End If
-
-                        End If
-                    Next
-
-                End If
-                '######################################################################################################################################################################
-
-                Call WConexao.Close()
+                    '######################################################################################################################################################################
+                Finally
+                    Call WConexao.Close()
+                End Try
 
                 ' The form is cleared after saving, so the generated code is not left on screen.
                 Call Limpar_Formulario_Produto()

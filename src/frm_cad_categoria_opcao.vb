@@ -34,7 +34,7 @@ Public Class frm_cad_categoria_opcao
 
     ''' <summary>
     ''' Looks up the code for this restaurant, then inserts or updates it with parameterised
-    ''' commands; any exception ends in one error message.
+    ''' commands; any exception ends in one error message, and the connection is closed.
     ''' </summary>
     Private Sub SalvarCategoriaWelriza()
         'Verifica se o registro já existe
@@ -67,6 +67,8 @@ Public Class frm_cad_categoria_opcao
             End If
         Catch
             MsgBox("Houve um erro ao salvar a categoria de opção no Evrevo. Tente novamente em instantes.", MsgBoxStyle.Critical, "Erro")
+        Finally
+            WConexao.Close()
         End Try
     End Sub
     Private Sub bt_limpar_Click(sender As Object, e As EventArgs) Handles bt_limpar.Click
@@ -82,11 +84,14 @@ Public Class frm_cad_categoria_opcao
             vPergunta = MsgBox("Deseja realmente excluir este registro?", vbQuestion + vbYesNo, "Exclusão")
             If vPergunta = vbYes Then
                 WConexao.Open()
-                WComando = New MySql.Data.MySqlClient.MySqlCommand("delete from categoria_opcao where id_restaurante = @id_restaurante and id_categoria = @id_categoria", WConexao)
-                WComando.Parameters.AddWithValue("@id_restaurante", frm_abertura.lbl_cod_empresa.Text)
-                WComando.Parameters.AddWithValue("@id_categoria", txt_id_categoria.Text)
-                WComando.ExecuteNonQuery()
-                WConexao.Close()
+                Try
+                    WComando = New MySql.Data.MySqlClient.MySqlCommand("delete from categoria_opcao where id_restaurante = @id_restaurante and id_categoria = @id_categoria", WConexao)
+                    WComando.Parameters.AddWithValue("@id_restaurante", frm_abertura.lbl_cod_empresa.Text)
+                    WComando.Parameters.AddWithValue("@id_categoria", txt_id_categoria.Text)
+                    WComando.ExecuteNonQuery()
+                Finally
+                    WConexao.Close()
+                End Try
                 Rotina_Limpar_Categoria()
             Else
                 Rotina_Limpar_Categoria()
@@ -99,27 +104,30 @@ Public Class frm_cad_categoria_opcao
         Rotina_Salvar_Categoria()
     End Sub
     Private Sub Rotina_Salvar_Categoria()
-        ' An empty description saves nothing and sends focus back to the code field.
+        ' An empty description saves nothing and sends focus to the description field.
         If txt_descricao.Text <> "" Then
             Dim RsTb2
 
-            ' Only an empty code creates a row; a typed code always goes to the update path.
+            ' An empty code gets the next free one; a typed code is inserted or updated as stored.
             If txt_id_categoria.Text = "" Then
                 '***LE O ÚLTIMO NÚMERO - AUTOINCREMENTAL ***
                 WConexao.Open()
-                sql = "Select * from categoria_opcao where id_restaurante = @id_restaurante order by id_categoria DESC LIMIT 1"
-                WComando = New MySql.Data.MySqlClient.MySqlCommand(sql, WConexao)
-                WComando.Parameters.AddWithValue("@id_restaurante", frm_abertura.lbl_cod_empresa.Text)
-                RsTb2 = WComando.ExecuteScalar
-                txt_id_categoria.Text = RsTb2
-                If txt_id_categoria.Text = "" Then
-                    txt_id_categoria.Text = "000001"
-                Else
-                    txt_id_categoria.Text = CInt(txt_id_categoria.Text) + 1
-                    txt_id_categoria.Text = txt_id_categoria.Text.PadLeft(6, "0")
-                    WComando.ExecuteNonQuery()
-                End If
-                WConexao.Close()
+                Try
+                    sql = "Select * from categoria_opcao where id_restaurante = @id_restaurante order by id_categoria DESC LIMIT 1"
+                    WComando = New MySql.Data.MySqlClient.MySqlCommand(sql, WConexao)
+                    WComando.Parameters.AddWithValue("@id_restaurante", frm_abertura.lbl_cod_empresa.Text)
+                    RsTb2 = WComando.ExecuteScalar
+                    txt_id_categoria.Text = RsTb2
+                    If txt_id_categoria.Text = "" Then
+                        txt_id_categoria.Text = "000001"
+                    Else
+                        txt_id_categoria.Text = CInt(txt_id_categoria.Text) + 1
+                        txt_id_categoria.Text = txt_id_categoria.Text.PadLeft(6, "0")
+                        WComando.ExecuteNonQuery()
+                    End If
+                Finally
+                    WConexao.Close()
+                End Try
                 '**FIM DA LEITURA ******
 
                 TB = New ADODB.Recordset
@@ -143,15 +151,13 @@ Public Class frm_cad_categoria_opcao
                 ConexaoK.Execute(sql)
                 Rotina_Limpar_Categoria()
             Else
-                sql = "update categoria_opcao set descricao_categoria = '" & TextoSql(txt_descricao.Text) & "' where id_restaurante = '" & TextoSql(vCod_Empresa) & "' and id_categoria = '" & TextoSql(txt_id_categoria.Text) & "'"
-                ConexaoK.Execute(sql)
-                Rotina_Limpar_Categoria()
+                SalvarCategoriaWelriza()
             End If
             Rotina_Limpar_Categoria()
             txt_id_categoria.Focus()
         Else
             MsgBox("Informe a descrição da categoria de opção.", MsgBoxStyle.Critical, "Erro.")
-            txt_id_categoria.Focus()
+            txt_descricao.Focus()
         End If
     End Sub
 

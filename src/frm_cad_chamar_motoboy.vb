@@ -22,26 +22,29 @@ Public Class frm_cad_chamar_motoboy
     Private Sub bt_confirmar_Click(sender As Object, e As EventArgs) Handles bt_confirmar.Click
         Dim wAgora As Date = Now
         WConexao.Open()
-        sql = "insert into chamar_motoboy (id_restaurante,chave_unica,endereco,valor_taxa_bruta,valor_taxa_motoboy,data,hora) values (@id_restaurante,@chave_unica,@endereco,@valor_taxa_bruta,@valor_taxa_motoboy,@data,@hora)"
-        WComando = New MySqlCommand(sql, WConexao)
-        WComando.Parameters.AddWithValue("@id_restaurante", vCod_Empresa)
-        WComando.Parameters.AddWithValue("@chave_unica", lbl_pedido.Text)
-        WComando.Parameters.AddWithValue("@endereco", vEnderecoLog)
-        WComando.Parameters.AddWithValue("@valor_taxa_bruta", vValorTxMotoboyBruta)
-        WComando.Parameters.AddWithValue("@valor_taxa_motoboy", vValorTxMotoboy)
-        WComando.Parameters.AddWithValue("@data", Format(wAgora, "yyyy-MM-dd"))
-        WComando.Parameters.AddWithValue("@hora", Format(wAgora, "HH:mm:ss"))
-        WComando.ExecuteNonQuery()
+        Try
+            sql = "insert into chamar_motoboy (id_restaurante,chave_unica,endereco,valor_taxa_bruta,valor_taxa_motoboy,data,hora) values (@id_restaurante,@chave_unica,@endereco,@valor_taxa_bruta,@valor_taxa_motoboy,@data,@hora)"
+            WComando = New MySqlCommand(sql, WConexao)
+            WComando.Parameters.AddWithValue("@id_restaurante", vCod_Empresa)
+            WComando.Parameters.AddWithValue("@chave_unica", lbl_pedido.Text)
+            WComando.Parameters.AddWithValue("@endereco", vEnderecoLog)
+            WComando.Parameters.AddWithValue("@valor_taxa_bruta", vValorTxMotoboyBruta)
+            WComando.Parameters.AddWithValue("@valor_taxa_motoboy", vValorTxMotoboy)
+            WComando.Parameters.AddWithValue("@data", Format(wAgora, "yyyy-MM-dd"))
+            WComando.Parameters.AddWithValue("@hora", Format(wAgora, "HH:mm:ss"))
+            WComando.ExecuteNonQuery()
 
-        vLog = "Motoboy CHAMADO pelo estabelecimento para o pedido " & lbl_pedido.Text & " às " & wAgora
-        sql = "insert into log_comercio(id_restaurante,data,historico,nome_restaurante) values (@id_restaurante,@data,@historico,@nome_restaurante)"
-        WComando = New MySqlCommand(sql, WConexao)
-        WComando.Parameters.AddWithValue("@id_restaurante", vCod_Empresa)
-        WComando.Parameters.AddWithValue("@data", Format(wAgora, "yyyy-MM-dd"))
-        WComando.Parameters.AddWithValue("@historico", vLog)
-        WComando.Parameters.AddWithValue("@nome_restaurante", frm_abertura.lbl_nome_empresa.Text)
-        WComando.ExecuteNonQuery()
-        WConexao.Close()
+            vLog = "Motoboy CHAMADO pelo estabelecimento para o pedido " & lbl_pedido.Text & " às " & wAgora
+            sql = "insert into log_comercio(id_restaurante,data,historico,nome_restaurante) values (@id_restaurante,@data,@historico,@nome_restaurante)"
+            WComando = New MySqlCommand(sql, WConexao)
+            WComando.Parameters.AddWithValue("@id_restaurante", vCod_Empresa)
+            WComando.Parameters.AddWithValue("@data", Format(wAgora, "yyyy-MM-dd"))
+            WComando.Parameters.AddWithValue("@historico", vLog)
+            WComando.Parameters.AddWithValue("@nome_restaurante", frm_abertura.lbl_nome_empresa.Text)
+            WComando.ExecuteNonQuery()
+        Finally
+            WConexao.Close()
+        End Try
         vLog = ""
 
         Me.Close()

@@ -12,7 +12,7 @@ Public Class frm_cad_divulgacao
         dt_data_emissao.Value = Now
         txt_mensagem.Text = ""
         opt_push.Checked = True
-        dt_data_emissao.Value = Now
+        dt_data_agendada.Value = Now
     End Sub
 
     Private Sub bt_sair_Click(sender As Object, e As EventArgs) Handles bt_sair.Click
@@ -89,18 +89,21 @@ Public Class frm_cad_divulgacao
         End If
         sql = "insert into divulgacao (data_solicitacao,id_restaurante,nome_restaurante,mensagem,valor,status,data_agendada,tipo,aprovado) values (@data_solicitacao, @id_restaurante, @nome_restaurante, @mensagem, @valor, '0', @data_agendada, @tipo, '0')"
         WConexao.Open()
-        WComando = New MySql.Data.MySqlClient.MySqlCommand(sql, WConexao)
-        WComando.Parameters.AddWithValue("@data_solicitacao", Format(dt_data_emissao.Value, "yyyy/MM/dd"))
-        WComando.Parameters.AddWithValue("@id_restaurante", frm_abertura.lbl_cod_empresa.Text)
-        WComando.Parameters.AddWithValue("@nome_restaurante", frm_abertura.lbl_nome_empresa.Text)
-        WComando.Parameters.AddWithValue("@mensagem", txt_mensagem.Text)
-        ' vValor becomes text in the current culture, and the decimal comma is swapped for a dot
-        ' so MySQL reads it as a number, e.g. 12,5 is sent as "12.5".
-        WComando.Parameters.AddWithValue("@valor", Replace(vValor, ",", "."))
-        WComando.Parameters.AddWithValue("@data_agendada", Format(dt_data_agendada.Value, "yyyy/MM/dd"))
-        WComando.Parameters.AddWithValue("@tipo", vTipo)
-        WComando.ExecuteNonQuery()
-        WConexao.Close()
+        Try
+            WComando = New MySql.Data.MySqlClient.MySqlCommand(sql, WConexao)
+            WComando.Parameters.AddWithValue("@data_solicitacao", Format(dt_data_emissao.Value, "yyyy/MM/dd"))
+            WComando.Parameters.AddWithValue("@id_restaurante", frm_abertura.lbl_cod_empresa.Text)
+            WComando.Parameters.AddWithValue("@nome_restaurante", frm_abertura.lbl_nome_empresa.Text)
+            WComando.Parameters.AddWithValue("@mensagem", txt_mensagem.Text)
+            ' vValor becomes text in the current culture, and the decimal comma is swapped for a dot
+            ' so MySQL reads it as a number, e.g. 12,5 is sent as "12.5".
+            WComando.Parameters.AddWithValue("@valor", Replace(vValor, ",", "."))
+            WComando.Parameters.AddWithValue("@data_agendada", Format(dt_data_agendada.Value, "yyyy/MM/dd"))
+            WComando.Parameters.AddWithValue("@tipo", vTipo)
+            WComando.ExecuteNonQuery()
+        Finally
+            WConexao.Close()
+        End Try
         ' The form is cleared only after the insert has run without an exception.
         Call Rotina_Limpar_Form()
         MsgBox("Sua divulgação foi enviada para aprovação.", vbInformation, "Informação.")

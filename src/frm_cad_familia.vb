@@ -36,7 +36,7 @@ Public Class frm_cad_familia
     End Sub
     ''' <summary>
     ''' Saves to the database keyed on restaurant plus family code. An existing row is updated and a
-    ''' missing one is inserted. Any error only shows a message.
+    ''' missing one is inserted. Any error only shows a message, and the connection is closed.
     ''' </summary>
     Private Sub SalvarFamiliaWelriza()
         Try
@@ -71,6 +71,8 @@ Public Class frm_cad_familia
             End If
         Catch ex As Exception
             MsgBox("Houve um erro ao salvar a familia no Welriza. Tente novamente em instantes.", vbCritical, "Erro")
+        Finally
+            WConexao.Close()
         End Try
     End Sub
 
@@ -92,11 +94,14 @@ Public Class frm_cad_familia
                 Rotina_Limpar_Familia()
             Else
                 WConexao.Open()
-                WComando = New MySql.Data.MySqlClient.MySqlCommand("delete from familia where id_restaurante = @id_restaurante and id_familia = @id_familia", WConexao)
-                WComando.Parameters.AddWithValue("@id_restaurante", frm_abertura.lbl_cod_empresa.Text)
-                WComando.Parameters.AddWithValue("@id_familia", txt_id_familia.Text)
-                WComando.ExecuteNonQuery()
-                WConexao.Close()
+                Try
+                    WComando = New MySql.Data.MySqlClient.MySqlCommand("delete from familia where id_restaurante = @id_restaurante and id_familia = @id_familia", WConexao)
+                    WComando.Parameters.AddWithValue("@id_restaurante", frm_abertura.lbl_cod_empresa.Text)
+                    WComando.Parameters.AddWithValue("@id_familia", txt_id_familia.Text)
+                    WComando.ExecuteNonQuery()
+                Finally
+                    WConexao.Close()
+                End Try
                 Rotina_Limpar_Familia()
             End If
         End If
@@ -114,26 +119,29 @@ Public Class frm_cad_familia
             If txt_descricao.Text <> "" Then
                 If txt_id_familia.Text = "" Then
                     WConexao.Open()
-                    sql = "Select id_familia from familia where id_restaurante = @id_restaurante ORDER BY id_familia DESC LIMIT 1"
-                    WComando = New MySql.Data.MySqlClient.MySqlCommand(sql, WConexao)
-                    WComando.Parameters.AddWithValue("@id_restaurante", frm_abertura.lbl_cod_empresa.Text)
+                    Try
+                        sql = "Select id_familia from familia where id_restaurante = @id_restaurante ORDER BY id_familia DESC LIMIT 1"
+                        WComando = New MySql.Data.MySqlClient.MySqlCommand(sql, WConexao)
+                        WComando.Parameters.AddWithValue("@id_restaurante", frm_abertura.lbl_cod_empresa.Text)
 
-                    Dim lastNumber As Object = WComando.ExecuteScalar()
-                    ' ExecuteScalar returns Nothing when the restaurant has no families yet. Text
-                    ' then reads as empty, and the next check starts numbering at "000001".
-                    txt_id_familia.Text = lastNumber
+                        Dim lastNumber As Object = WComando.ExecuteScalar()
+                        ' ExecuteScalar returns Nothing when the restaurant has no families yet. Text
+                        ' then reads as empty, and the next check starts numbering at "000001".
+                        txt_id_familia.Text = lastNumber
 
-                    If txt_id_familia.Text = "" Then
-                        txt_id_familia.Text = "000001"
-                    Else
-                        ' Adds one to the highest code and pads it back to six digits, so "000041"
-                        ' becomes "000042". Fixed-width codes make text order match numeric order,
-                        ' so the DESC query finds the highest code.
-                        txt_id_familia.Text = CInt(txt_id_familia.Text) + 1
-                        txt_id_familia.Text = txt_id_familia.Text.PadLeft(6, "0")
-                    End If
-                    WComando.ExecuteNonQuery()
-                    WConexao.Close()
+                        If txt_id_familia.Text = "" Then
+                            txt_id_familia.Text = "000001"
+                        Else
+                            ' Adds one to the highest code and pads it back to six digits, so "000041"
+                            ' becomes "000042". Fixed-width codes make text order match numeric order,
+                            ' so the DESC query finds the highest code.
+                            txt_id_familia.Text = CInt(txt_id_familia.Text) + 1
+                            txt_id_familia.Text = txt_id_familia.Text.PadLeft(6, "0")
+                        End If
+                        WComando.ExecuteNonQuery()
+                    Finally
+                        WConexao.Close()
+                    End Try
 
                     SalvarFamiliaWelriza()
                 Else
@@ -143,7 +151,7 @@ Public Class frm_cad_familia
                 txt_id_familia.Focus()
             Else
                 MsgBox("Informe a descrição da familia.", vbCritical, "Erro.")
-                txt_id_familia.Focus()
+                txt_descricao.Focus()
             End If
         Else
             MsgBox("Informe se esta familia deverá aparecer no APP.", vbCritical, "Erro.")

@@ -327,12 +327,14 @@ Public Class frm_cad_produto
         End If
 
         WConexao.Open()
-
-        WComando = New MySqlCommand("delete from produto where id_produto = @id_produto and id_restaurante = @id_restaurante", WConexao)
-        WComando.Parameters.AddWithValue("@id_produto", txt_id_codigo.Text)
-        WComando.Parameters.AddWithValue("@id_restaurante", VCod_Empresa)
-        WComando.ExecuteNonQuery()
-        WConexao.Close()
+        Try
+            WComando = New MySqlCommand("delete from produto where id_produto = @id_produto and id_restaurante = @id_restaurante", WConexao)
+            WComando.Parameters.AddWithValue("@id_produto", txt_id_codigo.Text)
+            WComando.Parameters.AddWithValue("@id_restaurante", VCod_Empresa)
+            WComando.ExecuteNonQuery()
+        Finally
+            WConexao.Close()
+        End Try
 
         Limpar_Formulario_Produto()
     End Sub
@@ -357,6 +359,8 @@ Public Class frm_cad_produto
                 End If
             End If
         Next
+        ' From here a failed step stops the save, keeps the form as typed and says so (Falha_Gravacao).
+        On Error GoTo Falha_Gravacao
 
         If txt_descricao.Text = "" Then
             MsgBox("Informe a descrição do produto.", vbInformation, "Aviso.")
@@ -594,8 +598,11 @@ Public Class frm_cad_produto
 
         ' A completed save clears the form, including the generated code.
         Limpar_Formulario_Produto()
+        Exit Sub
 
-
+Falha_Gravacao:
+        WConexao.Close()
+        MsgBox("Houve um erro ao salvar o produto. Tente novamente em instantes.", vbCritical, "Erro")
     End Sub
     '
     Private Sub bt_pesquisar_Click(sender As Object, e As EventArgs) Handles bt_pesquisar.Click

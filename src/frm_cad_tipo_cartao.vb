@@ -55,18 +55,19 @@ Public Class frm_cad_tipo_cartao
                 Call Limpar_Tipos_Cartao()
             Else
                 WConexao.Open()
+                Try
+                    Dim WDeletar As String
+                    ' Rows are matched by description within the current restaurant, so every row with
+                    ' this exact text there is deleted.
+                    WDeletar = "delete from tp_cartao where id_restaurante = @id_restaurante and descricao_tp_cartao = @descricao_tp_cartao"
 
-                Dim WDeletar As String
-                ' Rows are matched by description within the current restaurant, so every row with
-                ' this exact text there is deleted.
-                WDeletar = "delete from tp_cartao where id_restaurante = @id_restaurante and descricao_tp_cartao = @descricao_tp_cartao"
-
-                WComando = New MySqlCommand(WDeletar, WConexao)
-                WComando.Parameters.AddWithValue("@id_restaurante", vCod_Empresa)
-                WComando.Parameters.AddWithValue("@descricao_tp_cartao", txt_descricao.Text)
-                WComando.ExecuteNonQuery()
-
-                WConexao.Close()
+                    WComando = New MySqlCommand(WDeletar, WConexao)
+                    WComando.Parameters.AddWithValue("@id_restaurante", vCod_Empresa)
+                    WComando.Parameters.AddWithValue("@descricao_tp_cartao", txt_descricao.Text)
+                    WComando.ExecuteNonQuery()
+                Finally
+                    WConexao.Close()
+                End Try
                 Call Limpar_Tipos_Cartao()
 
             End If
@@ -92,11 +93,14 @@ Public Class frm_cad_tipo_cartao
         If txt_descricao.Text <> "" Then
             sql = "insert into tp_cartao (id_restaurante,descricao_tp_cartao) values (@id_restaurante,@descricao_tp_cartao)"
             WConexao.Open()
-            WComando = New MySqlCommand(sql, WConexao)
-            WComando.Parameters.AddWithValue("@id_restaurante", vCod_Empresa)
-            WComando.Parameters.AddWithValue("@descricao_tp_cartao", txt_descricao.Text)
-            WComando.ExecuteNonQuery()
-            WConexao.Close()
+            Try
+                WComando = New MySqlCommand(sql, WConexao)
+                WComando.Parameters.AddWithValue("@id_restaurante", vCod_Empresa)
+                WComando.Parameters.AddWithValue("@descricao_tp_cartao", txt_descricao.Text)
+                WComando.ExecuteNonQuery()
+            Finally
+                WConexao.Close()
+            End Try
 
             Call Limpar_Tipos_Cartao()
         Else

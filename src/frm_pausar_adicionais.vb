@@ -16,6 +16,8 @@ Public Class frm_pausar_adicionais
         dbg_pesquisa.Rows.Clear()
 
         WConexao.Open()
+        ' A failed read closes the connection before the error goes on (Falha_Leitura).
+        On Error GoTo Falha_Leitura
         ' The search is a lower bound, not a contains match: it returns descriptions that sort at
         ' or after the typed text. Sorting by venda_pausada lists "N" rows before "S" rows.
         sql = "Select id_adicional, descricao_adicional, valor_adicional, venda_pausada from produto_adicional where descricao_adicional >= @pesquisa and id_restaurante = @id_restaurante order by venda_pausada,descricao_adicional"
@@ -47,7 +49,11 @@ Public Class frm_pausar_adicionais
                 dbg_pesquisa.Rows(row).DefaultCellStyle.ForeColor = Color.Red
             End If
         Next
+        Exit Sub
 
+Falha_Leitura:
+        WConexao.Close()
+        Throw Err.GetException()
     End Sub
 
     Private Sub bt_acao_Click(sender As Object, e As EventArgs) Handles bt_acao.Click
@@ -62,15 +68,18 @@ Public Class frm_pausar_adicionais
 
         sql = "update produto_adicional set venda_pausada = @venda_pausada where id_adicional = @id_adicional and id_restaurante = @id_restaurante"
         WConexao.Open()
-        WComando = New MySqlCommand(sql, WConexao)
-        WComando.Parameters.AddWithValue("@venda_pausada", vPausar)
-        WComando.Parameters.AddWithValue("@id_adicional", lbl_id_produto.Text)
-        ' This filter reads this form's lbl_cod_empresa, while the search reads frm_abertura's, so
-        ' both must hold the same code for the row to be updated.
-        WComando.Parameters.AddWithValue("@id_restaurante", lbl_cod_empresa.Text)
-        WComando.ExecuteNonQuery()
-        ' The shared connection must be closed here because Pesquisar_adicional opens it again.
-        WConexao.Close()
+        Try
+            WComando = New MySqlCommand(sql, WConexao)
+            WComando.Parameters.AddWithValue("@venda_pausada", vPausar)
+            WComando.Parameters.AddWithValue("@id_adicional", lbl_id_produto.Text)
+            ' This filter reads this form's lbl_cod_empresa, while the search reads frm_abertura's, so
+            ' both must hold the same code for the row to be updated.
+            WComando.Parameters.AddWithValue("@id_restaurante", lbl_cod_empresa.Text)
+            WComando.ExecuteNonQuery()
+        Finally
+            ' The shared connection must be closed here because Pesquisar_adicional opens it again.
+            WConexao.Close()
+        End Try
 
         'Aqui Limpa o nome e o ID do produto
         lbl_id_produto.Text = ""
@@ -100,10 +109,13 @@ Public Class frm_pausar_adicionais
             'Agora o "Venda_pausada" = N
             sql = "update produto_adicional set venda_pausada = 'N' where id_restaurante = @id_restaurante"
             WConexao.Open()
-            WComando = New MySqlCommand(sql, WConexao)
-            WComando.Parameters.AddWithValue("@id_restaurante", lbl_cod_empresa.Text)
-            WComando.ExecuteNonQuery()
-            WConexao.Close()
+            Try
+                WComando = New MySqlCommand(sql, WConexao)
+                WComando.Parameters.AddWithValue("@id_restaurante", lbl_cod_empresa.Text)
+                WComando.ExecuteNonQuery()
+            Finally
+                WConexao.Close()
+            End Try
 
             'Atualza o grid
             Pesquisar_adicional()
@@ -118,10 +130,13 @@ Public Class frm_pausar_adicionais
             ' Pauses every add-on of the restaurant, not only the rows listed in the grid.
             sql = "update produto_adicional set venda_pausada = 'S' where id_restaurante = @id_restaurante"
             WConexao.Open()
-            WComando = New MySqlCommand(sql, WConexao)
-            WComando.Parameters.AddWithValue("@id_restaurante", lbl_cod_empresa.Text)
-            WComando.ExecuteNonQuery()
-            WConexao.Close()
+            Try
+                WComando = New MySqlCommand(sql, WConexao)
+                WComando.Parameters.AddWithValue("@id_restaurante", lbl_cod_empresa.Text)
+                WComando.ExecuteNonQuery()
+            Finally
+                WConexao.Close()
+            End Try
 
             'Atualza o grid
             Pesquisar_adicional()

@@ -13,6 +13,8 @@ Public Class frm_pesq_avaliacao
         Dim tres As Integer
         Dim quatro As Integer
         Dim cinco As Integer
+        ' A failed query closes the connection before the error goes on (Falha_Consulta).
+        On Error GoTo Falha_Consulta
         sql = "Select data_emissao,nota,avaliacao from delivery_a where data_emissao >= @data_inicial and data_emissao <= @data_final AND id_restaurante = @id_restaurante and status_pedido = '5'"
         Dim cmd As MySqlCommand = New MySqlCommand(sql, WConexao)
         ' Only the date part of each picker is sent.
@@ -24,11 +26,12 @@ Public Class frm_pesq_avaliacao
         While mr.Read()
             On Error Resume Next
             Dim Row1 As String = mr.GetString(0)
-            Dim Row2 As String = mr.GetString(1)
-            Dim Row3 As String = mr.GetString(2)
-            ' Orders with a star score of zero stay out of the grid. The counts below go by the
-            ' exact text "1" to "5" instead.
-            If CDbl(Row2) > 0 Then
+            ' An empty (NULL) score or comment reads as "", so no row keeps the one before it.
+            Dim Row2 As String = mr(1).ToString
+            Dim Row3 As String = mr(2).ToString
+            ' Orders with a star score of zero or none stay out of the grid. The counts below go by
+            ' the exact text "1" to "5" instead.
+            If Val(Row2) > 0 Then
                 Dim values As String() = New String() {Row1, Row2, Row3}
                 dbg_pesquisa.Rows.Add(values)
             End If
@@ -54,6 +57,11 @@ Public Class frm_pesq_avaliacao
         lbl_cinco.Text = cinco
         ' The total is the sum of the five counts. For example, 2+0+1+3+4 gives 10.
         lbl_total.Text = uma + duas + tres + quatro + cinco
+        Exit Sub
+
+Falha_Consulta:
+        WConexao.Close()
+        Throw Err.GetException()
     End Sub
 
     ''' <summary>

@@ -30,21 +30,24 @@ Public Class frm_pesq_categoria_opcao
         ''CARREGANDO A TABELA NA GRID
         Me.dbg_pesquisa_categoria.Rows.Clear()
         WConexao.Open()
-        sql = "Select id_categoria, descricao_categoria from categoria_opcao where id_restaurante = @id_restaurante"
-        Dim cmd As New MySql.Data.MySqlClient.MySqlCommand(sql, WConexao)
-        ' Only categories of the restaurant whose code is shown on the opening screen are listed.
-        cmd.Parameters.AddWithValue("@id_restaurante", frm_abertura.lbl_cod_empresa.Text)
-        Dim dr As MySql.Data.MySqlClient.MySqlDataReader
-        dr = cmd.ExecuteReader
-        While dr.Read()
-            Dim s1 As String = dr.GetString(0)
-            Dim s2 As String = dr.GetString(1)
+        Try
+            sql = "Select id_categoria, descricao_categoria from categoria_opcao where id_restaurante = @id_restaurante"
+            Dim cmd As New MySql.Data.MySqlClient.MySqlCommand(sql, WConexao)
+            ' Only categories of the restaurant whose code is shown on the opening screen are listed.
+            cmd.Parameters.AddWithValue("@id_restaurante", frm_abertura.lbl_cod_empresa.Text)
+            Dim dr As MySql.Data.MySqlClient.MySqlDataReader
+            dr = cmd.ExecuteReader
+            While dr.Read()
+                Dim s1 As String = dr.GetString(0)
+                Dim s2 As String = dr.GetString(1)
 
-            Dim row As String() = New String() {s1, s2}
-            dbg_pesquisa_categoria.Rows.Add(row)
-        End While
-        dr.Close()
-        WConexao.Close()
+                Dim row As String() = New String() {s1, s2}
+                dbg_pesquisa_categoria.Rows.Add(row)
+            End While
+            dr.Close()
+        Finally
+            WConexao.Close()
+        End Try
 
     End Sub
 

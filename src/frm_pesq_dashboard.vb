@@ -84,10 +84,11 @@ Public Class frm_pesq_dashboard
     ''' </summary>
     Private Sub Mostrar_Grafico_Vendas_Ultimos_15_Dias()
         ' Consulta SQL para obter as vendas dos últimos 15 dias
-        Dim query As String = "SELECT DATE(data_emissao) AS data_emissao, SUM(valor_total) AS total FROM delivery_b WHERE data_emissao >= DATE(NOW()) - INTERVAL 15 DAY GROUP BY DATE(data_emissao) ORDER BY DATE(data_emissao)"
+        Dim query As String = "SELECT DATE(data_emissao) AS data_emissao, SUM(valor_total) AS total FROM delivery_b WHERE data_emissao >= DATE(NOW()) - INTERVAL 15 DAY AND id_restaurante = @wCod_Empresa GROUP BY DATE(data_emissao) ORDER BY DATE(data_emissao)"
 
         ' Cria o comando SQL
         Dim cmd As New MySqlCommand(query, WConexao)
+        cmd.Parameters.AddWithValue("@wCod_Empresa", vCod_Empresa)
 
         ' Cria um adaptador de dados
         Dim adp As New MySqlDataAdapter(cmd)
@@ -208,21 +209,22 @@ Public Class frm_pesq_dashboard
             Dim cmd As MySqlCommand = New MySqlCommand(query, WConexao)
             cmd.Parameters.AddWithValue("@wCod_Empresa", vCod_Empresa)
 
-            ' Execução do comando SQL
-            Dim dr As MySqlDataReader = cmd.ExecuteReader()
+            ' Execução do comando SQL; the reader is closed even when a row fails, so the chart
+            ' query that follows can run.
+            Using dr As MySqlDataReader = cmd.ExecuteReader()
 
-            ' Adiciona os dados ao DataGridView
-            While dr.Read()
-                Dim nomeProduto As String = dr.GetString(0)
-                ' SUM comes back as a decimal, and CStr on the Double drops trailing zeros, so
-                ' 3.00 shows as "3".
-                Dim quantidadeVendida As Double = dr.GetDecimal(1)
-                Dim row As String() = New String() {nomeProduto, CStr(quantidadeVendida)}
-                dbg_produtos_mais_vendidos.Rows.Add(row)
-            End While
+                ' Adiciona os dados ao DataGridView
+                While dr.Read()
+                    Dim nomeProduto As String = dr.GetString(0)
+                    ' SUM comes back as a decimal, and CStr on the Double drops trailing zeros, so
+                    ' 3.00 shows as "3".
+                    Dim quantidadeVendida As Double = dr.GetDecimal(1)
+                    Dim row As String() = New String() {nomeProduto, CStr(quantidadeVendida)}
+                    dbg_produtos_mais_vendidos.Rows.Add(row)
+                End While
 
-            ' Fecha o leitor de dados
-            dr.Close()
+                ' Fecha o leitor de dados
+            End Using
 
         Catch ex As Exception
             MsgBox("Erro. Tente novamente mais tarde." & ex.Message)

@@ -28,21 +28,24 @@ Public Class frm_pesq_familia
         ''CARREGANDO A TABELA NA GRID
         Me.dbg_pesquisa_familia.Rows.Clear()
         WConexao.Open()
-        sql = "Select id_familia, descricao_familia from familia where id_restaurante = @id_restaurante"
-        Dim cmd As New MySql.Data.MySqlClient.MySqlCommand(sql, WConexao)
-        ' Same restaurant code as frm_cad_familia uses.
-        cmd.Parameters.AddWithValue("@id_restaurante", frm_abertura.lbl_cod_empresa.Text)
-        Dim dr As MySql.Data.MySqlClient.MySqlDataReader
-        dr = cmd.ExecuteReader
-        While dr.Read()
-            Dim s1 As String = dr.GetString(0)
-            Dim s2 As String = dr.GetString(1)
+        Try
+            sql = "Select id_familia, descricao_familia from familia where id_restaurante = @id_restaurante"
+            Dim cmd As New MySql.Data.MySqlClient.MySqlCommand(sql, WConexao)
+            ' Same restaurant code as frm_cad_familia uses.
+            cmd.Parameters.AddWithValue("@id_restaurante", frm_abertura.lbl_cod_empresa.Text)
+            Dim dr As MySql.Data.MySqlClient.MySqlDataReader
+            dr = cmd.ExecuteReader
+            While dr.Read()
+                Dim s1 As String = dr.GetString(0)
+                Dim s2 As String = dr.GetString(1)
 
-            Dim row As String() = New String() {s1, s2}
-            dbg_pesquisa_familia.Rows.Add(row)
-        End While
-        dr.Close()
-        WConexao.Close()
+                Dim row As String() = New String() {s1, s2}
+                dbg_pesquisa_familia.Rows.Add(row)
+            End While
+            dr.Close()
+        Finally
+            WConexao.Close()
+        End Try
 
     End Sub
 

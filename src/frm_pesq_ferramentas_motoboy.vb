@@ -29,16 +29,19 @@ Public Class frm_pesq_ferramentas_motoboy
         ' Rows.Add appends, so the grid is emptied first.
         dbg_pesquisa.Rows.Clear()
         WConexao.Open()
-        sql = "Select chave_unica, endereco, valor_taxa_bruta, valor_taxa_motoboy, date_format(data, '%d/%m/%Y'), time_format(hora, '%H:%i') from chamar_motoboy where id_restaurante = @id_restaurante order by data desc, hora desc"
-        Dim cmd As New MySqlCommand(sql, WConexao)
-        cmd.Parameters.AddWithValue("@id_restaurante", vCod_Empresa)
-        Dim dr As MySqlDataReader = cmd.ExecuteReader
-        While dr.Read()
-            Dim row As String() = New String() {dr.GetString(0), dr.GetString(1), Format(dr.GetDecimal(2), "#0.00"), Format(dr.GetDecimal(3), "#0.00"), dr.GetString(4), dr.GetString(5)}
-            dbg_pesquisa.Rows.Add(row)
-        End While
-        dr.Close()
-        WConexao.Close()
+        Try
+            sql = "Select chave_unica, endereco, valor_taxa_bruta, valor_taxa_motoboy, date_format(data, '%d/%m/%Y'), time_format(hora, '%H:%i') from chamar_motoboy where id_restaurante = @id_restaurante order by data desc, hora desc"
+            Dim cmd As New MySqlCommand(sql, WConexao)
+            cmd.Parameters.AddWithValue("@id_restaurante", vCod_Empresa)
+            Dim dr As MySqlDataReader = cmd.ExecuteReader
+            While dr.Read()
+                Dim row As String() = New String() {dr.GetString(0), dr.GetString(1), Format(dr.GetDecimal(2), "#0.00"), Format(dr.GetDecimal(3), "#0.00"), dr.GetString(4), dr.GetString(5)}
+                dbg_pesquisa.Rows.Add(row)
+            End While
+            dr.Close()
+        Finally
+            WConexao.Close()
+        End Try
 
     End Sub
 

@@ -33,40 +33,42 @@ Public Class frm_pesq_meus_clientes
         ' The shared connection is opened here and closed after the reader, so it must already be
         ' closed when a search starts.
         WConexao.Open()
+        Try
+            sql = "Select telefone_cliente,nome_cliente,data_Ultimo_pedido,valor_ultimo_pedido,valor_total_pedido,qtde_pedidos from meus_pedidos where data_ultimo_pedido >= @data_inicial and data_ultimo_pedido <= @data_final and nome_cliente >= @nome_inicial and nome_cliente<= @nome_final and id_restaurante = @id_restaurante"
+            Dim mycommand As MySqlCommand = New MySqlCommand(sql, WConexao)
+            ' Dates go as "yyyy-MM-dd" text, dropping the picker's time; both ends are inclusive.
+            mycommand.Parameters.AddWithValue("@data_inicial", Format(dt_data_inicial.Value, "yyyy-MM-dd"))
+            mycommand.Parameters.AddWithValue("@data_final", Format(dt_data_final.Value, "yyyy-MM-dd"))
+            mycommand.Parameters.AddWithValue("@nome_inicial", txt_nome_inicial.Text)
+            mycommand.Parameters.AddWithValue("@nome_final", txt_nome_final.Text)
+            mycommand.Parameters.AddWithValue("@id_restaurante", vCod_Empresa)
+            Dim myreader As MySqlDataReader
+            myreader = mycommand.ExecuteReader
 
-        sql = "Select telefone_cliente,nome_cliente,data_Ultimo_pedido,valor_ultimo_pedido,valor_total_pedido,qtde_pedidos from meus_pedidos where data_ultimo_pedido >= @data_inicial and data_ultimo_pedido <= @data_final and nome_cliente >= @nome_inicial and nome_cliente<= @nome_final and id_restaurante = @id_restaurante"
-        Dim mycommand As MySqlCommand = New MySqlCommand(sql, WConexao)
-        ' Dates go as "yyyy-MM-dd" text, dropping the picker's time; both ends are inclusive.
-        mycommand.Parameters.AddWithValue("@data_inicial", Format(dt_data_inicial.Value, "yyyy-MM-dd"))
-        mycommand.Parameters.AddWithValue("@data_final", Format(dt_data_final.Value, "yyyy-MM-dd"))
-        mycommand.Parameters.AddWithValue("@nome_inicial", txt_nome_inicial.Text)
-        mycommand.Parameters.AddWithValue("@nome_final", txt_nome_final.Text)
-        mycommand.Parameters.AddWithValue("@id_restaurante", vCod_Empresa)
-        Dim myreader As MySqlDataReader
-        myreader = mycommand.ExecuteReader
 
+            Do While myreader.Read
+                Telefone_cliente = myreader.GetString(0)
+                Nome_cliente = myreader.GetString(1)
+                data_ult_compra = myreader.GetString(2)
+                ' The string is converted implicitly to Decimal using the current culture.
+                valor_ultima_compra = myreader.GetString(3)
+                valor_total_pedido = myreader.GetString(4)
+                qtde_pedido = myreader.GetString(5)
 
-        Do While myreader.Read
-            Telefone_cliente = myreader.GetString(0)
-            Nome_cliente = myreader.GetString(1)
-            data_ult_compra = myreader.GetString(2)
-            ' The string is converted implicitly to Decimal using the current culture.
-            valor_ultima_compra = myreader.GetString(3)
-            valor_total_pedido = myreader.GetString(4)
-            qtde_pedido = myreader.GetString(5)
+                ' Values must follow the designer's column order.
+                Dim row As String() = New String() {Telefone_cliente, Nome_cliente, data_ult_compra, valor_ultima_compra.ToString("c"), valor_total_pedido.ToString("c"), qtde_pedido}
+                dbg_pesquisa.Rows.Add(row)
 
-            ' Values must follow the designer's column order.
-            Dim row As String() = New String() {Telefone_cliente, Nome_cliente, data_ult_compra, valor_ultima_compra.ToString("c"), valor_total_pedido.ToString("c"), qtde_pedido}
-            dbg_pesquisa.Rows.Add(row)
+                ' The running total is kept only as label text and reparsed with CDbl on every row, so
+                ' it depends on the reset to "0,00" above; e.g. 0 + 12.5 shows "12,50" under a
+                ' comma-decimal culture.
+                lbl_total.Text = Format(CDbl(lbl_total.Text) + valor_total_pedido, "#.00")
+            Loop
 
-            ' The running total is kept only as label text and reparsed with CDbl on every row, so
-            ' it depends on the reset to "0,00" above; e.g. 0 + 12.5 shows "12,50" under a
-            ' comma-decimal culture.
-            lbl_total.Text = Format(CDbl(lbl_total.Text) + valor_total_pedido, "#.00")
-        Loop
-
-        myreader.Close()
-        WConexao.Close()
+            myreader.Close()
+        Finally
+            WConexao.Close()
+        End Try
 
     End Sub
 

@@ -46,33 +46,37 @@ Public Class frm_pesq_minhas_promocoes
         ' Clearing first keeps repeated searches from piling up duplicate rows.
         dbg_pesquisa.Rows.Clear()
         WConexao.Open()
-        'seleciona a Promoção da interface da tabela Promoção
-        sql = "Select data_solicitacao,id_produto,nome_produto,valor_original,valor_promocao,aprovado,data_validade,status from promocao where id_restaurante = @id_restaurante"
-        Dim ComandoSQL = New MySqlCommand(sql, WConexao)
-        ' Only promotions of the restaurant in vCod_Empresa are listed.
-        ComandoSQL.Parameters.AddWithValue("@id_restaurante", vCod_Empresa)
-        Dim Resultado As MySqlDataReader
-        Resultado = ComandoSQL.ExecuteReader
-        Do While Resultado.Read()
-            sql_cod = Resultado.GetString(0)
-            Dim id_produto As String = Resultado.GetString(1)
-            Dim nome_produto As String = Resultado.GetString(2)
-            ' Prices are parsed and then shown as currency using the current culture.
-            Dim valor_original As Decimal = CDec(Resultado.GetString(3))
-            Dim valor_promocao As Decimal = CDec(Resultado.GetString(4))
-            Dim aprovado As String = Resultado.GetString(5)
-            Dim data_validade As String = Resultado.GetString(6)
+        Try
+            'seleciona a Promoção da interface da tabela Promoção
+            sql = "Select data_solicitacao,id_produto,nome_produto,valor_original,valor_promocao,aprovado,data_validade,status from promocao where id_restaurante = @id_restaurante"
+            Dim ComandoSQL = New MySqlCommand(sql, WConexao)
+            ' Only promotions of the restaurant in vCod_Empresa are listed.
+            ComandoSQL.Parameters.AddWithValue("@id_restaurante", vCod_Empresa)
+            Dim Resultado As MySqlDataReader
+            Resultado = ComandoSQL.ExecuteReader
+            Do While Resultado.Read()
+                sql_cod = Resultado.GetString(0)
+                Dim id_produto As String = Resultado.GetString(1)
+                Dim nome_produto As String = Resultado.GetString(2)
+                ' Prices are parsed and then shown as currency using the current culture.
+                Dim valor_original As Decimal = CDec(Resultado.GetString(3))
+                Dim valor_promocao As Decimal = CDec(Resultado.GetString(4))
+                Dim aprovado As String = Resultado.GetString(5)
+                Dim data_validade As String = Resultado.GetString(6)
+                Dim status As String = Resultado.GetString(7)
 
-            ' Seven values fill the grid's first seven columns in order, so this order must match
-            ' the designer's column order.
-            Dim linha() As String = {sql_cod, id_produto, nome_produto, valor_original.ToString("c"), valor_promocao.ToString("c"), aprovado, data_validade}
+                ' Eight values fill the grid's eight columns in order, so this order must match the
+                ' designer's column order.
+                Dim linha() As String = {sql_cod, id_produto, nome_produto, valor_original.ToString("c"), valor_promocao.ToString("c"), aprovado, data_validade, status}
 
-            dbg_pesquisa.Rows.Add(linha)
+                dbg_pesquisa.Rows.Add(linha)
 
-        Loop
+            Loop
 
-        Resultado.Close()
-        WConexao.Close()
+            Resultado.Close()
+        Finally
+            WConexao.Close()
+        End Try
     End Sub
 
 

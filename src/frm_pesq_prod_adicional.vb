@@ -28,22 +28,25 @@ Public Class frm_pesq_prod_adicional
         ''CARREGANDO A TABELA NA GRID
         Me.dbg_pesquisa_adicional.Rows.Clear()
         WConexao.Open()
-        ' produto_adicional holds one row per add-on code per category, so each code is listed once.
-        sql = "Select distinct id_adicional, descricao_adicional from produto_adicional where id_restaurante = @id_restaurante order by id_adicional"
-        Dim cmd As New MySql.Data.MySqlClient.MySqlCommand(sql, WConexao)
-        ' Same restaurant code as frm_cad_adicional.Pesquisar_Adicional uses.
-        cmd.Parameters.AddWithValue("@id_restaurante", vCod_Empresa)
-        Dim dr As MySql.Data.MySqlClient.MySqlDataReader
-        dr = cmd.ExecuteReader
-        While dr.Read()
-            Dim s1 As String = dr.GetString(0)
-            Dim s2 As String = dr.GetString(1)
+        Try
+            ' produto_adicional holds one row per add-on code per category, so each code is listed once.
+            sql = "Select distinct id_adicional, descricao_adicional from produto_adicional where id_restaurante = @id_restaurante order by id_adicional"
+            Dim cmd As New MySql.Data.MySqlClient.MySqlCommand(sql, WConexao)
+            ' Same restaurant code as frm_cad_adicional.Pesquisar_Adicional uses.
+            cmd.Parameters.AddWithValue("@id_restaurante", vCod_Empresa)
+            Dim dr As MySql.Data.MySqlClient.MySqlDataReader
+            dr = cmd.ExecuteReader
+            While dr.Read()
+                Dim s1 As String = dr.GetString(0)
+                Dim s2 As String = dr.GetString(1)
 
-            Dim row As String() = New String() {s1, s2}
-            dbg_pesquisa_adicional.Rows.Add(row)
-        End While
-        dr.Close()
-        WConexao.Close()
+                Dim row As String() = New String() {s1, s2}
+                dbg_pesquisa_adicional.Rows.Add(row)
+            End While
+            dr.Close()
+        Finally
+            WConexao.Close()
+        End Try
 
     End Sub
 

@@ -10,40 +10,40 @@ Public Class frm_pesq_prod_welriza
         ' The shared connection is opened here and closed at the end of the search, so it must be
         ' closed whenever this runs.
         WConexao.Open()
-
-        ' Matches every name that sorts at or after the typed text, not only names starting with
-        ' it; an empty box lists all products of the current restaurant.
-        sql = ("Select id_produto,nome_produto,valor_produto,valor_produto_link,venda_pausada_produto from produto where nome_produto >= @nome_produto and id_restaurante = @id_restaurante order by nome_produto")
-        Dim oCmd As New MySqlCommand(sql, WConexao)
-        oCmd.Parameters.AddWithValue("@nome_produto", txt_pesquisa_produto.Text)
-        oCmd.Parameters.AddWithValue("@id_restaurante", frm_abertura.lbl_cod_empresa.Text)
-        Dim oReader As MySqlDataReader = oCmd.ExecuteReader()
-
-        ' Variáveis que receberão os valores
-
-        Dim vPrdProduto As String
-
-        While oReader.Read()
+        Try
+            ' Matches every name that sorts at or after the typed text, not only names starting with
+            ' it; an empty box lists all products of the current restaurant.
+            sql = ("Select id_produto,nome_produto,valor_produto,valor_produto_link,venda_pausada_produto from produto where nome_produto >= @nome_produto and id_restaurante = @id_restaurante order by nome_produto")
+            Dim oCmd As New MySqlCommand(sql, WConexao)
+            oCmd.Parameters.AddWithValue("@nome_produto", txt_pesquisa_produto.Text)
+            oCmd.Parameters.AddWithValue("@id_restaurante", frm_abertura.lbl_cod_empresa.Text)
+            Dim oReader As MySqlDataReader = oCmd.ExecuteReader()
 
             ' Variáveis que receberão os valores
-            vPrdProduto = oReader.GetString(0)
-            Dim vPrdIndicador = oReader.GetString(1)
 
-            Dim vValor_produto As Decimal = oReader.GetString(2)
-            Dim vValor_link As Decimal = oReader.GetString(3)
+            Dim vPrdProduto As String
 
-            Dim vVenda_Pausada = oReader.GetString(4)
+            While oReader.Read()
 
-            ' The array order must follow the grid columns; the column named NCM holds the paused
-            ' flag.
-            Dim row As String() = New String() {vPrdProduto, vPrdIndicador, vValor_produto.ToString("c"), vValor_link.ToString("c"), vVenda_Pausada}
-            dbg_pesq_produto.Rows.Add(row)
-        End While
+                ' Variáveis que receberão os valores
+                vPrdProduto = oReader.GetString(0)
+                Dim vPrdIndicador = oReader.GetString(1)
 
-        oReader.Close()
+                Dim vValor_produto As Decimal = oReader.GetString(2)
+                Dim vValor_link As Decimal = oReader.GetString(3)
 
+                Dim vVenda_Pausada = oReader.GetString(4)
 
-        WConexao.Close()
+                ' The array order must follow the grid columns; the column named NCM holds the paused
+                ' flag.
+                Dim row As String() = New String() {vPrdProduto, vPrdIndicador, vValor_produto.ToString("c"), vValor_link.ToString("c"), vVenda_Pausada}
+                dbg_pesq_produto.Rows.Add(row)
+            End While
+
+            oReader.Close()
+        Finally
+            WConexao.Close()
+        End Try
     End Sub
 
     Private Sub bt_sair_Click(sender As Object, e As EventArgs)
@@ -96,10 +96,13 @@ Public Class frm_pesq_prod_welriza
 
     Private Sub Rotina_Salvar()
 
-        On Error Resume Next
+        ' A price that can't be read or written stops the save, closes the connection and says so.
+        On Error GoTo Falha_Gravacao
 
         WConexao.Open()
         For i As Integer = 0 To dbg_pesq_produto.RowCount - 1 Step +1
+            ' The grid's blank last row, for a new line, holds no product.
+            If dbg_pesq_produto.Rows(i).IsNewRow Then Exit For
             ' Every grid row is written back, edited or not, and the restaurant filter keeps the
             ' update to products of the logged-in restaurant.
             sql = "update produto set " & "valor_produto = @valor_produto, " & "valor_produto_link = @valor_produto_link where id_produto = @id_produto and id_restaurante = @id_restaurante"
@@ -113,6 +116,11 @@ Public Class frm_pesq_prod_welriza
         Next
         WConexao.Close()
         MsgBox("Gravação efetuada com sucesso.", vbInformation, "Informação.")
+        Exit Sub
+
+Falha_Gravacao:
+        WConexao.Close()
+        MsgBox("Houve um erro ao gravar os preços. Tente novamente em instantes.", vbCritical, "Erro")
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click

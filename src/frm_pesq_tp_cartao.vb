@@ -19,24 +19,27 @@ Public Class frm_pesq_tp_cartao
         dbg_pesquisa_familia.Rows.Clear()
 
         WConexao.Open()
-        sql = "Select descricao_tp_cartao from tp_cartao where id_restaurante = @id_restaurante"
-        Dim cmd = New MySql.Data.MySqlClient.MySqlCommand(sql, WConexao)
-        ' Only card types of the current restaurant are listed.
-        cmd.Parameters.AddWithValue("@id_restaurante", vCod_Empresa)
-        Dim Read As MySql.Data.MySqlClient.MySqlDataReader
+        Try
+            sql = "Select descricao_tp_cartao from tp_cartao where id_restaurante = @id_restaurante"
+            Dim cmd = New MySql.Data.MySqlClient.MySqlCommand(sql, WConexao)
+            ' Only card types of the current restaurant are listed.
+            cmd.Parameters.AddWithValue("@id_restaurante", vCod_Empresa)
+            Dim Read As MySql.Data.MySqlClient.MySqlDataReader
 
-        Read = cmd.ExecuteReader
-        Dim Ds As String
-        Dim output() As String
+            Read = cmd.ExecuteReader
+            Dim Ds As String
+            Dim output() As String
 
-        Do While Read.Read
-            Ds = Read.GetString(0)
-            output = New String() {Ds}
-            dbg_pesquisa_familia.Rows.Add(output)
-        Loop
-        ' The reader is closed before the shared connection it uses.
-        Read.Close()
-        WConexao.Close()
+            Do While Read.Read
+                Ds = Read.GetString(0)
+                output = New String() {Ds}
+                dbg_pesquisa_familia.Rows.Add(output)
+            Loop
+            ' The reader is closed before the shared connection it uses.
+            Read.Close()
+        Finally
+            WConexao.Close()
+        End Try
 
 
     End Sub

@@ -44,72 +44,73 @@ Public Class frm_pesq_venda_welriza
         Dim total_cartao As Double
         Dim total_online As Double
         Dim total_credito As Double
+        Try
+            'ler a tabela delivery_a
+            Dim cmd As New MySqlCommand(sql, WConexao)
+            ' The time is dropped and both bounds are inclusive, so an initial and final date on the
+            ' same day search that single day.
+            cmd.Parameters.AddWithValue("@data_inicial", Format(dt_data_inicial.Value, "yyyy/MM/dd"))
+            cmd.Parameters.AddWithValue("@data_final", Format(dt_data_final.Value, "yyyy/MM/dd"))
+            ' The restaurant id is read from a label on frm_abertura, so that form must already hold
+            ' the company code.
+            cmd.Parameters.AddWithValue("@id_restaurante", frm_abertura.lbl_cod_empresa.Text)
+            ' The combo text is compared as typed, so its default "evrevo", which is not one of the
+            ' listed items, is also sent as an origin.
+            cmd.Parameters.AddWithValue("@origem_pedido", cmb_origem_venda.Text)
+            Dim reader As MySqlDataReader = cmd.ExecuteReader
 
-        'ler a tabela delivery_a
-        Dim cmd As New MySqlCommand(sql, WConexao)
-        ' The time is dropped and both bounds are inclusive, so an initial and final date on the
-        ' same day search that single day.
-        cmd.Parameters.AddWithValue("@data_inicial", Format(dt_data_inicial.Value, "yyyy/MM/dd"))
-        cmd.Parameters.AddWithValue("@data_final", Format(dt_data_final.Value, "yyyy/MM/dd"))
-        ' The restaurant id is read from a label on frm_abertura, so that form must already hold
-        ' the company code.
-        cmd.Parameters.AddWithValue("@id_restaurante", frm_abertura.lbl_cod_empresa.Text)
-        ' The combo text is compared as typed, so its default "evrevo", which is not one of the
-        ' listed items, is also sent as an origin.
-        cmd.Parameters.AddWithValue("@origem_pedido", cmb_origem_venda.Text)
-        Dim reader As MySqlDataReader = cmd.ExecuteReader
+            'fazer a leitura do que vem do banco de dados 
+            Do While reader.Read
 
-        'fazer a leitura do que vem do banco de dados 
-        Do While reader.Read
+                'definir o que é cada campo do banco
+                Dim data As String = reader.GetString(0)
+                Dim cliente As String = reader.GetString(1)
+                ' Each value is read as text and converted implicitly to Decimal, so the stored text
+                ' must parse under the current culture.
+                Dim subtotal As Decimal = reader.GetString(2)
+                Dim taxa_entrega As Decimal = reader.GetString(3)
+                Dim total As Decimal = reader.GetString(4)
+                Dim vlr_liquido As Decimal = reader.GetString(5)
+                Dim status_pagamento As String = reader.GetString(6)
+                Dim cod As String = reader.GetString(7)
 
-            'definir o que é cada campo do banco
-            Dim data As String = reader.GetString(0)
-            Dim cliente As String = reader.GetString(1)
-            ' Each value is read as text and converted implicitly to Decimal, so the stored text
-            ' must parse under the current culture.
-            Dim subtotal As Decimal = reader.GetString(2)
-            Dim taxa_entrega As Decimal = reader.GetString(3)
-            Dim total As Decimal = reader.GetString(4)
-            Dim vlr_liquido As Decimal = reader.GetString(5)
-            Dim status_pagamento As String = reader.GetString(6)
-            Dim cod As String = reader.GetString(7)
+                'mandar pro gradeview o que o banco tras
+                Dim row As String() = New String() {data, cliente, subtotal.ToString("c"), taxa_entrega.ToString("c"), total.ToString("c"), vlr_liquido.ToString("c"), status_pagamento, cod.ToString}
 
-            'mandar pro gradeview o que o banco tras
-            Dim row As String() = New String() {data, cliente, subtotal.ToString("c"), taxa_entrega.ToString("c"), total.ToString("c"), vlr_liquido.ToString("c"), status_pagamento, cod.ToString}
+                dbg_pesquisa.Rows.Add(row)
 
-            dbg_pesquisa.Rows.Add(row)
+                'preencher a variavel de totais com o total de cada pessoa 
+                total_subtotal = total_subtotal + subtotal
+                total_taxa_entrega = total_taxa_entrega + taxa_entrega
+                total_vl_total = total_vl_total + total
+                ' Column 5 is subtotal_pedido selected a second time, so the net total is 94% of the
+                ' subtotal while the grid shows it undiscounted; a subtotal of 50,00 adds 47,00.
+                total_vl_liquido = total_vl_liquido + (vlr_liquido * 0.94)
 
-            'preencher a variavel de totais com o total de cada pessoa 
-            total_subtotal = total_subtotal + subtotal
-            total_taxa_entrega = total_taxa_entrega + taxa_entrega
-            total_vl_total = total_vl_total + total
-            ' Column 5 is subtotal_pedido selected a second time, so the net total is 94% of the
-            ' subtotal while the grid shows it undiscounted; a subtotal of 50,00 adds 47,00.
-            total_vl_liquido = total_vl_liquido + (vlr_liquido * 0.94)
+                'verifica a forma de pagamneto para colocar no seu role no lable de total por formas de pagamenteo
+                If status_pagamento = "0" Then
 
-            'verifica a forma de pagamneto para colocar no seu role no lable de total por formas de pagamenteo
-            If status_pagamento = "0" Then
+                    total_dinheiro = total_dinheiro + total
 
-                total_dinheiro = total_dinheiro + total
+                ElseIf status_pagamento = "1" Then
 
-            ElseIf status_pagamento = "1" Then
+                    total_cartao = total_cartao + total
 
-                total_cartao = total_cartao + total
+                ElseIf status_pagamento = "2" Then
 
-            ElseIf status_pagamento = "2" Then
+                    total_online = total_online + total
 
-                total_online = total_online + total
-
-            End If
+                End If
 
 
-        Loop
+            Loop
 
-        'fechar a leitura do banco de dados
-        reader.Close()
-
-        'fechar a conexao
-        WConexao.Close()
+            'fechar a leitura do banco de dados
+            reader.Close()
+        Finally
+            'fechar a conexao
+            WConexao.Close()
+        End Try
 
         ' "#0.00" has no thousands separator, unlike the currency format used in the grid rows.
         lbl_sub_total_k.Text = Format(total_subtotal, "#0.00")
@@ -120,7 +121,8 @@ Public Class frm_pesq_venda_welriza
         lbl_total_cartao.Text = Format(total_cartao, "#0.00")
         lbl_total_online.Text = Format(total_online, "#0.00")
         lbl_credito_usado.Text = Format(total_credito, "#0.00")
-        lbl_seis_porcento.Text = "0,00"
+        ' The six percent taken off the net total, so the net total and this add up to the subtotal.
+        lbl_seis_porcento.Text = Format(total_subtotal - total_vl_liquido, "#0.00")
 
     End Sub
     Private Sub bt_limpar_Click(sender As Object, e As EventArgs) Handles bt_limpar.Click

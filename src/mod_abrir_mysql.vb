@@ -144,7 +144,7 @@ L0:
             ' attempt's message.
             MyConex.MensConex = "Conectado com Sucesso ao Server: MySQL  Banco :" & MyConex.Banco & "  No HOST : " & MyConex.Host
         Else
-            MyConex.bConex = 0
+            MyConex.bConex1 = 0
             Conexao_Mysql1 = 0
             MyConex.MensConex = "Falha Conectar ao Server: MySQL  Banco :" & MyConex.Banco & "  No HOST : " & MyConex.Host
         End If
@@ -152,7 +152,7 @@ L0:
         Exit Function
 
 L0:
-        MyConex.bConex = 0
+        MyConex.bConex1 = 0
         Conexao_Mysql1 = 0
         MyConex.MensConex = "Falha Conectar ao Server: MySQL  Banco :" & MyConex.Banco & "  No HOST : " & MyConex.Host
 
@@ -185,7 +185,7 @@ L0:
             Conexao_MysqlK = True
             MyConex.MensConex = "Conectado com Sucesso ao Server: MySQL  Banco :" & MyConex.Banco & "  No HOST : " & MyConex.Host
         Else
-            MyConex.bConex = 0
+            MyConex.bConexK = 0
             Conexao_MysqlK = 0
             MyConex.MensConex = "Falha Conectar ao Server: MySQL  Banco :" & MyConex.Banco & "  No HOST : " & MyConex.Host
         End If
@@ -193,7 +193,7 @@ L0:
         Exit Function
 
 L0:
-        MyConex.bConex = 0
+        MyConex.bConexK = 0
         Conexao_MysqlK = 0
         MyConex.MensConex = "Falha Conectar ao Server: MySQL  Banco :" & MyConex.Banco & "  No HOST : " & MyConex.Host
 
@@ -226,7 +226,7 @@ L0:
             Conexao_MysqlKL = True
             MyConex.MensConex = "Conectado com Sucesso ao Server: MySQL  Banco :" & MyConex.Banco & "  No HOST : " & MyConex.Host
         Else
-            MyConex.bConex = 0
+            MyConex.bConexKl = 0
             Conexao_MysqlKL = 0
             MyConex.MensConex = "Falha Conectar ao Server: MySQL  Banco :" & MyConex.Banco & "  No HOST : " & MyConex.Host
         End If
@@ -234,7 +234,7 @@ L0:
         Exit Function
 
 L0:
-        MyConex.bConex = 0
+        MyConex.bConexKl = 0
         Conexao_MysqlKL = 0
         MyConex.MensConex = "Falha Conectar ao Server: MySQL  Banco :" & MyConex.Banco & "  No HOST : " & MyConex.Host
 

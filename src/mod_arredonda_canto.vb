@@ -26,6 +26,9 @@ Module mod_arredonda_canto
 
         ' Define a região do Panel como o caminho arredondado
         panel.Region = New Region(graphicsPath)
+        ' The Region keeps its own copy of the path, so neither is needed after this.
+        graphicsPath.Dispose()
+        backgroundColor.Dispose()
     End Sub
 
 End Module

@@ -32,13 +32,16 @@ Module mod_nova_conexao
 
     ''' <summary>
     ''' WConexao must already be assigned. The text comes from mod_variavel.wInstSql. If the
-    ''' statement throws, Close is skipped.
+    ''' statement throws, the connection is closed and the error goes on to the caller.
     ''' </summary>
     Sub Rotina_IAE_Evrevo()
         WConexao.Open()
-        WComando = New MySqlCommand(mod_variavel.wInstSql, WConexao)
-        WComando.ExecuteNonQuery()
-        WConexao.Close()
+        Try
+            WComando = New MySqlCommand(mod_variavel.wInstSql, WConexao)
+            WComando.ExecuteNonQuery()
+        Finally
+            WConexao.Close()
+        End Try
 
 
     End Sub
@@ -47,8 +50,11 @@ Module mod_nova_conexao
     ''' </summary>
     Sub Rotina_IAE_Local()
         wConexaoLocal.Open()
-        wComandoLocal = New MySqlCommand(mod_variavel.wInstSql, wConexaoLocal)
-        wComandoLocal.ExecuteNonQuery()
-        wConexaoLocal.Close()
+        Try
+            wComandoLocal = New MySqlCommand(mod_variavel.wInstSql, wConexaoLocal)
+            wComandoLocal.ExecuteNonQuery()
+        Finally
+            wConexaoLocal.Close()
+        End Try
     End Sub
 End Module

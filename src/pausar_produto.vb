@@ -14,6 +14,8 @@ Public Class pausar_produto
         dbg_pesquisa.Rows.Clear()
 
         WConexao.Open()
+        ' A failed read closes the connection before the error goes on (Falha_Leitura).
+        On Error GoTo Falha_Leitura
         ' Same lower-bound search as frm_pausar_adicionais; released ("N") rows come first.
         sql = "Select id_produto, nome_produto, valor_produto, venda_pausada_produto from produto where nome_produto >= @pesquisa and id_restaurante = @id_restaurante order by venda_pausada_produto,nome_produto"
         Dim reader As MySqlCommand = New MySqlCommand(sql, WConexao)
@@ -44,7 +46,11 @@ Public Class pausar_produto
                 dbg_pesquisa.Rows(row).DefaultCellStyle.ForeColor = Color.Red
             End If
         Next
+        Exit Sub
 
+Falha_Leitura:
+        WConexao.Close()
+        Throw Err.GetException()
     End Sub
 
     Private Sub bt_acao_Click(sender As Object, e As EventArgs) Handles bt_acao.Click
@@ -57,12 +63,15 @@ Public Class pausar_produto
 
         sql = "update produto set venda_pausada_produto = @venda_pausada_produto where id_produto = @id_produto and id_restaurante = @id_restaurante"
         WConexao.Open()
-        WComando = New MySqlCommand(sql, WConexao)
-        WComando.Parameters.AddWithValue("@venda_pausada_produto", vPausar)
-        WComando.Parameters.AddWithValue("@id_produto", lbl_id_produto.Text)
-        WComando.Parameters.AddWithValue("@id_restaurante", lbl_cod_empresa.Text)
-        WComando.ExecuteNonQuery()
-        WConexao.Close()
+        Try
+            WComando = New MySqlCommand(sql, WConexao)
+            WComando.Parameters.AddWithValue("@venda_pausada_produto", vPausar)
+            WComando.Parameters.AddWithValue("@id_produto", lbl_id_produto.Text)
+            WComando.Parameters.AddWithValue("@id_restaurante", lbl_cod_empresa.Text)
+            WComando.ExecuteNonQuery()
+        Finally
+            WConexao.Close()
+        End Try
 
         'Aqui Limpa o nome e o ID do produto
         lbl_id_produto.Text = ""
@@ -91,10 +100,13 @@ Public Class pausar_produto
 
             sql = "update produto set venda_pausada_produto = 'N' where id_restaurante = @id_restaurante"
             WConexao.Open()
-            WComando = New MySqlCommand(sql, WConexao)
-            WComando.Parameters.AddWithValue("@id_restaurante", lbl_cod_empresa.Text)
-            WComando.ExecuteNonQuery()
-            WConexao.Close()
+            Try
+                WComando = New MySqlCommand(sql, WConexao)
+                WComando.Parameters.AddWithValue("@id_restaurante", lbl_cod_empresa.Text)
+                WComando.ExecuteNonQuery()
+            Finally
+                WConexao.Close()
+            End Try
 
             'Atualza o grid
             Pesquisar_produto()
@@ -108,10 +120,13 @@ Public Class pausar_produto
 
             sql = "update produto set venda_pausada_produto = 'S' where id_restaurante = @id_restaurante"
             WConexao.Open()
-            WComando = New MySqlCommand(sql, WConexao)
-            WComando.Parameters.AddWithValue("@id_restaurante", lbl_cod_empresa.Text)
-            WComando.ExecuteNonQuery()
-            WConexao.Close()
+            Try
+                WComando = New MySqlCommand(sql, WConexao)
+                WComando.Parameters.AddWithValue("@id_restaurante", lbl_cod_empresa.Text)
+                WComando.ExecuteNonQuery()
+            Finally
+                WConexao.Close()
+            End Try
 
             'Atualza o grid
             Pesquisar_produto()

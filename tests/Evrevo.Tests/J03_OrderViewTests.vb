@@ -27,5 +27,15 @@ Public Class J03_OrderViewTests
         Assert.False(main.aviso.Visible)
         Assert.False(main.pct_coracao.Visible)
         Assert.Equal("1", main.lbl_pedidos_deste_cliente.Text)
+
+        ' An order that can't be read leaves nothing of the order before it on screen.
+        Online("insert into delivery_a (chave_unica, id_restaurante, id_cliente, nome_cliente, telefone_cliente, data_emissao, status_pedido) values ('K3', '000001', 'C3', 'Caio', '(33) 3333-3333', curdate(), '0')")
+        Tick(main.Timer1)
+        Click(main.flow_pedidos.Controls("K1"))
+        Dim box = Answer(DialogResult.OK)
+        Click(main.flow_pedidos.Controls("K3"))
+        Assert.Equal("Sem conexão com base de dados. Tente novamente.", box())
+        Assert.Equal({"", "", "0,00"}, {main.lbl_pedido.Text, main.lbl_telefone.Text, main.lbl_total.Text})
+        Assert.Empty(main.dbg_produto.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow))
     End Sub
 End Class

@@ -52,6 +52,23 @@ Public Class J04_OrderActionsTests
         Assert.Equal({"Restaurante Exemplo SEU PEDIDO SAIU PARA ENTREGA."}, Mails())
     End Sub
 
+    Public Sub J06_A_mail_that_can_not_be_sent_is_reported()
+        Prepare(Order("K1", "link", "2"))
+        Dim mail = Diagnostics.Process.GetProcessById(CInt(File.ReadAllText(Path.Combine(Run, "mail.pid"))))
+        mail.Kill()
+        mail.WaitForExit()
+        Try
+            Dim main = StartMain()
+            Click(Tile(main, "K1"))
+            Dim box = Answer(DialogResult.OK)
+            Click(main.bt_entregar)
+            Assert.Equal("4", Online("select status_pedido from delivery_a").Rows(0)(0))
+            Assert.Equal("Sem conexão com base de dados. Tente novamente.", box())
+        Finally
+            Diagnostics.Process.Start("bash", """" & Path.Combine(Repo, "stubs", "services.sh") & """").WaitForExit()
+        End Try
+    End Sub
+
     Public Sub J07_Finish_app_orders_sets_status_5_saves_cashback_6_then_1_percent_pushes_mails_and_clears()
         Prepare(Order("K1", "welriza", "4"), Order("K2", "welriza", "4"))
         Dim main = StartMain()

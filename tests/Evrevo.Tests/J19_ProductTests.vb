@@ -67,6 +67,39 @@ Public Class J19_ProductTests
         Click(pesquisa.bt_salvar)
         Assert.Equal("Gravação efetuada com sucesso.", saved())
         Assert.Equal({"12.50|14.00", "8.75|9.00"}, Online("select concat(valor_produto, '|', valor_produto_link) from produto order by id_produto").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
+
+        ' A price that is no number is not reported as saved.
+        pesquisa.dbg_pesq_produto.Rows(1).Cells(2).Value = "oito"
+        saved = Answer(DialogResult.OK)
+        Click(pesquisa.bt_salvar)
+        Assert.Equal("Houve um erro ao gravar os preços. Tente novamente em instantes.", saved())
+        Assert.Equal(ConnectionState.Closed, WConexao.State)
+    End Sub
+
+    Public Sub A_save_that_fails_keeps_the_form_says_so_and_the_next_save_works()
+        Reset()
+        Online("insert into familia (id_restaurante, id_familia, descricao_familia) values ('000001', '000001', 'PIZZAS')")
+        File.Copy("c:\evrevo\logo.jpg", Foto, True)
+        Dim menu = OpenManager()
+        menu.mnu_produtos.PerformClick()
+        Dim cadastro = Evrevo.My.MyProject.Forms.frm_cad_produto
+        cadastro.txt_descricao.Text = "PIZZA"
+        cadastro.txt_caminho_imagem.Text = Foto
+        cadastro.cmb_familia.Focus()
+        cadastro.cmb_familia.Text = "PIZZAS"
+        cadastro.txt_descricao.Focus()
+        Pump()
+        cadastro.txt_quantidade_opcionais_gratis.Text = "dois"
+        Dim box = Answer(DialogResult.OK)
+        Click(cadastro.bt_salvar)
+        Assert.Equal("Houve um erro ao salvar o produto. Tente novamente em instantes.", box())
+        Assert.Empty(Products())
+        Assert.Equal("PIZZA", cadastro.txt_descricao.Text)
+
+        cadastro.txt_quantidade_opcionais_gratis.Text = "2"
+        Click(cadastro.bt_salvar)
+        Assert.Equal({"000001|PIZZA|0.00|0.00|pizza.jpg|000001"}, Products())
+        Assert.Equal("", cadastro.txt_descricao.Text)
     End Sub
 
     Public Sub A_promotion_request_shows_the_message_and_is_listed()
@@ -86,7 +119,13 @@ Public Class J19_ProductTests
 
         Click(cadastro.Button1)
         Dim promocoes = Evrevo.My.MyProject.Forms.frm_pesq_minhas_promocoes
-        Assert.Equal({"000001|PIZZA|R$ 25,00"}, promocoes.dbg_pesquisa.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells(1).Value & "|" & r.Cells(2).Value & "|" & r.Cells(4).Value))
+        Assert.Equal({"000001|PIZZA|R$ 25,00|0"}, promocoes.dbg_pesquisa.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells(1).Value & "|" & r.Cells(2).Value & "|" & r.Cells(4).Value & "|" & r.Cells(7).Value))
+
+        ' A request without a validity date can't be listed, and leaves the connection free.
+        Online("update promocao set data_validade = null")
+        promocoes.Close()
+        Click(cadastro.Button1)
+        Assert.Equal(ConnectionState.Closed, WConexao.State)
     End Sub
 
     Private Function Products() As IEnumerable(Of Object)

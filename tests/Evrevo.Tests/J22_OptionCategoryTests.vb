@@ -22,5 +22,14 @@ Public Class J22_OptionCategoryTests
         Answer(DialogResult.Yes)
         Click(cadastro.bt_excluir)
         Assert.Equal({"000041"}, Online("select id_categoria from categoria_opcao").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
+
+        ' A code typed by hand that is not stored yet is saved under that code.
+        cadastro.txt_id_categoria.Focus()
+        cadastro.txt_id_categoria.Text = "7"
+        cadastro.txt_descricao.Focus()
+        cadastro.txt_descricao.Text = "BORDAS"
+        Pump()
+        Click(cadastro.bt_salvar)
+        Assert.Equal({"000007|BORDAS", "000041|MOLHOS"}, Online("select concat(id_categoria, '|', descricao_categoria) from categoria_opcao order by id_categoria").Rows.Cast(Of DataRow).Select(Function(r) r(0)))
     End Sub
 End Class

@@ -31,6 +31,11 @@ Public Class J24_AdvertisingTests
         Assert.True(info.Visible)
         Assert.StartsWith("Escolha quem recebe", info.lbl_mensagem.Text)
 
+        ' A request without a scheduled date can't be listed, and the next save still works.
+        Online("insert into divulgacao (id_restaurante, data_solicitacao, mensagem) values ('000001', curdate(), 'Sem data')")
+        list.Close()
+        Click(ad.bt_pesquisar)
+
         ad.txt_mensagem.Text = "Pizza em dobro"
         Answer(DialogResult.OK)
         Click(ad.bt_salvar)

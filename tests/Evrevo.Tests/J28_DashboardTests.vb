@@ -8,7 +8,8 @@ Public Class J28_DashboardTests
                "('P1', '000001', 'Suco', 3, 15.00, curdate())," &
                "('P2', '000001', 'Pizza', 1, 40.50, curdate() - interval 2 day)," &
                "('P3', '000001', 'Bolo', 1, 12.00, curdate() - interval 20 day)," &
-               "('P4', '000001', 'Suco', 5, 25.00, curdate() - interval 60 day)")
+               "('P4', '000001', 'Suco', 5, 25.00, curdate() - interval 60 day)," &
+               "('P5', '000002', 'Outro', 1, 99.00, curdate())")
         StartMain()
         Dim menu = Evrevo.My.MyProject.Forms.frm_menu
         menu.Show()
