@@ -315,6 +315,14 @@ Partial Public Class frm_abertura
 
     End Sub
 
+    ''' <summary>
+    ''' The banner for a failed connection; the next load of new orders that opens hides it.
+    ''' </summary>
+    Private Sub Mostrar_Falha_Conexao()
+        lbl_mensagem.Visible = True
+        lbl_mensagem.Text = "Falha na conexão com o servidor. Verifique sua conexão com a internet." & Chr(13) & "E tente novamente em alguns instantes."
+    End Sub
+
     Private Sub Carregar_Pedidos_Novos()
 
         Try
@@ -426,8 +434,7 @@ Partial Public Class frm_abertura
 
         Catch ex As Exception
             ' A failed load is shown, and the tiles already on screen stay until the next one.
-            lbl_mensagem.Visible = True
-            lbl_mensagem.Text = "Falha na conexão com o servidor. Verifique sua conexão com a internet." & Chr(13) & "E tente novamente em alguns instantes."
+            Mostrar_Falha_Conexao()
         Finally
             WConexao.Close()
         End Try

@@ -193,8 +193,7 @@ Partial Public Class frm_abertura
             vStatusRede = "ok"
         End If
         If Err.Number <> 0 Then
-            lbl_mensagem.Visible = True
-            lbl_mensagem.Text = "Falha na conexão com o servidor. Verifique sua conexão com a internet." & Chr(13) & "E tente novamente em alguns instantes."
+            Mostrar_Falha_Conexao()
         End If
     End Sub
 

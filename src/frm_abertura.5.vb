@@ -64,8 +64,7 @@ Partial Public Class frm_abertura
             End If
         Catch ex As Exception
 
-            lbl_mensagem.Visible = True
-            lbl_mensagem.Text = "Falha na conexão com o servidor. Verifique sua conexão com a internet." & Chr(13) & "E tente novamente em alguns instantes."
+            Mostrar_Falha_Conexao()
         End Try
     End Sub
 
