@@ -17,7 +17,7 @@ ONLINE_SQL=$REPO/src/sql/online.sql
 LOCAL_SQL=$REPO/src/sql/local.sql
 SEED_SQL=$HERE/seed.sql
 
-# Passwords exactly as the program names them (mod_nova_conexao.vb, frm_abertura.3.vb).
+# Passwords exactly as the program names them (mod_nova_conexao.vb, frm_abertura.Consultar_Aceitar.vb).
 APP_PW='<password>'
 DB_USER_PW='YOUR_DB_PASSWORD'
 ROOT_PW_3306='<password>'
