@@ -116,7 +116,7 @@ Partial Public Class frm_abertura
 
     End Sub
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frm_abertura_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         lbl_mensagem.Visible = False
 
@@ -127,7 +127,7 @@ Partial Public Class frm_abertura
         ' This runs before On Error Resume Next, so a failure reading key.txt is not skipped.
         cmb_key.DataSource = Class_ler_arquivo.lerArquivo("c:\evrevo\key.txt", ",")
 
-        ' From here on, any runtime error in Form1_Load is skipped and the next statement runs. A
+        ' From here on, any runtime error in frm_abertura_Load is skipped and the next statement runs. A
         ' missing logo, a failed query or an unparsable time leaves the affected fields unset
         ' without stopping the form.
         On Error Resume Next
@@ -328,7 +328,7 @@ Partial Public Class frm_abertura
         Try
 
             ' The button caption is the open/closed state. Every loader does nothing unless
-            ' Form1_Load set exactly this text, including when the restaurante query returned no
+            ' frm_abertura_Load set exactly this text, including when the restaurante query returned no
             ' rows.
             If bt_status_restaurante.Text = "RESTAURANTE ABERTO" Then
 

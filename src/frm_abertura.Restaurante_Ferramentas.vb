@@ -6,7 +6,7 @@ Imports MySql.Data.MySqlClient
 Partial Public Class frm_abertura
     Inherits System.Windows.Forms.Form
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles bt_status_restaurante.Click
+    Private Sub bt_status_restaurante_Click(sender As Object, e As EventArgs) Handles bt_status_restaurante.Click
         Try
 
             ' The button caption holds the open/closed state. These literals must match the
@@ -72,7 +72,7 @@ Partial Public Class frm_abertura
         My.Forms.frm_quem_pausar.Show()
     End Sub
 
-    Private Sub Button2_Click_1(sender As Object, e As EventArgs) Handles Button2.Click
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         ' Notes are keyed by the client's phone, so nothing can be opened without one.
         If lbl_telefone.Text <> "" Then
             My.Forms.cad_observacao_clientes.lbl_telefone_cliente.Text = lbl_telefone.Text
