@@ -39,8 +39,8 @@ Partial Class frm_pausar_adicionais
         Me.Button2 = New System.Windows.Forms.Button()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.lbl_cod_empresa = New System.Windows.Forms.Label()
-        Me.bt_finalizar = New System.Windows.Forms.Button()
-        Me.bt_aceitar = New System.Windows.Forms.Button()
+        Me.bt_sair = New System.Windows.Forms.Button()
+        Me.bt_pesquisar = New System.Windows.Forms.Button()
         Me.Panel1 = New System.Windows.Forms.Panel()
         Me.Panel2 = New System.Windows.Forms.Panel()
         CType(Me.dbg_pesquisa, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -142,8 +142,8 @@ Partial Class frm_pausar_adicionais
         Me.Panel5.Controls.Add(Me.Button2)
         Me.Panel5.Controls.Add(Me.Button1)
         Me.Panel5.Controls.Add(Me.lbl_cod_empresa)
-        Me.Panel5.Controls.Add(Me.bt_finalizar)
-        Me.Panel5.Controls.Add(Me.bt_aceitar)
+        Me.Panel5.Controls.Add(Me.bt_sair)
+        Me.Panel5.Controls.Add(Me.bt_pesquisar)
         Me.Panel5.Location = New System.Drawing.Point(-2, -1)
         Me.Panel5.Name = "Panel5"
         Me.Panel5.Size = New System.Drawing.Size(106, 680)
@@ -192,37 +192,37 @@ Partial Class frm_pausar_adicionais
         Me.lbl_cod_empresa.TabIndex = 4
         Me.lbl_cod_empresa.Text = "000000000"
         '
-        'bt_finalizar
+        'bt_sair
         '
-        Me.bt_finalizar.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.bt_finalizar.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.bt_finalizar.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.bt_finalizar.ForeColor = System.Drawing.Color.White
-        Me.bt_finalizar.Image = My.Resources.Resources.novo_botao_sair
-        Me.bt_finalizar.ImageAlign = System.Drawing.ContentAlignment.TopCenter
-        Me.bt_finalizar.Location = New System.Drawing.Point(8, 272)
-        Me.bt_finalizar.Name = "bt_finalizar"
-        Me.bt_finalizar.Size = New System.Drawing.Size(92, 80)
-        Me.bt_finalizar.TabIndex = 3
-        Me.bt_finalizar.Text = "SAIR"
-        Me.bt_finalizar.TextAlign = System.Drawing.ContentAlignment.BottomCenter
-        Me.bt_finalizar.UseVisualStyleBackColor = False
+        Me.bt_sair.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.bt_sair.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.bt_sair.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.bt_sair.ForeColor = System.Drawing.Color.White
+        Me.bt_sair.Image = My.Resources.Resources.novo_botao_sair
+        Me.bt_sair.ImageAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.bt_sair.Location = New System.Drawing.Point(8, 272)
+        Me.bt_sair.Name = "bt_sair"
+        Me.bt_sair.Size = New System.Drawing.Size(92, 80)
+        Me.bt_sair.TabIndex = 3
+        Me.bt_sair.Text = "SAIR"
+        Me.bt_sair.TextAlign = System.Drawing.ContentAlignment.BottomCenter
+        Me.bt_sair.UseVisualStyleBackColor = False
         '
-        'bt_aceitar
+        'bt_pesquisar
         '
-        Me.bt_aceitar.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.bt_aceitar.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.bt_aceitar.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.bt_aceitar.ForeColor = System.Drawing.Color.White
-        Me.bt_aceitar.Image = My.Resources.Resources.bt_pesquisar
-        Me.bt_aceitar.ImageAlign = System.Drawing.ContentAlignment.TopCenter
-        Me.bt_aceitar.Location = New System.Drawing.Point(8, 13)
-        Me.bt_aceitar.Name = "bt_aceitar"
-        Me.bt_aceitar.Size = New System.Drawing.Size(92, 80)
-        Me.bt_aceitar.TabIndex = 0
-        Me.bt_aceitar.Text = "PESQUISAR"
-        Me.bt_aceitar.TextAlign = System.Drawing.ContentAlignment.BottomCenter
-        Me.bt_aceitar.UseVisualStyleBackColor = False
+        Me.bt_pesquisar.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.bt_pesquisar.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.bt_pesquisar.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.bt_pesquisar.ForeColor = System.Drawing.Color.White
+        Me.bt_pesquisar.Image = My.Resources.Resources.bt_pesquisar
+        Me.bt_pesquisar.ImageAlign = System.Drawing.ContentAlignment.TopCenter
+        Me.bt_pesquisar.Location = New System.Drawing.Point(8, 13)
+        Me.bt_pesquisar.Name = "bt_pesquisar"
+        Me.bt_pesquisar.Size = New System.Drawing.Size(92, 80)
+        Me.bt_pesquisar.TabIndex = 0
+        Me.bt_pesquisar.Text = "PESQUISAR"
+        Me.bt_pesquisar.TextAlign = System.Drawing.ContentAlignment.BottomCenter
+        Me.bt_pesquisar.UseVisualStyleBackColor = False
         '
         'Panel1
         '
@@ -279,8 +279,8 @@ Partial Class frm_pausar_adicionais
     Friend WithEvents txt_pesquisa As TextBox
     Friend WithEvents Panel5 As Panel
     Friend WithEvents lbl_cod_empresa As Label
-    Friend WithEvents bt_finalizar As Button
-    Friend WithEvents bt_aceitar As Button
+    Friend WithEvents bt_sair As Button
+    Friend WithEvents bt_pesquisar As Button
     Friend WithEvents Button1 As Button
     Friend WithEvents Button2 As Button
     Friend WithEvents Panel1 As Panel

@@ -29,7 +29,7 @@ Partial Class frm_pesq_prod_welriza
         Dim DataGridViewCellStyle5 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
         Dim DataGridViewCellStyle6 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
         Dim DataGridViewCellStyle7 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
-        Me.bt_pesquisar_familia = New System.Windows.Forms.Button()
+        Me.bt_pesquisar_produto = New System.Windows.Forms.Button()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.bt_salvar = New System.Windows.Forms.Button()
         Me.txt_pesquisa_produto = New System.Windows.Forms.TextBox()
@@ -38,24 +38,24 @@ Partial Class frm_pesq_prod_welriza
         Me.Descricao = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Valor = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.valor_link = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.NCM = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.Pausado = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Panel2 = New System.Windows.Forms.Panel()
         CType(Me.dbg_pesq_produto, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.Panel2.SuspendLayout()
         Me.SuspendLayout()
         '
-        'bt_pesquisar_familia
+        'bt_pesquisar_produto
         '
-        Me.bt_pesquisar_familia.BackColor = System.Drawing.Color.DodgerBlue
-        Me.bt_pesquisar_familia.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.bt_pesquisar_familia.Font = New System.Drawing.Font("Arial Rounded MT Bold", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.bt_pesquisar_familia.ForeColor = System.Drawing.Color.White
-        Me.bt_pesquisar_familia.Location = New System.Drawing.Point(650, 10)
-        Me.bt_pesquisar_familia.Name = "bt_pesquisar_familia"
-        Me.bt_pesquisar_familia.Size = New System.Drawing.Size(116, 26)
-        Me.bt_pesquisar_familia.TabIndex = 16
-        Me.bt_pesquisar_familia.Text = "Pesquisar"
-        Me.bt_pesquisar_familia.UseVisualStyleBackColor = False
+        Me.bt_pesquisar_produto.BackColor = System.Drawing.Color.DodgerBlue
+        Me.bt_pesquisar_produto.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.bt_pesquisar_produto.Font = New System.Drawing.Font("Arial Rounded MT Bold", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.bt_pesquisar_produto.ForeColor = System.Drawing.Color.White
+        Me.bt_pesquisar_produto.Location = New System.Drawing.Point(650, 10)
+        Me.bt_pesquisar_produto.Name = "bt_pesquisar_produto"
+        Me.bt_pesquisar_produto.Size = New System.Drawing.Size(116, 26)
+        Me.bt_pesquisar_produto.TabIndex = 16
+        Me.bt_pesquisar_produto.Text = "Pesquisar"
+        Me.bt_pesquisar_produto.UseVisualStyleBackColor = False
         '
         'Button1
         '
@@ -113,7 +113,7 @@ Partial Class frm_pesq_prod_welriza
         DataGridViewCellStyle1.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
         Me.dbg_pesq_produto.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle1
         Me.dbg_pesq_produto.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.dbg_pesq_produto.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Codigo, Me.Descricao, Me.Valor, Me.valor_link, Me.NCM})
+        Me.dbg_pesq_produto.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Codigo, Me.Descricao, Me.Valor, Me.valor_link, Me.Pausado})
         DataGridViewCellStyle2.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         DataGridViewCellStyle2.BackColor = System.Drawing.SystemColors.Window
         DataGridViewCellStyle2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -163,18 +163,18 @@ Partial Class frm_pesq_prod_welriza
         Me.valor_link.HeaderText = "Valor Link"
         Me.valor_link.Name = "valor_link"
         '
-        'NCM
+        'Pausado
         '
         DataGridViewCellStyle7.Font = New System.Drawing.Font("Arial Rounded MT Bold", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         DataGridViewCellStyle7.ForeColor = System.Drawing.Color.Gray
-        Me.NCM.DefaultCellStyle = DataGridViewCellStyle7
-        Me.NCM.HeaderText = "Pausado?"
-        Me.NCM.Name = "NCM"
+        Me.Pausado.DefaultCellStyle = DataGridViewCellStyle7
+        Me.Pausado.HeaderText = "Pausado?"
+        Me.Pausado.Name = "Pausado"
         '
         'Panel2
         '
         Me.Panel2.BackColor = System.Drawing.Color.White
-        Me.Panel2.Controls.Add(Me.bt_pesquisar_familia)
+        Me.Panel2.Controls.Add(Me.bt_pesquisar_produto)
         Me.Panel2.Controls.Add(Me.txt_pesquisa_produto)
         Me.Panel2.Controls.Add(Me.dbg_pesq_produto)
         Me.Panel2.Location = New System.Drawing.Point(12, 65)
@@ -201,7 +201,7 @@ Partial Class frm_pesq_prod_welriza
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents bt_pesquisar_familia As Button
+    Friend WithEvents bt_pesquisar_produto As Button
     Friend WithEvents bt_salvar As Button
     Friend WithEvents txt_pesquisa_produto As TextBox
     Friend WithEvents dbg_pesq_produto As DataGridView
@@ -209,7 +209,7 @@ Partial Class frm_pesq_prod_welriza
     Friend WithEvents Descricao As DataGridViewTextBoxColumn
     Friend WithEvents Valor As DataGridViewTextBoxColumn
     Friend WithEvents valor_link As DataGridViewTextBoxColumn
-    Friend WithEvents NCM As DataGridViewTextBoxColumn
+    Friend WithEvents Pausado As DataGridViewTextBoxColumn
     Friend WithEvents Button1 As Button
     Friend WithEvents Panel2 As Panel
 End Class

@@ -2,7 +2,7 @@ Imports MySql.Data.MySqlClient
 
 Public Class frm_pesq_prod_welriza
 
-    Private Sub bt_pesquisar_familia_Click(sender As Object, e As EventArgs) Handles bt_pesquisar_familia.Click
+    Private Sub bt_pesquisar_produto_Click(sender As Object, e As EventArgs) Handles bt_pesquisar_produto.Click
 
         ' Cleared first so a new search does not append to the previous results.
         dbg_pesq_produto.Rows.Clear()
@@ -21,22 +21,21 @@ Public Class frm_pesq_prod_welriza
 
             ' Variáveis que receberão os valores
 
-            Dim vPrdProduto As String
+            Dim vPrdCodigo As String
 
             While oReader.Read()
 
                 ' Variáveis que receberão os valores
-                vPrdProduto = oReader.GetString(0)
-                Dim vPrdIndicador = oReader.GetString(1)
+                vPrdCodigo = oReader.GetString(0)
+                Dim vPrdDescricao = oReader.GetString(1)
 
                 Dim vValor_produto As Decimal = oReader.GetString(2)
                 Dim vValor_link As Decimal = oReader.GetString(3)
 
                 Dim vVenda_Pausada = oReader.GetString(4)
 
-                ' The array order must follow the grid columns; the column named NCM holds the paused
-                ' flag.
-                Dim row As String() = New String() {vPrdProduto, vPrdIndicador, vValor_produto.ToString("c"), vValor_link.ToString("c"), vVenda_Pausada}
+                ' The array order must follow the grid columns.
+                Dim row As String() = New String() {vPrdCodigo, vPrdDescricao, vValor_produto.ToString("c"), vValor_link.ToString("c"), vVenda_Pausada}
                 dbg_pesq_produto.Rows.Add(row)
             End While
 

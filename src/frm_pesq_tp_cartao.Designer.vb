@@ -26,10 +26,10 @@ Partial Class frm_pesq_tp_cartao
         Dim DataGridViewCellStyle2 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
         Dim DataGridViewCellStyle3 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
         Me.bt_sair = New System.Windows.Forms.Button()
-        Me.dbg_pesquisa_familia = New System.Windows.Forms.DataGridView()
+        Me.dbg_pesquisa_tp_cartao = New System.Windows.Forms.DataGridView()
         Me.descricao = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.Panel1 = New System.Windows.Forms.Panel()
-        CType(Me.dbg_pesquisa_familia, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dbg_pesquisa_tp_cartao, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.Panel1.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -50,9 +50,9 @@ Partial Class frm_pesq_tp_cartao
         Me.bt_sair.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.bt_sair.UseVisualStyleBackColor = False
         '
-        'dbg_pesquisa_familia
+        'dbg_pesquisa_tp_cartao
         '
-        Me.dbg_pesquisa_familia.BackgroundColor = System.Drawing.Color.White
+        Me.dbg_pesquisa_tp_cartao.BackgroundColor = System.Drawing.Color.White
         DataGridViewCellStyle1.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         DataGridViewCellStyle1.BackColor = System.Drawing.SystemColors.Control
         DataGridViewCellStyle1.Font = New System.Drawing.Font("Arial Rounded MT Bold", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -60,9 +60,9 @@ Partial Class frm_pesq_tp_cartao
         DataGridViewCellStyle1.SelectionBackColor = System.Drawing.SystemColors.Highlight
         DataGridViewCellStyle1.SelectionForeColor = System.Drawing.SystemColors.HighlightText
         DataGridViewCellStyle1.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
-        Me.dbg_pesquisa_familia.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle1
-        Me.dbg_pesquisa_familia.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.dbg_pesquisa_familia.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.descricao})
+        Me.dbg_pesquisa_tp_cartao.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle1
+        Me.dbg_pesquisa_tp_cartao.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.dbg_pesquisa_tp_cartao.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.descricao})
         DataGridViewCellStyle2.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
         DataGridViewCellStyle2.BackColor = System.Drawing.SystemColors.Window
         DataGridViewCellStyle2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -70,12 +70,12 @@ Partial Class frm_pesq_tp_cartao
         DataGridViewCellStyle2.SelectionBackColor = System.Drawing.SystemColors.Highlight
         DataGridViewCellStyle2.SelectionForeColor = System.Drawing.SystemColors.HighlightText
         DataGridViewCellStyle2.WrapMode = System.Windows.Forms.DataGridViewTriState.[False]
-        Me.dbg_pesquisa_familia.DefaultCellStyle = DataGridViewCellStyle2
-        Me.dbg_pesquisa_familia.Location = New System.Drawing.Point(11, 12)
-        Me.dbg_pesquisa_familia.Name = "dbg_pesquisa_familia"
-        Me.dbg_pesquisa_familia.RowHeadersVisible = False
-        Me.dbg_pesquisa_familia.Size = New System.Drawing.Size(457, 260)
-        Me.dbg_pesquisa_familia.TabIndex = 29
+        Me.dbg_pesquisa_tp_cartao.DefaultCellStyle = DataGridViewCellStyle2
+        Me.dbg_pesquisa_tp_cartao.Location = New System.Drawing.Point(11, 12)
+        Me.dbg_pesquisa_tp_cartao.Name = "dbg_pesquisa_tp_cartao"
+        Me.dbg_pesquisa_tp_cartao.RowHeadersVisible = False
+        Me.dbg_pesquisa_tp_cartao.Size = New System.Drawing.Size(457, 260)
+        Me.dbg_pesquisa_tp_cartao.TabIndex = 29
         '
         'descricao
         '
@@ -89,7 +89,7 @@ Partial Class frm_pesq_tp_cartao
         'Panel1
         '
         Me.Panel1.BackColor = System.Drawing.Color.White
-        Me.Panel1.Controls.Add(Me.dbg_pesquisa_familia)
+        Me.Panel1.Controls.Add(Me.dbg_pesquisa_tp_cartao)
         Me.Panel1.Location = New System.Drawing.Point(10, 12)
         Me.Panel1.Name = "Panel1"
         Me.Panel1.Size = New System.Drawing.Size(481, 286)
@@ -107,13 +107,13 @@ Partial Class frm_pesq_tp_cartao
         Me.KeyPreview = True
         Me.Name = "frm_pesq_tp_cartao"
         Me.Text = "Tipos de cartões cadastrados"
-        CType(Me.dbg_pesquisa_familia, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dbg_pesquisa_tp_cartao, System.ComponentModel.ISupportInitialize).EndInit()
         Me.Panel1.ResumeLayout(False)
         Me.ResumeLayout(False)
 
     End Sub
 
-    Friend WithEvents dbg_pesquisa_familia As DataGridView
+    Friend WithEvents dbg_pesquisa_tp_cartao As DataGridView
     Friend WithEvents descricao As DataGridViewTextBoxColumn
     Friend WithEvents bt_sair As Button
     Friend WithEvents Panel1 As Panel

@@ -2,10 +2,10 @@ Public Class frm_pesq_tp_cartao
 
     Private Sub frm_pesq_tp_cartao_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Visual styles must be off, or the grid ignores the custom header colours set below.
-        dbg_pesquisa_familia.EnableHeadersVisualStyles = False
-        dbg_pesquisa_familia.Columns(0).HeaderCell.Style.BackColor = Color.SteelBlue
-        dbg_pesquisa_familia.Columns(0).HeaderCell.Style.ForeColor = Color.White
-        dbg_pesquisa_familia.AlternatingRowsDefaultCellStyle.BackColor = Color.LightGray
+        dbg_pesquisa_tp_cartao.EnableHeadersVisualStyles = False
+        dbg_pesquisa_tp_cartao.Columns(0).HeaderCell.Style.BackColor = Color.SteelBlue
+        dbg_pesquisa_tp_cartao.Columns(0).HeaderCell.Style.ForeColor = Color.White
+        dbg_pesquisa_tp_cartao.AlternatingRowsDefaultCellStyle.BackColor = Color.LightGray
         'Inicio da função arredonda cantos
         DefinirCantosArredondadosEmTodosOsPanels()
         'Fim da função arredonda cantos
@@ -16,7 +16,7 @@ Public Class frm_pesq_tp_cartao
     Private Sub Carregar_Grid_Pesquisa()
 
         ' Clearing first keeps a reload from duplicating the list.
-        dbg_pesquisa_familia.Rows.Clear()
+        dbg_pesquisa_tp_cartao.Rows.Clear()
 
         WConexao.Open()
         Try
@@ -33,7 +33,7 @@ Public Class frm_pesq_tp_cartao
             Do While Read.Read
                 Ds = Read.GetString(0)
                 output = New String() {Ds}
-                dbg_pesquisa_familia.Rows.Add(output)
+                dbg_pesquisa_tp_cartao.Rows.Add(output)
             Loop
             ' The reader is closed before the shared connection it uses.
             Read.Close()
@@ -59,11 +59,11 @@ Public Class frm_pesq_tp_cartao
         Next
     End Sub
 
-    Private Sub dbg_pesquisa_familia_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles dbg_pesquisa_familia.CellContentDoubleClick
+    Private Sub dbg_pesquisa_tp_cartao_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles dbg_pesquisa_tp_cartao.CellContentDoubleClick
 
         ' Column 0 is the only column, descricao; this fires only on a click over cell text, not
         ' on blank cell space.
-        vPesquisa = CStr(dbg_pesquisa_familia.Item(0, dbg_pesquisa_familia.CurrentRow.Index).Value)
+        vPesquisa = CStr(dbg_pesquisa_tp_cartao.Item(0, dbg_pesquisa_tp_cartao.CurrentRow.Index).Value)
         frm_cad_tipo_cartao.txt_descricao.Text = vPesquisa
         frm_cad_tipo_cartao.txt_descricao.Focus()
 

@@ -1,10 +1,10 @@
 Public Class pausar_produto
 
-    Private Sub bt_finalizar_Click(sender As Object, e As EventArgs) Handles bt_finalizar.Click
+    Private Sub bt_sair_Click(sender As Object, e As EventArgs) Handles bt_sair.Click
         Me.Close()
     End Sub
 
-    Private Sub bt_aceitar_Click(sender As Object, e As EventArgs) Handles bt_aceitar.Click
+    Private Sub bt_pesquisar_Click(sender As Object, e As EventArgs) Handles bt_pesquisar.Click
         Pesquisar_produto()
     End Sub
 

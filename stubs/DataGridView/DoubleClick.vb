@@ -15,12 +15,12 @@ Partial Class frm_pesq_prod_welriza
 End Class
 
 Partial Class frm_pesq_tp_cartao
-    Private Sub dbg_pesquisa_familia_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles dbg_pesquisa_familia.CellDoubleClick
-        dbg_pesquisa_familia_CellContentDoubleClick(sender, e)
+    Private Sub dbg_pesquisa_tp_cartao_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles dbg_pesquisa_tp_cartao.CellDoubleClick
+        dbg_pesquisa_tp_cartao_CellContentDoubleClick(sender, e)
     End Sub
 
-    Private Sub dbg_pesquisa_familia_EditingControlShowing(sender As Object, e As DataGridViewEditingControlShowingEventArgs) Handles dbg_pesquisa_familia.EditingControlShowing
-        EditorDoubleClick.Watch(dbg_pesquisa_familia, e.Control, AddressOf dbg_pesquisa_familia_CellContentDoubleClick)
+    Private Sub dbg_pesquisa_tp_cartao_EditingControlShowing(sender As Object, e As DataGridViewEditingControlShowingEventArgs) Handles dbg_pesquisa_tp_cartao.EditingControlShowing
+        EditorDoubleClick.Watch(dbg_pesquisa_tp_cartao, e.Control, AddressOf dbg_pesquisa_tp_cartao_CellContentDoubleClick)
     End Sub
 End Class
 

@@ -6,7 +6,7 @@ Public Class J17_PauseTests
         Click(main.Button4)
         Click(Evrevo.My.MyProject.Forms.frm_quem_pausar.Button1)
         Dim pausar = Evrevo.My.MyProject.Forms.pausar_produto
-        Click(pausar.bt_aceitar)
+        Click(pausar.bt_pesquisar)
         Assert.Equal({"PIZZA", "SUCO"}, pausar.dbg_pesquisa.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells(1).Value))
 
         ClickCell(pausar.dbg_pesquisa, 0, 1)
@@ -20,7 +20,7 @@ Public Class J17_PauseTests
         menu.mnu_produtos.PerformClick()
         Click(Evrevo.My.MyProject.Forms.frm_cad_produto.bt_pesquisar)
         Dim pesquisa = Evrevo.My.MyProject.Forms.frm_pesq_prod_welriza
-        Click(pesquisa.bt_pesquisar_familia)
+        Click(pesquisa.bt_pesquisar_produto)
         Assert.Equal("S", pesquisa.dbg_pesq_produto.Rows.Cast(Of DataGridViewRow).Single(Function(r) r.Cells(1).Value = "PIZZA").Cells(4).Value)
 
         Answer(DialogResult.Yes)
@@ -38,7 +38,7 @@ Public Class J17_PauseTests
         Click(main.Button4)
         Click(Evrevo.My.MyProject.Forms.frm_quem_pausar.Button2)
         Dim pausar = Evrevo.My.MyProject.Forms.frm_pausar_adicionais
-        Click(pausar.bt_aceitar)
+        Click(pausar.bt_pesquisar)
         Assert.Equal({"QUEIJO", "BACON"}, pausar.dbg_pesquisa.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells(1).Value))
 
         ClickCell(pausar.dbg_pesquisa, 1, 1)

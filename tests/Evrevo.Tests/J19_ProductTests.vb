@@ -29,7 +29,7 @@ Public Class J19_ProductTests
 
         Click(cadastro.bt_pesquisar)
         Dim pesquisa = Evrevo.My.MyProject.Forms.frm_pesq_prod_welriza
-        Click(pesquisa.bt_pesquisar_familia)
+        Click(pesquisa.bt_pesquisar_produto)
         Assert.Equal("PIZZA", pesquisa.dbg_pesq_produto.Rows(0).Cells(1).Value)
         ClickCell(pesquisa.dbg_pesq_produto, 0, 1, twice:=True)
         Assert.False(pesquisa.Visible)
@@ -61,7 +61,7 @@ Public Class J19_ProductTests
         menu.mnu_produtos.PerformClick()
         Click(Evrevo.My.MyProject.Forms.frm_cad_produto.bt_pesquisar)
         Dim pesquisa = Evrevo.My.MyProject.Forms.frm_pesq_prod_welriza
-        Click(pesquisa.bt_pesquisar_familia)
+        Click(pesquisa.bt_pesquisar_produto)
         pesquisa.dbg_pesq_produto.Rows(1).Cells(2).Value = "8,75"
         Dim saved = Answer(DialogResult.OK)
         Click(pesquisa.bt_salvar)

@@ -10,8 +10,8 @@ Public Class J23_CardTypeTests
 
         Click(cadastro.bt_pesquisar)
         Dim pesquisa = Evrevo.My.MyProject.Forms.frm_pesq_tp_cartao
-        Assert.Equal({"VISA"}, pesquisa.dbg_pesquisa_familia.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells(0).Value))
-        ClickCell(pesquisa.dbg_pesquisa_familia, 0, 0, twice:=True)
+        Assert.Equal({"VISA"}, pesquisa.dbg_pesquisa_tp_cartao.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells(0).Value))
+        ClickCell(pesquisa.dbg_pesquisa_tp_cartao, 0, 0, twice:=True)
         Assert.False(pesquisa.Visible)
         Assert.Equal("VISA", cadastro.txt_descricao.Text)
 
