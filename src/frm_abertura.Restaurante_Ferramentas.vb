@@ -87,8 +87,8 @@ Partial Public Class frm_abertura
         If bt_status_restaurante.Text = "RESTAURANTE FECHADO" Then
             ' Takes the minutes from "HH:mm", e.g. "14:35" gives "35", so the automatic check only
             ' runs in minutes that are multiples of five.
-            Dim y = Mid(Format(Now, "HH:mm"), 4, 2)
-            If y = "00" Or y = "05" Or y = "10" Or y = "15" Or y = "20" Or y = "25" Or y = "30" Or y = "35" Or y = "40" Or y = "45" Or y = "50" Or y = "55" Then
+            Dim vMinuto = Mid(Format(Now, "HH:mm"), 4, 2)
+            If vMinuto = "00" Or vMinuto = "05" Or vMinuto = "10" Or vMinuto = "15" Or vMinuto = "20" Or vMinuto = "25" Or vMinuto = "30" Or vMinuto = "35" Or vMinuto = "40" Or vMinuto = "45" Or vMinuto = "50" Or vMinuto = "55" Then
                 lbl_quantidade_pedidos.Text = "-1"
                 Dim vHora = Format(Now, "HH:mm")
                 ' Zero-padded 24-hour "HH:mm" strings sort like times, so string comparison works,
@@ -179,14 +179,14 @@ Partial Public Class frm_abertura
 
         Dim e_mail As String
 
-        Dim dt_Email As New MySqlDataAdapter("Select email_cliente from cliente where telefone_cliente = @telefone_cliente", WConexao)
-        dt_Email.SelectCommand.Parameters.AddWithValue("@telefone_cliente", lbl_telefone.Text)
-        Dim d As New DataTable
-        dt_Email.Fill(d)
+        Dim da_Email As New MySqlDataAdapter("Select email_cliente from cliente where telefone_cliente = @telefone_cliente", WConexao)
+        da_Email.SelectCommand.Parameters.AddWithValue("@telefone_cliente", lbl_telefone.Text)
+        Dim dt_Email As New DataTable
+        da_Email.Fill(dt_Email)
         ' With no matching client row, e_mail stays Nothing. Nothing <> "" is False in VB, so no
         ' mail is sent.
-        If d.Rows.Count > 0 Then
-            e_mail = d.Rows(0).Item("email_cliente").ToString
+        If dt_Email.Rows.Count > 0 Then
+            e_mail = dt_Email.Rows(0).Item("email_cliente").ToString
 
         End If
 

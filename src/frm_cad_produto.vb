@@ -123,20 +123,20 @@ Public Class frm_cad_produto
     End Sub
     '
     Private Sub cmb_familia_LostFocus(sender As Object, e As EventArgs) Handles cmb_familia.LostFocus
-        Dim c As DataTable
+        Dim dt As DataTable
         If cmb_familia.Text = "" Then
         Else
             On Error Resume Next
             txt_id_familia.Text = ""
             sql = "Select * from familia where id_restaurante = @id_restaurante and descricao_familia = @descricao_familia"
-            Dim d = New MySqlDataAdapter(sql, WConexao)
-            d.SelectCommand.Parameters.AddWithValue("@id_restaurante", VCod_Empresa)
-            d.SelectCommand.Parameters.AddWithValue("@descricao_familia", cmb_familia.Text)
-            c = New DataTable
-            d.Fill(c)
+            Dim da = New MySqlDataAdapter(sql, WConexao)
+            da.SelectCommand.Parameters.AddWithValue("@id_restaurante", VCod_Empresa)
+            da.SelectCommand.Parameters.AddWithValue("@descricao_familia", cmb_familia.Text)
+            dt = New DataTable
+            da.Fill(dt)
             ' With no matching family, Rows(0) raises an error that On Error Resume Next skips.
             ' The id then stays empty and the check below reports it.
-            txt_id_familia.Text = c.Rows(0).Item("id_familia").ToString
+            txt_id_familia.Text = dt.Rows(0).Item("id_familia").ToString
 
             If txt_id_familia.Text = "" Then
                 MsgBox("Registro de familia não encontrado.", vbInformation, "Informação.")
@@ -157,7 +157,7 @@ Public Class frm_cad_produto
     End Sub
     '
     Public Sub Pesquisar_Produto()
-        Dim c As DataTable
+        Dim dt As DataTable
 
         If txt_id_codigo.Text = "" Then
             Exit Sub
@@ -167,71 +167,71 @@ Public Class frm_cad_produto
         ' MaxLength of 6 keeps typed codes within that width.
         txt_id_codigo.Text = txt_id_codigo.Text.PadLeft(6, "0")
         sql = "Select * from produto where id_produto = @id_produto and id_restaurante = @id_restaurante"
-        Dim d = New MySqlDataAdapter(sql, WConexao)
-        d.SelectCommand.Parameters.AddWithValue("@id_produto", txt_id_codigo.Text)
-        d.SelectCommand.Parameters.AddWithValue("@id_restaurante", VCod_Empresa)
-        c = New DataTable
-        d.Fill(c)
-        If c.Rows.Count > 0 Then
-            txt_id_codigo.Text = c.Rows(0).Item("id_produto").ToString
-            txt_descricao.Text = c.Rows(0).Item("nome_produto").ToString
-            txt_descricao_completa.Text = c.Rows(0).Item("descricao_produto").ToString
-            txt_valor_produto_welriza.Text = c.Rows(0).Item("valor_produto").ToString
-            txt_valor_produto_link.Text = c.Rows(0).Item("valor_produto_link").ToString
-            txt_valor_produto_de_promocao.Text = c.Rows(0).Item("valor_promocao").ToString
+        Dim da = New MySqlDataAdapter(sql, WConexao)
+        da.SelectCommand.Parameters.AddWithValue("@id_produto", txt_id_codigo.Text)
+        da.SelectCommand.Parameters.AddWithValue("@id_restaurante", VCod_Empresa)
+        dt = New DataTable
+        da.Fill(dt)
+        If dt.Rows.Count > 0 Then
+            txt_id_codigo.Text = dt.Rows(0).Item("id_produto").ToString
+            txt_descricao.Text = dt.Rows(0).Item("nome_produto").ToString
+            txt_descricao_completa.Text = dt.Rows(0).Item("descricao_produto").ToString
+            txt_valor_produto_welriza.Text = dt.Rows(0).Item("valor_produto").ToString
+            txt_valor_produto_link.Text = dt.Rows(0).Item("valor_produto_link").ToString
+            txt_valor_produto_de_promocao.Text = dt.Rows(0).Item("valor_promocao").ToString
             ' The table keeps only the photo's file name. The full path is rebuilt from the fixed
             ' folder named in Label51.
-            txt_caminho_imagem.Text = "c:\Evrevo\fotos_evrevo\" & c.Rows(0).Item("foto_produto").ToString
-            cmb_venda_pausada_welriza.Text = c.Rows(0).Item("venda_pausada_produto").ToString
-            txt_id_familia.Text = c.Rows(0).Item("id_familia").ToString
+            txt_caminho_imagem.Text = "c:\Evrevo\fotos_evrevo\" & dt.Rows(0).Item("foto_produto").ToString
+            cmb_venda_pausada_welriza.Text = dt.Rows(0).Item("venda_pausada_produto").ToString
+            txt_id_familia.Text = dt.Rows(0).Item("id_familia").ToString
             sql = "Select * from familia where id_restaurante = @id_restaurante and id_familia = @id_familia"
-            Dim d_1 = New MySqlDataAdapter(sql, WConexao)
-            d_1.SelectCommand.Parameters.AddWithValue("@id_restaurante", VCod_Empresa)
-            d_1.SelectCommand.Parameters.AddWithValue("@id_familia", txt_id_familia.Text)
-            Dim c_1 As New DataTable
-            d_1.Fill(c_1)
-            If c_1.Rows.Count > 0 Then
-                cmb_familia.Text = c_1.Rows(0).Item("descricao_familia").ToString
+            Dim da_familia = New MySqlDataAdapter(sql, WConexao)
+            da_familia.SelectCommand.Parameters.AddWithValue("@id_restaurante", VCod_Empresa)
+            da_familia.SelectCommand.Parameters.AddWithValue("@id_familia", txt_id_familia.Text)
+            Dim dt_familia As New DataTable
+            da_familia.Fill(dt_familia)
+            If dt_familia.Rows.Count > 0 Then
+                cmb_familia.Text = dt_familia.Rows(0).Item("descricao_familia").ToString
             End If
 
-            cmb_maior_preco.Text = c.Rows(0).Item("maior_preco").ToString
-            cmb_flacionar_produto.Text = c.Rows(0).Item("fracionar_produto").ToString
+            cmb_maior_preco.Text = dt.Rows(0).Item("maior_preco").ToString
+            cmb_flacionar_produto.Text = dt.Rows(0).Item("fracionar_produto").ToString
 
-            cmb_produto_com_adicional.Text = c.Rows(0).Item("produto_com_adicional").ToString
-            txt_quantidade_opcionais_gratis.Text = c.Rows(0).Item("quantidade_opcionais_gratis").ToString
+            cmb_produto_com_adicional.Text = dt.Rows(0).Item("produto_com_adicional").ToString
+            txt_quantidade_opcionais_gratis.Text = dt.Rows(0).Item("quantidade_opcionais_gratis").ToString
 
             ' Flags are stored as "Sim" or "Nao". Any other value leaves the box unchecked.
-            If c.Rows(0).Item("tp_adic_mis").ToString = "Sim" Then
+            If dt.Rows(0).Item("tp_adic_mis").ToString = "Sim" Then
                 chk_tp_adic_mis.Checked = True
             Else
                 chk_tp_adic_mis.Checked = False
             End If
 
-            If c.Rows(0).Item("tp_adic_gua").ToString = "Sim" Then
+            If dt.Rows(0).Item("tp_adic_gua").ToString = "Sim" Then
                 chk_tp_adic_gua.Checked = True
             Else
                 chk_tp_adic_gua.Checked = False
             End If
 
-            If c.Rows(0).Item("tp_adic_adi").ToString = "Sim" Then
+            If dt.Rows(0).Item("tp_adic_adi").ToString = "Sim" Then
                 chk_tp_adic_adi.Checked = True
             Else
                 chk_tp_adic_adi.Checked = False
             End If
 
-            If c.Rows(0).Item("tp_adic_pon").ToString = "Sim" Then
+            If dt.Rows(0).Item("tp_adic_pon").ToString = "Sim" Then
                 chk_tp_adic_pon.Checked = True
             Else
                 chk_tp_adic_pon.Checked = False
             End If
 
-            If c.Rows(0).Item("tp_adic_out").ToString = "Sim" Then
+            If dt.Rows(0).Item("tp_adic_out").ToString = "Sim" Then
                 chk_tp_adic_out.Checked = True
             Else
                 chk_tp_adic_out.Checked = False
             End If
 
-            If c.Rows(0).Item("tp_adic_opc").ToString = "Sim" Then
+            If dt.Rows(0).Item("tp_adic_opc").ToString = "Sim" Then
                 chk_tp_adic_opc.Checked = True
             Else
                 chk_tp_adic_opc.Checked = False
@@ -481,16 +481,16 @@ Public Class frm_cad_produto
 
         End If
 
-        Dim c As DataTable
+        Dim dt As DataTable
 
-        Dim d = New MySqlDataAdapter("Select * from produto where id_produto = @id_produto and id_restaurante = @id_restaurante", WConexao)
-        d.SelectCommand.Parameters.AddWithValue("@id_produto", txt_id_codigo.Text)
-        d.SelectCommand.Parameters.AddWithValue("@id_restaurante", VCod_Empresa)
-        c = New DataTable
-        d.Fill(c)
+        Dim da = New MySqlDataAdapter("Select * from produto where id_produto = @id_produto and id_restaurante = @id_restaurante", WConexao)
+        da.SelectCommand.Parameters.AddWithValue("@id_produto", txt_id_codigo.Text)
+        da.SelectCommand.Parameters.AddWithValue("@id_restaurante", VCod_Empresa)
+        dt = New DataTable
+        da.Fill(dt)
         ' Whether the code exists for this restaurant decides between insert and update. A code
         ' typed by hand that matches no product is inserted under that code.
-        If c.Rows.Count = 0 Then
+        If dt.Rows.Count = 0 Then
 
             sql = "insert into produto(id_produto,nome_produto,descricao_produto,valor_produto,valor_promocao,foto_produto,venda_pausada_produto, id_restaurante,id_familia,maior_preco,fracionar_produto,produto_adicional,produto_com_adicional,quantidade_opcionais_gratis, tipo_adicional, tp_adic_gua,tp_adic_adi,tp_adic_pon,tp_adic_out,tp_adic_opc,tp_adic_mis,valor_produto_link) values (@id_produto, @nome_produto, @descricao_produto, @valor_produto, @valor_promocao, @foto_produto, @venda_pausada_produto, @id_restaurante, @id_familia, @maior_preco, @fracionar_produto, 'Nao', @produto_com_adicional, @quantidade_opcionais_gratis, '', @tp_adic_gua, @tp_adic_adi, @tp_adic_pon, @tp_adic_out, @tp_adic_opc, @tp_adic_mis, @valor_produto_link)"
 

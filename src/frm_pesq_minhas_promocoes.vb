@@ -41,7 +41,7 @@ Public Class frm_pesq_minhas_promocoes
     End Sub
 
     Private Sub Pesquisar_Promocao()
-        Dim sql_cod As String
+        Dim data_solicitacao As String
 
         ' Clearing first keeps repeated searches from piling up duplicate rows.
         dbg_pesquisa.Rows.Clear()
@@ -55,7 +55,7 @@ Public Class frm_pesq_minhas_promocoes
             Dim Resultado As MySqlDataReader
             Resultado = ComandoSQL.ExecuteReader
             Do While Resultado.Read()
-                sql_cod = Resultado.GetString(0)
+                data_solicitacao = Resultado.GetString(0)
                 Dim id_produto As String = Resultado.GetString(1)
                 Dim nome_produto As String = Resultado.GetString(2)
                 ' Prices are parsed and then shown as currency using the current culture.
@@ -67,7 +67,7 @@ Public Class frm_pesq_minhas_promocoes
 
                 ' Eight values fill the grid's eight columns in order, so this order must match the
                 ' designer's column order.
-                Dim linha() As String = {sql_cod, id_produto, nome_produto, valor_original.ToString("c"), valor_promocao.ToString("c"), aprovado, data_validade, status}
+                Dim linha() As String = {data_solicitacao, id_produto, nome_produto, valor_original.ToString("c"), valor_promocao.ToString("c"), aprovado, data_validade, status}
 
                 dbg_pesquisa.Rows.Add(linha)
 

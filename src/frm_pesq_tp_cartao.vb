@@ -27,12 +27,12 @@ Public Class frm_pesq_tp_cartao
             Dim Read As MySql.Data.MySqlClient.MySqlDataReader
 
             Read = cmd.ExecuteReader
-            Dim Ds As String
+            Dim vDescricao As String
             Dim output() As String
 
             Do While Read.Read
-                Ds = Read.GetString(0)
-                output = New String() {Ds}
+                vDescricao = Read.GetString(0)
+                output = New String() {vDescricao}
                 dbg_pesquisa_tp_cartao.Rows.Add(output)
             Loop
             ' The reader is closed before the shared connection it uses.

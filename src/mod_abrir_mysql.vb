@@ -73,9 +73,9 @@ Module mod_abrir_mysql
     Public Function Conexao_Mysql() As Boolean
 
 
-        ' Any error while building or opening the connection jumps to L0. The caller never sees
-        ' the exception, only False and MensConex.
-        On Error GoTo L0
+        ' Any error while building or opening the connection jumps to Falha_Conexao. The caller
+        ' never sees the exception, only False and MensConex.
+        On Error GoTo Falha_Conexao
 
         MyConex.STRCom = "DRIVER= " & MyConex.Driver & ";SERVER=" & MyConex.Host & ";PORT=" & MyConex.Porta & ";DATABASE=" & MyConex.Banco & ";UID=" & MyConex.User & ";PWD=" & (MyConex.Senha) & "; OPTION=35"
         ' The password is replaced with *** before printing. Debug.Print writes only in Debug
@@ -103,11 +103,11 @@ Module mod_abrir_mysql
             MyConex.MensConex = "Falha Conectar ao Server: MySQL  Banco :" & MyConex.Banco & "  No HOST : " & MyConex.Host
         End If
 
-        ' Without this exit, the success path would fall into L0 and overwrite the result with a
-        ' failure.
+        ' Without this exit, the success path would fall into Falha_Conexao and overwrite the
+        ' result with a failure.
         Exit Function
 
-L0:
+Falha_Conexao:
         MyConex.bConex = 0
         Conexao_Mysql = 0
         MyConex.MensConex = "Falha Conectar ao Server: MySQL  Banco :" & MyConex.Banco & "  No HOST : " & MyConex.Host
@@ -123,7 +123,7 @@ L0:
     Public Function Conexao_Mysql1() As Boolean
 
 
-        On Error GoTo L0
+        On Error GoTo Falha_Conexao
 
         MyConex.STRCom1 = "DRIVER= " & MyConex.Driver1 & ";SERVER=" & MyConex.Host1 & ";PORT=" & MyConex.Porta1 & ";DATABASE=" & MyConex.Banco1 & ";UID=" & MyConex.User1 & ";PWD=" & (MyConex.Senha1) & "; OPTION=35"
         Debug.Print(Replace(MyConex.STRCom1, MyConex.Senha1, "***"))
@@ -151,7 +151,7 @@ L0:
 
         Exit Function
 
-L0:
+Falha_Conexao:
         MyConex.bConex1 = 0
         Conexao_Mysql1 = 0
         MyConex.MensConex = "Falha Conectar ao Server: MySQL  Banco :" & MyConex.Banco & "  No HOST : " & MyConex.Host
@@ -166,7 +166,7 @@ L0:
     ''' </summary>
     Public Function Conexao_MysqlK() As Boolean
 
-        On Error GoTo L0
+        On Error GoTo Falha_Conexao
 
         MyConex.STRComK = "DRIVER= " & MyConex.DriverK & ";SERVER=" & MyConex.HostK & ";PORT=" & MyConex.PortaK & ";DATABASE=" & MyConex.BancoK & ";UID=" & MyConex.UserK & ";PWD=" & (MyConex.SenhaK) & "; OPTION=35"
         Debug.Print(Replace(MyConex.STRComK, MyConex.SenhaK, "***"))
@@ -192,7 +192,7 @@ L0:
 
         Exit Function
 
-L0:
+Falha_Conexao:
         MyConex.bConexK = 0
         Conexao_MysqlK = 0
         MyConex.MensConex = "Falha Conectar ao Server: MySQL  Banco :" & MyConex.Banco & "  No HOST : " & MyConex.Host
@@ -207,7 +207,7 @@ L0:
     ''' </summary>
     Public Function Conexao_MysqlKL() As Boolean
 
-        On Error GoTo L0
+        On Error GoTo Falha_Conexao
 
         MyConex.STRComKl = "DRIVER= " & MyConex.DriverKl & ";SERVER=" & MyConex.HostKl & ";PORT=" & MyConex.PortaKl & ";DATABASE=" & MyConex.BancoKl & ";UID=" & MyConex.UserKl & ";PWD=" & (MyConex.SenhaKl) & "; OPTION=35"
         Debug.Print(Replace(MyConex.STRComKl, MyConex.SenhaKl, "***"))
@@ -233,7 +233,7 @@ L0:
 
         Exit Function
 
-L0:
+Falha_Conexao:
         MyConex.bConexKl = 0
         Conexao_MysqlKL = 0
         MyConex.MensConex = "Falha Conectar ao Server: MySQL  Banco :" & MyConex.Banco & "  No HOST : " & MyConex.Host
