@@ -49,15 +49,13 @@ Public Class cad_observacao_clientes
                 WConexao.Close()
             End Try
         Else
-            ' 16 shows the critical icon.
-            MsgBox("Informe a observação do cliente.", 16, "Erro.")
+            MsgBox("Informe a observação do cliente.", vbCritical, "Erro.")
             txt_observacao.Focus()
         End If
     End Sub
 
     Private Sub Rotina_Excluir_Observacao()
-        ' 36 is vbYesNo (4) plus vbQuestion (32).
-        vPergunta = MsgBox("Deseja realmente excluir a observação deste cliente?", 36, "Exclusão")
+        vPergunta = MsgBox("Deseja realmente excluir a observação deste cliente?", vbQuestion + vbYesNo, "Exclusão")
         If vPergunta = vbYes Then
             sql = "delete from obs_cliente where telefone_cliente = @telefone_cliente"
             WConexao.Open()

@@ -26,7 +26,7 @@ Public Class frm_cad_categoria_opcao
     Private Sub frm_cad_categoria_opcao_KeyPress(sender As Object, e As KeyPressEventArgs) Handles MyBase.KeyPress
         ' KeyPreview is on, so the form sees Enter before the focused control and turns it into
         ' Tab; leaving a field this way also fires its LostFocus handler.
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = Convert.ToChar(Keys.Return) Then
             e.Handled = True ' Isso impede o comportamento padrão de "beep" do Enter
             SendKeys.Send("{TAB}")
         End If

@@ -48,8 +48,7 @@ Public Class frm_cad_tipo_cartao
 
     Private Sub Rotina_Excluir_Tipos_Cartao()
         If txt_descricao.Text <> "" Then
-            ' 36 is vbYesNo (4) plus vbQuestion (32).
-            vPergunta = MsgBox("Deseja realmente excluir este registro?", 36, "Exclusão")
+            vPergunta = MsgBox("Deseja realmente excluir este registro?", vbQuestion + vbYesNo, "Exclusão")
             ' Answering No also clears the field.
             If vPergunta = vbNo Then
                 Call Limpar_Tipos_Cartao()
@@ -81,7 +80,7 @@ Public Class frm_cad_tipo_cartao
     End Sub
     Private Sub txt_descricao_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txt_descricao.KeyPress
         ' Enter moves to the next control; marking it handled stops the key from reaching the box.
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = Convert.ToChar(Keys.Return) Then
             e.Handled = True
             SendKeys.Send("{TAB}")
         End If
@@ -104,8 +103,7 @@ Public Class frm_cad_tipo_cartao
 
             Call Limpar_Tipos_Cartao()
         Else
-            ' 16 shows the critical icon.
-            MsgBox("Informe uma descrição do cartão.", 16, "Erro.")
+            MsgBox("Informe uma descrição do cartão.", vbCritical, "Erro.")
             txt_descricao.Focus()
         End If
     End Sub

@@ -97,9 +97,8 @@ Module mod_abrir_mysql
             Conexao_Mysql = True
             MyConex.MensConex = "Conectado com Sucesso ao Server: MySQL  Banco :" & MyConex.Banco & "  No HOST : " & MyConex.Host
         Else
-            ' Assigning 0 to a Boolean gives False.
-            MyConex.bConex = 0
-            Conexao_Mysql = 0
+            MyConex.bConex = False
+            Conexao_Mysql = False
             MyConex.MensConex = "Falha Conectar ao Server: MySQL  Banco :" & MyConex.Banco & "  No HOST : " & MyConex.Host
         End If
 
@@ -108,8 +107,8 @@ Module mod_abrir_mysql
         Exit Function
 
 Falha_Conexao:
-        MyConex.bConex = 0
-        Conexao_Mysql = 0
+        MyConex.bConex = False
+        Conexao_Mysql = False
         MyConex.MensConex = "Falha Conectar ao Server: MySQL  Banco :" & MyConex.Banco & "  No HOST : " & MyConex.Host
 
     End Function
@@ -144,16 +143,16 @@ Falha_Conexao:
             ' attempt's message.
             MyConex.MensConex = "Conectado com Sucesso ao Server: MySQL  Banco :" & MyConex.Banco & "  No HOST : " & MyConex.Host
         Else
-            MyConex.bConex1 = 0
-            Conexao_Mysql1 = 0
+            MyConex.bConex1 = False
+            Conexao_Mysql1 = False
             MyConex.MensConex = "Falha Conectar ao Server: MySQL  Banco :" & MyConex.Banco & "  No HOST : " & MyConex.Host
         End If
 
         Exit Function
 
 Falha_Conexao:
-        MyConex.bConex1 = 0
-        Conexao_Mysql1 = 0
+        MyConex.bConex1 = False
+        Conexao_Mysql1 = False
         MyConex.MensConex = "Falha Conectar ao Server: MySQL  Banco :" & MyConex.Banco & "  No HOST : " & MyConex.Host
 
     End Function
@@ -185,16 +184,16 @@ Falha_Conexao:
             Conexao_MysqlK = True
             MyConex.MensConex = "Conectado com Sucesso ao Server: MySQL  Banco :" & MyConex.Banco & "  No HOST : " & MyConex.Host
         Else
-            MyConex.bConexK = 0
-            Conexao_MysqlK = 0
+            MyConex.bConexK = False
+            Conexao_MysqlK = False
             MyConex.MensConex = "Falha Conectar ao Server: MySQL  Banco :" & MyConex.Banco & "  No HOST : " & MyConex.Host
         End If
 
         Exit Function
 
 Falha_Conexao:
-        MyConex.bConexK = 0
-        Conexao_MysqlK = 0
+        MyConex.bConexK = False
+        Conexao_MysqlK = False
         MyConex.MensConex = "Falha Conectar ao Server: MySQL  Banco :" & MyConex.Banco & "  No HOST : " & MyConex.Host
 
     End Function
@@ -226,16 +225,16 @@ Falha_Conexao:
             Conexao_MysqlKL = True
             MyConex.MensConex = "Conectado com Sucesso ao Server: MySQL  Banco :" & MyConex.Banco & "  No HOST : " & MyConex.Host
         Else
-            MyConex.bConexKl = 0
-            Conexao_MysqlKL = 0
+            MyConex.bConexKl = False
+            Conexao_MysqlKL = False
             MyConex.MensConex = "Falha Conectar ao Server: MySQL  Banco :" & MyConex.Banco & "  No HOST : " & MyConex.Host
         End If
 
         Exit Function
 
 Falha_Conexao:
-        MyConex.bConexKl = 0
-        Conexao_MysqlKL = 0
+        MyConex.bConexKl = False
+        Conexao_MysqlKL = False
         MyConex.MensConex = "Falha Conectar ao Server: MySQL  Banco :" & MyConex.Banco & "  No HOST : " & MyConex.Host
 
     End Function
