@@ -206,12 +206,9 @@ Partial Public Class frm_abertura
         Dim Fonte As New Font("Arial", 11, FontStyle.Bold), Fonte2 As New Font("Arial", 9, FontStyle.Regular), Fonte3 As New Font("Arial", 9, FontStyle.Bold)
         Dim vEndereco As String = ""
 
-        Dim x1 As Single = e.MarginBounds.Left
-
         ' This is the vertical position in page units, reset for every copy. Drawing starts at the
         ' top-left corner of the page, not inside the margins.
         vcontador_linha = 0
-        Dim recOnlineSemPagamento As New RectangleF(0, vcontador_linha, 280, 90)
 
         Dim myPen4 As Pen = New Pen(Drawing.Color.Black)
 
@@ -275,19 +272,19 @@ Partial Public Class frm_abertura
             ' The reference wraps at 30 characters, up to three lines, and text past character 90
             ' is cut. An empty reference still prints a padded blank line.
             If Len(vReferencia) <= 30 Then
-                e.Graphics.DrawString(Mid(vReferencia, 1, 30).PadRight(30, CChar(" ")), Fonte2, Brushes.Black, 42, vcontador_linha, New StringFormat())
+                e.Graphics.DrawString(Mid(vReferencia, 1, 30).PadRight(30, " "c), Fonte2, Brushes.Black, 42, vcontador_linha, New StringFormat())
 
             ElseIf Len(vReferencia) > 30 And Len(vReferencia) <= 60 Then
-                e.Graphics.DrawString(Mid(vReferencia, 1, 30).PadRight(30, CChar(" ")), Fonte2, Brushes.Black, 42, vcontador_linha, New StringFormat())
+                e.Graphics.DrawString(Mid(vReferencia, 1, 30).PadRight(30, " "c), Fonte2, Brushes.Black, 42, vcontador_linha, New StringFormat())
                 vcontador_linha = vcontador_linha + 15
-                e.Graphics.DrawString(Mid(vReferencia, 31, 30).PadRight(30, CChar(" ")), Fonte2, Brushes.Black, 42, vcontador_linha, New StringFormat())
+                e.Graphics.DrawString(Mid(vReferencia, 31, 30).PadRight(30, " "c), Fonte2, Brushes.Black, 42, vcontador_linha, New StringFormat())
 
             ElseIf Len(vReferencia) > 60 Then
-                e.Graphics.DrawString(Mid(vReferencia, 1, 30).PadRight(30, CChar(" ")), Fonte2, Brushes.Black, 42, vcontador_linha, New StringFormat())
+                e.Graphics.DrawString(Mid(vReferencia, 1, 30).PadRight(30, " "c), Fonte2, Brushes.Black, 42, vcontador_linha, New StringFormat())
                 vcontador_linha = vcontador_linha + 15
-                e.Graphics.DrawString(Mid(vReferencia, 31, 30).PadRight(30, CChar(" ")), Fonte2, Brushes.Black, 42, vcontador_linha, New StringFormat())
+                e.Graphics.DrawString(Mid(vReferencia, 31, 30).PadRight(30, " "c), Fonte2, Brushes.Black, 42, vcontador_linha, New StringFormat())
                 vcontador_linha = vcontador_linha + 15
-                e.Graphics.DrawString(Mid(vReferencia, 61, 30).PadRight(30, CChar(" ")), Fonte2, Brushes.Black, 42, vcontador_linha, New StringFormat())
+                e.Graphics.DrawString(Mid(vReferencia, 61, 30).PadRight(30, " "c), Fonte2, Brushes.Black, 42, vcontador_linha, New StringFormat())
             End If
 
             ' Extra space goes before the item header. This is also why the last reference line
@@ -330,19 +327,19 @@ Partial Public Class frm_abertura
             ' Product names wrap in 19-character lines, up to three lines, for names of at most 50
             ' characters. A longer name prints no name line at all, but its total still prints.
             If Len(vProduto) <= 19 Then
-                e.Graphics.DrawString(Mid(vProduto, 1, 19).PadRight(19, CChar(" ")), Fonte2, Brushes.Black, vPosicaoCmpnt, vcontador_linha, New StringFormat())
+                e.Graphics.DrawString(Mid(vProduto, 1, 19).PadRight(19, " "c), Fonte2, Brushes.Black, vPosicaoCmpnt, vcontador_linha, New StringFormat())
 
             ElseIf Len(vProduto) >= 20 And Len(vProduto) <= 38 Then
-                e.Graphics.DrawString(Mid(vProduto, 1, 19).PadRight(19, CChar(" ")), Fonte2, Brushes.Black, vPosicaoCmpnt, vcontador_linha, New StringFormat())
+                e.Graphics.DrawString(Mid(vProduto, 1, 19).PadRight(19, " "c), Fonte2, Brushes.Black, vPosicaoCmpnt, vcontador_linha, New StringFormat())
                 vcontador_linha = vcontador_linha + 15
-                e.Graphics.DrawString(Mid(vProduto, 20, 19).PadRight(19, CChar(" ")), Fonte2, Brushes.Black, vPosicaoCmpnt, vcontador_linha, New StringFormat())
+                e.Graphics.DrawString(Mid(vProduto, 20, 19).PadRight(19, " "c), Fonte2, Brushes.Black, vPosicaoCmpnt, vcontador_linha, New StringFormat())
 
             ElseIf Len(vProduto) >= 39 And Len(vProduto) <= 50 Then
-                e.Graphics.DrawString(Mid(vProduto, 1, 19).PadRight(19, CChar(" ")), Fonte2, Brushes.Black, vPosicaoCmpnt, vcontador_linha, New StringFormat())
+                e.Graphics.DrawString(Mid(vProduto, 1, 19).PadRight(19, " "c), Fonte2, Brushes.Black, vPosicaoCmpnt, vcontador_linha, New StringFormat())
                 vcontador_linha = vcontador_linha + 15
-                e.Graphics.DrawString(Mid(vProduto, 20, 19).PadRight(19, CChar(" ")), Fonte2, Brushes.Black, vPosicaoCmpnt, vcontador_linha, New StringFormat())
+                e.Graphics.DrawString(Mid(vProduto, 20, 19).PadRight(19, " "c), Fonte2, Brushes.Black, vPosicaoCmpnt, vcontador_linha, New StringFormat())
                 vcontador_linha = vcontador_linha + 15
-                e.Graphics.DrawString(Mid(vProduto, 39, 19).PadRight(19, CChar(" ")), Fonte2, Brushes.Black, vPosicaoCmpnt, vcontador_linha, New StringFormat())
+                e.Graphics.DrawString(Mid(vProduto, 39, 19).PadRight(19, " "c), Fonte2, Brushes.Black, vPosicaoCmpnt, vcontador_linha, New StringFormat())
 
             End If
 

@@ -16,11 +16,8 @@ Partial Public Class frm_abertura
 
         Dim Token As String
 
-        Dim vMensagem As String
-
         ' The caller must set vStatusPedido before calling, because it becomes the push text as it
         ' stands.
-        vMensagem = vStatusPedido
 
         ' A push is sent only when a phone number is shown and a cliente row matches it. Otherwise
         ' nothing is sent and no error is raised.
@@ -39,7 +36,7 @@ Partial Public Class frm_abertura
                 ' If several clients share the phone number, only the first row's token is used.
                 Token = Dt1.Rows(0).Item("token_push").ToString
 
-                Dim strPOST = "token=" & Token & "&msg=" & vMensagem
+                Dim strPOST = "token=" & Token & "&msg=" & vStatusPedido
 
                 Dim request As System.Net.WebRequest
 
@@ -69,9 +66,7 @@ Partial Public Class frm_abertura
                 'Ler stream
                 Dim reader As StreamReader = New StreamReader(newStream)
 
-                Dim read As String
-
-                read = reader.ReadToEnd
+                reader.ReadToEnd()
 
                 reader.Close()
                 newStream.Close()
@@ -386,27 +381,20 @@ Partial Public Class frm_abertura
 
                                     .ImageAlign = ContentAlignment.MiddleRight
 
-                                    Dim myImage As Image
-
                                     ' Only status 0 tiles add to lbl_quantidade_pedidos while
                                     ' building.
                                     If Status_Pedido = 0 Then 'ABERTO
-                                        myImage = Image.FromFile("c:\Evrevo\img_espera.jpg")
-                                        .Image = myImage
+                                        .Image = Image.FromFile("c:\Evrevo\img_espera.jpg")
                                         lbl_quantidade_pedidos.Text += 1
 
                                     ElseIf Status_Pedido = 1 Then 'RECUSADO
-                                        myImage = Image.FromFile("c:\Evrevo\img_recusado.jpg")
-                                        .Image = myImage
+                                        .Image = Image.FromFile("c:\Evrevo\img_recusado.jpg")
                                     ElseIf Status_Pedido = 2 Or Status_Pedido = 3 Then 'EM PREPARO
-                                        myImage = Image.FromFile("c:\Evrevo\img_preparo.jpg")
-                                        .Image = myImage
+                                        .Image = Image.FromFile("c:\Evrevo\img_preparo.jpg")
                                     ElseIf Status_Pedido = 4 Then 'EM TRANSPORTE
-                                        myImage = Image.FromFile("c:\Evrevo\img_Transporte.jpg")
-                                        .Image = myImage
+                                        .Image = Image.FromFile("c:\Evrevo\img_Transporte.jpg")
                                     ElseIf Status_Pedido = 5 Then 'FINALIZADO
-                                        myImage = Image.FromFile("c:\Evrevo\img_Finalizado.jpg")
-                                        .Image = myImage
+                                        .Image = Image.FromFile("c:\Evrevo\img_Finalizado.jpg")
                                     End If
 
                                 End With
@@ -483,30 +471,23 @@ Partial Public Class frm_abertura
 
                                 .ImageAlign = ContentAlignment.MiddleRight
 
-                                Dim myImage As Image
-
                                 If Status_Pedido = 0 Then 'ABERTO
-                                    myImage = Image.FromFile("c:\Evrevo\img_espera.jpg")
-                                    .Image = myImage
+                                    .Image = Image.FromFile("c:\Evrevo\img_espera.jpg")
                                     ' Counts the waiting tiles shown; CmbFiltrar_LostFocus
                                     ' sets the label to 0 first.
                                     lbl_quantidade_pedidos.Text += 1
 
                                 ElseIf Status_Pedido = 1 Then 'RECUSADO
-                                    myImage = Image.FromFile("c:\Evrevo\img_recusado.jpg")
-                                    .Image = myImage
+                                    .Image = Image.FromFile("c:\Evrevo\img_recusado.jpg")
 
                                 ElseIf Status_Pedido = 2 Or Status_Pedido = 3 Then 'EM PREPARO
-                                    myImage = Image.FromFile("c:\Evrevo\img_preparo.jpg")
-                                    .Image = myImage
+                                    .Image = Image.FromFile("c:\Evrevo\img_preparo.jpg")
 
                                 ElseIf Status_Pedido = 4 Then 'EM TRANSPORTE
-                                    myImage = Image.FromFile("c:\Evrevo\img_Transporte.jpg")
-                                    .Image = myImage
+                                    .Image = Image.FromFile("c:\Evrevo\img_Transporte.jpg")
 
                                 ElseIf Status_Pedido = 5 Then 'FINALIZADO
-                                    myImage = Image.FromFile("c:\Evrevo\img_Finalizado.jpg")
-                                    .Image = myImage
+                                    .Image = Image.FromFile("c:\Evrevo\img_Finalizado.jpg")
                                 End If
 
                             End With
@@ -572,30 +553,23 @@ Partial Public Class frm_abertura
 
                                 .ImageAlign = ContentAlignment.MiddleRight
 
-                                Dim myImage As Image
-
                                 If Status_Pedido = 0 Then 'ABERTO
-                                    myImage = Image.FromFile("c:\Evrevo\img_espera.jpg")
-                                    .Image = myImage
+                                    .Image = Image.FromFile("c:\Evrevo\img_espera.jpg")
                                     ' Counts the waiting tiles shown; CmbFiltrar_LostFocus
                                     ' sets the label to 0 first.
                                     lbl_quantidade_pedidos.Text += 1
 
                                 ElseIf Status_Pedido = 1 Then 'RECUSADO
-                                    myImage = Image.FromFile("c:\Evrevo\img_recusado.jpg")
-                                    .Image = myImage
+                                    .Image = Image.FromFile("c:\Evrevo\img_recusado.jpg")
 
                                 ElseIf Status_Pedido = 2 Or Status_Pedido = 3 Then 'EM PREPARO
-                                    myImage = Image.FromFile("c:\Evrevo\img_preparo.jpg")
-                                    .Image = myImage
+                                    .Image = Image.FromFile("c:\Evrevo\img_preparo.jpg")
 
                                 ElseIf Status_Pedido = 4 Then 'EM TRANSPORTE
-                                    myImage = Image.FromFile("c:\Evrevo\img_Transporte.jpg")
-                                    .Image = myImage
+                                    .Image = Image.FromFile("c:\Evrevo\img_Transporte.jpg")
 
                                 ElseIf Status_Pedido = 5 Then 'FINALIZADO
-                                    myImage = Image.FromFile("c:\Evrevo\img_Finalizado.jpg")
-                                    .Image = myImage
+                                    .Image = Image.FromFile("c:\Evrevo\img_Finalizado.jpg")
                                 End If
 
                             End With
@@ -642,8 +616,6 @@ Partial Public Class frm_abertura
 
         ' Timer1 is always left enabled after a double-click, even if it was off before.
         Timer1.Enabled = False
-
-        Dim lblPedido As Label = CType(sender, Label)
 
         Timer1.Enabled = True
 

@@ -106,8 +106,6 @@ Public Class frm_cad_categoria_opcao
     Private Sub Rotina_Salvar_Categoria()
         ' An empty description saves nothing and sends focus to the description field.
         If txt_descricao.Text <> "" Then
-            Dim RsTb2
-
             ' An empty code gets the next free one; a typed code is inserted or updated as stored.
             If txt_id_categoria.Text = "" Then
                 '***LE O ÚLTIMO NÚMERO - AUTOINCREMENTAL ***
@@ -116,8 +114,7 @@ Public Class frm_cad_categoria_opcao
                     sql = "Select * from categoria_opcao where id_restaurante = @id_restaurante order by id_categoria DESC LIMIT 1"
                     WComando = New MySql.Data.MySqlClient.MySqlCommand(sql, WConexao)
                     WComando.Parameters.AddWithValue("@id_restaurante", frm_abertura.lbl_cod_empresa.Text)
-                    RsTb2 = WComando.ExecuteScalar
-                    txt_id_categoria.Text = RsTb2
+                    txt_id_categoria.Text = WComando.ExecuteScalar
                     If txt_id_categoria.Text = "" Then
                         txt_id_categoria.Text = "000001"
                     Else

@@ -107,12 +107,11 @@ Public Class frm_cad_produto
         Dim DataAdapter = New MySqlDataAdapter(sql, WConexao)
         DataAdapter.SelectCommand.Parameters.AddWithValue("@id_restaurante", VCod_Empresa)
         Dim ds = New DataSet
-        Dim DataSet = ds
 
-        DataAdapter.Fill(DataSet, "familia")
+        DataAdapter.Fill(ds, "familia")
 
         With cmb_familia
-            .DataSource = DataSet.Tables(0)
+            .DataSource = ds.Tables(0)
             ' Value and display are both the family name. The id is looked up by that name when
             ' the combo loses focus.
             .ValueMember = "descricao_familia"
@@ -310,7 +309,7 @@ Public Class frm_cad_produto
         Me.OpenFileDialog1.InitialDirectory = "c:\Evrevo\fotos_evrevo\"
         Me.OpenFileDialog1.Filter = "Arquivos imagem (*.*)|*.*"
         If Me.OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
-            txt_caminho_imagem.Text = OpenFileDialog1.FileName.ToString()
+            txt_caminho_imagem.Text = OpenFileDialog1.FileName
             pct_imagem.ImageLocation = txt_caminho_imagem.Text
         End If
     End Sub

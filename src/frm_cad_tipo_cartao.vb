@@ -55,12 +55,9 @@ Public Class frm_cad_tipo_cartao
             Else
                 WConexao.Open()
                 Try
-                    Dim WDeletar As String
                     ' Rows are matched by description within the current restaurant, so every row with
                     ' this exact text there is deleted.
-                    WDeletar = "delete from tp_cartao where id_restaurante = @id_restaurante and descricao_tp_cartao = @descricao_tp_cartao"
-
-                    WComando = New MySqlCommand(WDeletar, WConexao)
+                    WComando = New MySqlCommand("delete from tp_cartao where id_restaurante = @id_restaurante and descricao_tp_cartao = @descricao_tp_cartao", WConexao)
                     WComando.Parameters.AddWithValue("@id_restaurante", vCod_Empresa)
                     WComando.Parameters.AddWithValue("@descricao_tp_cartao", txt_descricao.Text)
                     WComando.ExecuteNonQuery()

@@ -6,7 +6,6 @@ Public Class frm_pesq_avaliacao
     End Sub
     Private Sub Rotina_Pesquisar()
         dbg_pesquisa.Rows.Clear()
-        dbg_pesquisa.Rows.Clear()
         WConexao.Open()
         Dim uma As Integer
         Dim duas As Integer

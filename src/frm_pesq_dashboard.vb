@@ -114,7 +114,6 @@ Public Class frm_pesq_dashboard
         ' Cria uma nova série de dados para o gráfico
         Dim series As New Series("Valor Total")
         series.ChartType = SeriesChartType.Line
-        series.ChartType = SeriesChartType.Line
         series.BorderWidth = 2
         series.Color = Color.Blue
         series.XValueType = ChartValueType.Int32

@@ -13,7 +13,7 @@ Public Class frm_pesq_prod_welriza
         Try
             ' Matches every name that sorts at or after the typed text, not only names starting with
             ' it; an empty box lists all products of the current restaurant.
-            sql = ("Select id_produto,nome_produto,valor_produto,valor_produto_link,venda_pausada_produto from produto where nome_produto >= @nome_produto and id_restaurante = @id_restaurante order by nome_produto")
+            sql = "Select id_produto,nome_produto,valor_produto,valor_produto_link,venda_pausada_produto from produto where nome_produto >= @nome_produto and id_restaurante = @id_restaurante order by nome_produto"
             Dim oCmd As New MySqlCommand(sql, WConexao)
             oCmd.Parameters.AddWithValue("@nome_produto", txt_pesquisa_produto.Text)
             oCmd.Parameters.AddWithValue("@id_restaurante", frm_abertura.lbl_cod_empresa.Text)
@@ -99,7 +99,7 @@ Public Class frm_pesq_prod_welriza
         On Error GoTo Falha_Gravacao
 
         WConexao.Open()
-        For i As Integer = 0 To dbg_pesq_produto.RowCount - 1 Step +1
+        For i As Integer = 0 To dbg_pesq_produto.RowCount - 1
             ' The grid's blank last row, for a new line, holds no product.
             If dbg_pesq_produto.Rows(i).IsNewRow Then Exit For
             ' Every grid row is written back, edited or not, and the restaurant filter keeps the

@@ -75,7 +75,7 @@ Public Class frm_pesq_venda_welriza
                 Dim cod As String = reader.GetString(7)
 
                 'mandar pro gradeview o que o banco tras
-                Dim row As String() = New String() {data, cliente, subtotal.ToString("c"), taxa_entrega.ToString("c"), total.ToString("c"), vlr_liquido.ToString("c"), status_pagamento, cod.ToString}
+                Dim row As String() = New String() {data, cliente, subtotal.ToString("c"), taxa_entrega.ToString("c"), total.ToString("c"), vlr_liquido.ToString("c"), status_pagamento, cod}
 
                 dbg_pesquisa.Rows.Add(row)
 
