@@ -176,10 +176,10 @@ Partial Public Class frm_abertura
         ' is found, and without it Timer1 never polls for new orders; a failed query says so.
         On Error Resume Next
         wInstSql = "Select * from restaurante where id_restaurante = @id_restaurante"
-        Dim vCarregaCboProd As New MySql.Data.MySqlClient.MySqlDataAdapter(wInstSql, WConexao)
-        vCarregaCboProd.SelectCommand.Parameters.AddWithValue("@id_restaurante", cmb_key.Text)
+        Dim vCarregaRestaurante As New MySql.Data.MySqlClient.MySqlDataAdapter(wInstSql, WConexao)
+        vCarregaRestaurante.SelectCommand.Parameters.AddWithValue("@id_restaurante", cmb_key.Text)
         Dim dt1 As New DataTable
-        vCarregaCboProd.Fill(dt1)
+        vCarregaRestaurante.Fill(dt1)
         If dt1.Rows.Count > 0 Then
             lbl_cod_empresa.Text = dt1.Rows(0)("id_restaurante").ToString
             vCodigoEmpresa = dt1.Rows(0)("id_restaurante").ToString
@@ -270,9 +270,9 @@ Partial Public Class frm_abertura
         lbl_quantidade_pedidos.Text = "0"
         wConexaoLocal.Open()
         wInstSql = "Select * from empresa"
-        Dim vCarrAgen As New MySql.Data.MySqlClient.MySqlDataAdapter(wInstSql, wConexaoLocal)
+        Dim vCarrEmpresa As New MySql.Data.MySqlClient.MySqlDataAdapter(wInstSql, wConexaoLocal)
         Dim dt12 As New DataTable
-        vCarrAgen.Fill(dt12)
+        vCarrEmpresa.Fill(dt12)
         ' proxima_comanda is padded to nine digits, so "57" becomes "000000057". The update below
         ' writes the next number, CInt of that text plus 1, which is 58. With no empresa row the
         ' text stays empty and CInt throws.
@@ -311,10 +311,10 @@ Partial Public Class frm_abertura
             ' name, such as a blank trailing row, are skipped.
             If dbg_produto.Rows(xLinha).Cells(1).Value <> "" Then
                 wInstSql = "Select * from produto where id_produto = @id_produto"
-                Dim vCarrPago As New MySql.Data.MySqlClient.MySqlDataAdapter(wInstSql, wConexaoLocal)
-                vCarrPago.SelectCommand.Parameters.AddWithValue("@id_produto", dbg_produto.Rows(xLinha).Cells(3).Value & "")
+                Dim vCarrProduto As New MySql.Data.MySqlClient.MySqlDataAdapter(wInstSql, wConexaoLocal)
+                vCarrProduto.SelectCommand.Parameters.AddWithValue("@id_produto", dbg_produto.Rows(xLinha).Cells(3).Value & "")
                 Dim dt8 As New DataTable
-                vCarrPago.Fill(dt8)
+                vCarrProduto.Fill(dt8)
                 ' Products not found in the local produto table are left off the ticket without
                 ' any message.
                 If dt8.Rows.Count > 0 Then

@@ -4,7 +4,7 @@ Imports MySql.Data.MySqlClient
 Public Class frm_cad_adicional
     Private Sub frm_cad_adicional_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-        Call Limpar_Formulario_Produto()
+        Call Limpar_Formulario_Adicional()
         Call Carregar_Familia_Produto()
         Call Carregar_Categorias()
 
@@ -47,7 +47,7 @@ Public Class frm_cad_adicional
         Call WConexao.Close()
 
     End Sub
-    Private Sub Limpar_Formulario_Produto()
+    Private Sub Limpar_Formulario_Adicional()
 
         txt_id_codigo.Text = "" : txt_descricao.Text = ""
         txt_descricao_completa.Text = "" : txt_valor_produto_welriza.Text = "0,00"
@@ -160,7 +160,7 @@ Public Class frm_cad_adicional
     Private Sub Atualizar_Form_Produto()
 
     End Sub
-    Private Sub Rotina_Excluir_Produto()
+    Private Sub Rotina_Excluir_Adicional()
 
         ' Without a code nothing is deleted and the user is asked to pick one.
         If txt_id_codigo.Text <> "" Then
@@ -180,7 +180,7 @@ Public Class frm_cad_adicional
                 Finally
                     Call WConexao.Close()
                 End Try
-                Call Limpar_Formulario_Produto()
+                Call Limpar_Formulario_Adicional()
 
             End If
 
@@ -357,7 +357,7 @@ Public Class frm_cad_adicional
                 End Try
 
                 ' The form is cleared after saving, so the generated code is not left on screen.
-                Call Limpar_Formulario_Produto()
+                Call Limpar_Formulario_Adicional()
 
             Else
 
@@ -434,7 +434,7 @@ Public Class frm_cad_adicional
     End Sub
     Private Sub bt_limpar_Click(sender As Object, e As EventArgs) Handles bt_limpar.Click
 
-        Call Limpar_Formulario_Produto()
+        Call Limpar_Formulario_Adicional()
 
     End Sub
 
@@ -448,7 +448,7 @@ Public Class frm_cad_adicional
 
     Private Sub bt_excluir_Click(sender As Object, e As EventArgs) Handles bt_excluir.Click
 
-        Call Rotina_Excluir_Produto()
+        Call Rotina_Excluir_Adicional()
 
     End Sub
 
@@ -461,14 +461,14 @@ Public Class frm_cad_adicional
             Call Salvar_Adicional()
         ElseIf e.KeyCode = System.Windows.Forms.Keys.F3 Then
             'Botão Excluir
-            Call Rotina_Excluir_Produto()
+            Call Rotina_Excluir_Adicional()
         ElseIf e.KeyCode = System.Windows.Forms.Keys.F4 Then
             'Botão Pesquisar 
             frm_pesq_prod_adicional.MdiParent = frm_menu
             frm_pesq_prod_adicional.Show()
         ElseIf e.KeyCode = System.Windows.Forms.Keys.F5 Then
             'Botão Limpar
-            Call Limpar_Formulario_Produto()
+            Call Limpar_Formulario_Adicional()
         ElseIf e.KeyCode = System.Windows.Forms.Keys.Escape Then
 
             Me.Close()
