@@ -21,10 +21,10 @@ Public Class frm_pausar_adicionais
         ' The search is a lower bound, not a contains match: it returns descriptions that sort at
         ' or after the typed text. Sorting by venda_pausada lists "N" rows before "S" rows.
         sql = "Select id_adicional, descricao_adicional, valor_adicional, venda_pausada from produto_adicional where descricao_adicional >= @pesquisa and id_restaurante = @id_restaurante order by venda_pausada,descricao_adicional"
-        Dim reader As MySqlCommand = New MySqlCommand(sql, WConexao)
-        reader.Parameters.AddWithValue("@pesquisa", txt_pesquisa.Text)
-        reader.Parameters.AddWithValue("@id_restaurante", frm_abertura.lbl_cod_empresa.Text)
-        Dim DR As MySqlDataReader = reader.ExecuteReader
+        Dim cmd As MySqlCommand = New MySqlCommand(sql, WConexao)
+        cmd.Parameters.AddWithValue("@pesquisa", txt_pesquisa.Text)
+        cmd.Parameters.AddWithValue("@id_restaurante", frm_abertura.lbl_cod_empresa.Text)
+        Dim DR As MySqlDataReader = cmd.ExecuteReader
         Dim codigo, descricao As String
         Dim valor As Decimal
         Dim Status As String

@@ -18,10 +18,10 @@ Public Class pausar_produto
         On Error GoTo Falha_Leitura
         ' Same lower-bound search as frm_pausar_adicionais; released ("N") rows come first.
         sql = "Select id_produto, nome_produto, valor_produto, venda_pausada_produto from produto where nome_produto >= @pesquisa and id_restaurante = @id_restaurante order by venda_pausada_produto,nome_produto"
-        Dim reader As MySqlCommand = New MySqlCommand(sql, WConexao)
-        reader.Parameters.AddWithValue("@pesquisa", txt_pesquisa.Text)
-        reader.Parameters.AddWithValue("@id_restaurante", frm_abertura.lbl_cod_empresa.Text)
-        Dim DR As MySqlDataReader = reader.ExecuteReader
+        Dim cmd As MySqlCommand = New MySqlCommand(sql, WConexao)
+        cmd.Parameters.AddWithValue("@pesquisa", txt_pesquisa.Text)
+        cmd.Parameters.AddWithValue("@id_restaurante", frm_abertura.lbl_cod_empresa.Text)
+        Dim DR As MySqlDataReader = cmd.ExecuteReader
         Dim codigo, descricao As String
         Dim valor As Decimal
         Dim Status As String
